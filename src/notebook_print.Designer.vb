@@ -1,0 +1,237 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class notebook_print
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(notebook_print))
+        Me.notebookBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.food_cost_xlDataSet = New BrateVio.food_cost_xlDataSet
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.PRINTOUT_SUPPLIERSBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PRINTOUT_SUPPLIERSTableAdapter = New BrateVio.food_cost_xlDataSetTableAdapters.PRINTOUT_SUPPLIERSTableAdapter
+        Me.Button60 = New System.Windows.Forms.Button
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Panel61 = New System.Windows.Forms.Panel
+        Me.Button54 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.notebookTableAdapter = New BrateVio.food_cost_xlDataSetTableAdapters.notebookTableAdapter
+        CType(Me.notebookBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.food_cost_xlDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PRINTOUT_SUPPLIERSBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel61.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'notebookBindingSource
+        '
+        Me.notebookBindingSource.DataMember = "notebook"
+        Me.notebookBindingSource.DataSource = Me.food_cost_xlDataSet
+        '
+        'food_cost_xlDataSet
+        '
+        Me.food_cost_xlDataSet.DataSetName = "food_cost_xlDataSet"
+        Me.food_cost_xlDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.notebookBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "BrateVio.notes.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 53)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Padding = New System.Windows.Forms.Padding(5)
+        Me.ReportViewer1.ShowFindControls = False
+        Me.ReportViewer1.ShowZoomControl = False
+        Me.ReportViewer1.Size = New System.Drawing.Size(845, 526)
+        Me.ReportViewer1.TabIndex = 12
+        Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.FullPage
+        '
+        'PRINTOUT_SUPPLIERSBindingSource
+        '
+        Me.PRINTOUT_SUPPLIERSBindingSource.DataMember = "PRINTOUT_SUPPLIERS"
+        Me.PRINTOUT_SUPPLIERSBindingSource.DataSource = Me.food_cost_xlDataSet
+        '
+        'PRINTOUT_SUPPLIERSTableAdapter
+        '
+        Me.PRINTOUT_SUPPLIERSTableAdapter.ClearBeforeFill = True
+        '
+        'Button60
+        '
+        Me.Button60.BackColor = System.Drawing.Color.Transparent
+        Me.Button60.BackgroundImage = CType(resources.GetObject("Button60.BackgroundImage"), System.Drawing.Image)
+        Me.Button60.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button60.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button60.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Button60.FlatAppearance.BorderColor = System.Drawing.Color.Maroon
+        Me.Button60.FlatAppearance.BorderSize = 0
+        Me.Button60.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button60.ForeColor = System.Drawing.Color.White
+        Me.Button60.Image = CType(resources.GetObject("Button60.Image"), System.Drawing.Image)
+        Me.Button60.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button60.Location = New System.Drawing.Point(697, 5)
+        Me.Button60.Name = "Button60"
+        Me.Button60.Padding = New System.Windows.Forms.Padding(3)
+        Me.Button60.Size = New System.Drawing.Size(143, 26)
+        Me.Button60.TabIndex = 1
+        Me.Button60.Text = "Επόμενη Σελίδα"
+        Me.Button60.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button60.UseVisualStyleBackColor = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Trebuchet MS", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label1.Location = New System.Drawing.Point(139, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(163, 24)
+        Me.Label1.TabIndex = 4
+        Me.Label1.Text = "Οι σημειώσεις μου"
+        '
+        'Panel61
+        '
+        Me.Panel61.BackColor = System.Drawing.Color.FromArgb(CType(CType(218, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(112, Byte), Integer))
+        Me.Panel61.Controls.Add(Me.Button60)
+        Me.Panel61.Controls.Add(Me.Button54)
+        Me.Panel61.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel61.Location = New System.Drawing.Point(0, 579)
+        Me.Panel61.Name = "Panel61"
+        Me.Panel61.Padding = New System.Windows.Forms.Padding(5)
+        Me.Panel61.Size = New System.Drawing.Size(845, 36)
+        Me.Panel61.TabIndex = 13
+        '
+        'Button54
+        '
+        Me.Button54.BackColor = System.Drawing.Color.Transparent
+        Me.Button54.BackgroundImage = CType(resources.GetObject("Button54.BackgroundImage"), System.Drawing.Image)
+        Me.Button54.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button54.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button54.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Button54.FlatAppearance.BorderColor = System.Drawing.Color.Maroon
+        Me.Button54.FlatAppearance.BorderSize = 0
+        Me.Button54.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button54.ForeColor = System.Drawing.Color.White
+        Me.Button54.Image = CType(resources.GetObject("Button54.Image"), System.Drawing.Image)
+        Me.Button54.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button54.Location = New System.Drawing.Point(5, 5)
+        Me.Button54.Name = "Button54"
+        Me.Button54.Padding = New System.Windows.Forms.Padding(3)
+        Me.Button54.Size = New System.Drawing.Size(144, 26)
+        Me.Button54.TabIndex = 0
+        Me.Button54.Text = "Προηγούμενη Σελίδα"
+        Me.Button54.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button54.UseVisualStyleBackColor = False
+        '
+        'Button2
+        '
+        Me.Button2.BackColor = System.Drawing.Color.Transparent
+        Me.Button2.BackgroundImage = CType(resources.GetObject("Button2.BackgroundImage"), System.Drawing.Image)
+        Me.Button2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Button2.FlatAppearance.BorderSize = 0
+        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button2.ForeColor = System.Drawing.Color.White
+        Me.Button2.Location = New System.Drawing.Point(717, 10)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Padding = New System.Windows.Forms.Padding(3)
+        Me.Button2.Size = New System.Drawing.Size(118, 33)
+        Me.Button2.TabIndex = 3
+        Me.Button2.Text = "Έξοδος"
+        Me.Button2.UseVisualStyleBackColor = False
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.Transparent
+        Me.Button1.BackgroundImage = CType(resources.GetObject("Button1.BackgroundImage"), System.Drawing.Image)
+        Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Button1.FlatAppearance.BorderSize = 0
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(10, 10)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Padding = New System.Windows.Forms.Padding(3)
+        Me.Button1.Size = New System.Drawing.Size(118, 33)
+        Me.Button1.TabIndex = 2
+        Me.Button1.Text = "Εκτύπωση"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(218, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(112, Byte), Integer))
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.Button2)
+        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Padding = New System.Windows.Forms.Padding(10)
+        Me.Panel1.Size = New System.Drawing.Size(845, 53)
+        Me.Panel1.TabIndex = 11
+        '
+        'notebookTableAdapter
+        '
+        Me.notebookTableAdapter.ClearBeforeFill = True
+        '
+        'notebook_print
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(845, 615)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.Panel61)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "notebook_print"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Σημειωματάριο"
+        CType(Me.notebookBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.food_cost_xlDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PRINTOUT_SUPPLIERSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel61.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Private WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents PRINTOUT_SUPPLIERSBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents food_cost_xlDataSet As BrateVio.food_cost_xlDataSet
+    Friend WithEvents PRINTOUT_SUPPLIERSTableAdapter As BrateVio.food_cost_xlDataSetTableAdapters.PRINTOUT_SUPPLIERSTableAdapter
+    Friend WithEvents Button60 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel61 As System.Windows.Forms.Panel
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents notebookBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents notebookTableAdapter As BrateVio.food_cost_xlDataSetTableAdapters.notebookTableAdapter
+End Class

@@ -1,0 +1,241 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class recipe_printout
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(recipe_printout))
+        Me.RECIPE_PRINTPAGEBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.food_cost_xlDataSet = New BrateVio.food_cost_xlDataSet
+        Me.RECIPE_PRINTPAGE_INGSBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.RECIPE_PRINTPAGETableAdapter = New BrateVio.food_cost_xlDataSetTableAdapters.RECIPE_PRINTPAGETableAdapter
+        Me.order_listBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.order_listTableAdapter = New BrateVio.food_cost_xlDataSetTableAdapters.order_listTableAdapter
+        Me.RECIPE_PRINTPAGE_INGSTableAdapter = New BrateVio.food_cost_xlDataSetTableAdapters.RECIPE_PRINTPAGE_INGSTableAdapter
+        Me.Panel61 = New System.Windows.Forms.Panel
+        Me.Button60 = New System.Windows.Forms.Button
+        Me.Button54 = New System.Windows.Forms.Button
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Label1 = New System.Windows.Forms.Label
+        CType(Me.RECIPE_PRINTPAGEBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.food_cost_xlDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RECIPE_PRINTPAGE_INGSBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.order_listBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel61.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'RECIPE_PRINTPAGEBindingSource
+        '
+        Me.RECIPE_PRINTPAGEBindingSource.DataMember = "RECIPE_PRINTPAGE"
+        Me.RECIPE_PRINTPAGEBindingSource.DataSource = Me.food_cost_xlDataSet
+        '
+        'food_cost_xlDataSet
+        '
+        Me.food_cost_xlDataSet.DataSetName = "food_cost_xlDataSet"
+        Me.food_cost_xlDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'RECIPE_PRINTPAGE_INGSBindingSource
+        '
+        Me.RECIPE_PRINTPAGE_INGSBindingSource.DataMember = "RECIPE_PRINTPAGE_INGS"
+        Me.RECIPE_PRINTPAGE_INGSBindingSource.DataSource = Me.food_cost_xlDataSet
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.RECIPE_PRINTPAGEBindingSource
+        ReportDataSource2.Name = "DataSet2"
+        ReportDataSource2.Value = Me.RECIPE_PRINTPAGE_INGSBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "BrateVio.RECIPE_PRINTOUT_MAIN.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 38)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(646, 438)
+        Me.ReportViewer1.TabIndex = 0
+        Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.FullPage
+        '
+        'RECIPE_PRINTPAGETableAdapter
+        '
+        Me.RECIPE_PRINTPAGETableAdapter.ClearBeforeFill = True
+        '
+        'order_listBindingSource
+        '
+        Me.order_listBindingSource.DataMember = "order_list"
+        Me.order_listBindingSource.DataSource = Me.food_cost_xlDataSet
+        '
+        'order_listTableAdapter
+        '
+        Me.order_listTableAdapter.ClearBeforeFill = True
+        '
+        'RECIPE_PRINTPAGE_INGSTableAdapter
+        '
+        Me.RECIPE_PRINTPAGE_INGSTableAdapter.ClearBeforeFill = True
+        '
+        'Panel61
+        '
+        Me.Panel61.BackColor = System.Drawing.Color.Maroon
+        Me.Panel61.Controls.Add(Me.Button60)
+        Me.Panel61.Controls.Add(Me.Button54)
+        Me.Panel61.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel61.Location = New System.Drawing.Point(0, 476)
+        Me.Panel61.Name = "Panel61"
+        Me.Panel61.Padding = New System.Windows.Forms.Padding(5)
+        Me.Panel61.Size = New System.Drawing.Size(646, 36)
+        Me.Panel61.TabIndex = 7
+        '
+        'Button60
+        '
+        Me.Button60.BackColor = System.Drawing.Color.OliveDrab
+        Me.Button60.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button60.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Button60.FlatAppearance.BorderColor = System.Drawing.Color.Maroon
+        Me.Button60.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button60.ForeColor = System.Drawing.Color.White
+        Me.Button60.Image = CType(resources.GetObject("Button60.Image"), System.Drawing.Image)
+        Me.Button60.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button60.Location = New System.Drawing.Point(498, 5)
+        Me.Button60.Name = "Button60"
+        Me.Button60.Size = New System.Drawing.Size(143, 26)
+        Me.Button60.TabIndex = 1
+        Me.Button60.Text = "Επόμενη Σελίδα"
+        Me.Button60.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button60.UseVisualStyleBackColor = False
+        '
+        'Button54
+        '
+        Me.Button54.BackColor = System.Drawing.Color.OliveDrab
+        Me.Button54.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button54.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Button54.FlatAppearance.BorderColor = System.Drawing.Color.Maroon
+        Me.Button54.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button54.ForeColor = System.Drawing.Color.White
+        Me.Button54.Image = CType(resources.GetObject("Button54.Image"), System.Drawing.Image)
+        Me.Button54.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button54.Location = New System.Drawing.Point(5, 5)
+        Me.Button54.Name = "Button54"
+        Me.Button54.Size = New System.Drawing.Size(144, 26)
+        Me.Button54.TabIndex = 0
+        Me.Button54.Text = "Προηγούμενη Σελίδα"
+        Me.Button54.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button54.UseVisualStyleBackColor = False
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Maroon
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.Button2)
+        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.ForeColor = System.Drawing.Color.White
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Padding = New System.Windows.Forms.Padding(5)
+        Me.Panel1.Size = New System.Drawing.Size(646, 38)
+        Me.Panel1.TabIndex = 8
+        '
+        'Button2
+        '
+        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Button2.FlatAppearance.BorderColor = System.Drawing.Color.Maroon
+        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button2.ForeColor = System.Drawing.Color.White
+        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button2.Location = New System.Drawing.Point(497, 5)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(144, 28)
+        Me.Button2.TabIndex = 2
+        Me.Button2.Text = "Έξοδος"
+        Me.Button2.UseVisualStyleBackColor = False
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.OliveDrab
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.Maroon
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button1.Location = New System.Drawing.Point(5, 5)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(144, 28)
+        Me.Button1.TabIndex = 1
+        Me.Button1.Text = "Εκτύπωση τώρα"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Trebuchet MS", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Label1.Location = New System.Drawing.Point(155, 8)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(166, 24)
+        Me.Label1.TabIndex = 3
+        Me.Label1.Text = "Ανάλυση συνταγής"
+        '
+        'recipe_printout
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(646, 512)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel61)
+        Me.Name = "recipe_printout"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Εκτύπωση Συνταγής"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.RECIPE_PRINTPAGEBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.food_cost_xlDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RECIPE_PRINTPAGE_INGSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.order_listBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel61.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents RECIPE_PRINTPAGEBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents food_cost_xlDataSet As BrateVio.food_cost_xlDataSet
+    Friend WithEvents RECIPE_PRINTPAGETableAdapter As BrateVio.food_cost_xlDataSetTableAdapters.RECIPE_PRINTPAGETableAdapter
+    Friend WithEvents order_listBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents order_listTableAdapter As BrateVio.food_cost_xlDataSetTableAdapters.order_listTableAdapter
+    Friend WithEvents RECIPE_PRINTPAGE_INGSBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RECIPE_PRINTPAGE_INGSTableAdapter As BrateVio.food_cost_xlDataSetTableAdapters.RECIPE_PRINTPAGE_INGSTableAdapter
+    Friend WithEvents Panel61 As System.Windows.Forms.Panel
+    Friend WithEvents Button60 As System.Windows.Forms.Button
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class
