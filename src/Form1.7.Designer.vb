@@ -43,6 +43,7 @@ Partial Class Form1
     Friend WithEvents Button80 As System.Windows.Forms.Button
     Friend WithEvents Button81 As System.Windows.Forms.Button
     Friend WithEvents original_sin_logo As System.Windows.Forms.PictureBox
+    Friend WithEvents melsanix_logo As System.Windows.Forms.PictureBox
     Friend WithEvents material_cost As System.Windows.Forms.NumericUpDown
     Friend WithEvents front_trial_notice As System.Windows.Forms.Label
     Friend WithEvents LinkLabel55 As System.Windows.Forms.LinkLabel

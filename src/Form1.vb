@@ -253,6 +253,4 @@ Partial Public Class Form1
     Friend WithEvents PictureBox69 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox50 As System.Windows.Forms.PictureBox
 
-    Dim ui_sel_menu As Integer
-    Dim ui_sel_ingcat As Integer
 End Class
