@@ -6,7 +6,7 @@ Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button64_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button64_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         If MsgBox("Να αφαιρεθεί το συστατικό από τη βάση δεδομένων σας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®") = MsgBoxResult.Yes Then
             Try
                 Dim code As String = Convert.ToString(Button64.Tag)

@@ -532,11 +532,11 @@ Partial Public Class Form1
         Me.TabControl6.SelectedIndex = 0
     End Sub
 
-    Private Sub LinkLabel58_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel58_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel58.LinkClicked
         Process.Start("http://thermides.gr/?q=" & Me.TitleTextBox.Text)
     End Sub
 
-    Private Sub LinkLabel59_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel59_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel59.LinkClicked
         Process.Start("http://ndb.nal.usda.gov/ndb/search/list")
     End Sub
 
@@ -555,7 +555,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button89_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button89_Click(sender As System.Object, e As System.EventArgs) Handles Button89.Click
         Me.TabControl7.SelectedIndex = 0
     End Sub
 
@@ -563,7 +563,7 @@ Partial Public Class Form1
     ''' The tab switches before the fill. If the fill fails, the tab still shows whatever report was
     ''' there before.
     ''' </summary>
-    Private Sub Button90_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button90_Click(sender As System.Object, e As System.EventArgs) Handles Button90.Click
         Me.TabControl7.SelectedIndex = 1
 
         Try
@@ -576,22 +576,22 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub LinkLabel60_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel60_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel60.LinkClicked
         Dim e_w As New most_used_ingreds_vol
         e_w.Show()
     End Sub
 
-    Private Sub LinkLabel61_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel61_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel61.LinkClicked
         Dim e_w As New most_used_ingreds_times
         e_w.Show()
     End Sub
 
-    Private Sub LinkLabel62_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel62_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel62.LinkClicked
         Dim e_w As New ings_used_in
         e_w.Show()
     End Sub
 
-    Private Sub LinkLabel63_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel63_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel63.LinkClicked
         Dim e_w As New suppliers_ings
         e_w.Show()
     End Sub
@@ -629,7 +629,7 @@ Partial Public Class Form1
     ''' There is no transaction, so an exception partway leaves the earlier columns written and the
     ''' later ones not. The outer Catch then skips the success message.
     ''' </summary>
-    Private Sub Button12_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button12_Click_1(sender As System.Object, e As System.EventArgs) Handles Button12.Click
 
         Try
 
