@@ -67,6 +67,7 @@ Public Class Recipe_Categories
             ' If the dialog is cancelled, FileName keeps its previous value. Before any pick it is
             ' "OpenFileDialog1", and FromFile throws into the catch below.
             PicPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             Me.Validate()
             Me.Recipe_categoryBindingSource.EndEdit()
@@ -94,6 +95,17 @@ Public Class Recipe_Categories
             Recipe_categoryDataGridView.Rows(e.RowIndex).Cells.Item(0).Value = System.Guid.NewGuid.ToString
         End If
 
+    End Sub
+
+    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
+    Private Sub Recipe_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Recipe_categoryBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        If Recipe_categoryDataGridView.Rows.Count > Recipe_categoryBindingSource.Count Then
+            Recipe_categoryBindingSource.ResetBindings(False)
+        Else
+            Recipe_categoryDataGridView_RowsAdded(Recipe_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
+            Recipe_categoryBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub SplitContainer1_Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles SplitContainer1.Panel2.Paint

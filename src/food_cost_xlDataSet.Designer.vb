@@ -50,6 +50,7 @@ Partial Public Class food_cost_xlDataSet
     Public ReadOnly ings_grid_print As DataTable = T("ings_grid_print", IngredientListColumns, False)
     Public ReadOnly PRINTOUT_INGREDIENTS_LIST As DataTable = T("PRINTOUT_INGREDIENTS_LIST", IngredientListColumns, False)
     Public ReadOnly most_used_ings_volume As DataTable = T("most_used_ings_volume", "code title total_grams:f times_used:i", False)
+    Public ReadOnly most_used_ings_times As DataTable = T("most_used_ings_times", "code title times_used:i total_grams:f", False)
     Public ReadOnly PRINTOUT_ALL_RECIPES As DataTable = T("PRINTOUT_ALL_RECIPES", "code category_title title Portions:i PORTION_calc_cost:f sell_price:f Profit_margin:f isSub:b", False)
     Public ReadOnly PRINTOUT_CONTACTS As DataTable = T("PRINTOUT_CONTACTS", "code category_title first_name last_name company phone mobile email address descr", False)
     Public ReadOnly PRINTOUT_SUPPLIERS As DataTable = T("PRINTOUT_SUPPLIERS", "code category_title title descr address phone email website", False)
@@ -62,10 +63,15 @@ Partial Public Class food_cost_xlDataSet
     Friend Const IngredientListColumns As String = "code category_title title fccode unit_cost:f cost_val_in:f unit_title wastage:f supplier_title " &
         "NUTR_Calories:f NUTR_Proteins:f NUTR_Hydrades:f NUTR_Fat:f"
 
+    ' Mono's Binding ignores formattingEnabled:=True, so a NULL picture bound to PictureBox.Image throws (DBNull is
+    ' no Image); the DataView swallows that and the grids never hear of rows. As .NET formats it: no picture.
+    Shared Sub New()
+        TypeDescriptor.AddAttributes(GetType(DBNull), New TypeConverterAttribute(GetType(DBNullConverter)))
+    End Sub
+
     Public Sub New()
         DataSetName = "food_cost_xlDataSet"
-        ' Only BindingSource DataMembers name these two; nothing fills them.
-        T("most_used_ings_times", "", False)
+        ' Only a BindingSource DataMember names this one; nothing fills it.
         T("order_list", "", False)
         ' No constraint: recipe_category is refilled while recipe holds rows, and recipes may have no category.
         Relations.Add(New DataRelation("FK__recipe__0000000000000103", recipe_category.Columns("code"), recipe.Columns("category"), False))
@@ -78,9 +84,22 @@ Partial Public Class food_cost_xlDataSet
             table.Columns.Add(p(0), If(p.Length = 1, GetType(String),
                 {GetType(Boolean), GetType(Integer), GetType(Double), GetType(Date), GetType(Byte())}("bifdx".IndexOf(p(1)))))
         Next
-        ' A new row's code starts empty; the editors give it a GUID string.
-        If keyed Then table.PrimaryKey = {table.Columns(0)} : table.Columns(0).DefaultValue = ""
+        ' A new row's code starts as DBNull; the editors' RowsAdded handlers give it a GUID string.
+        If keyed Then table.PrimaryKey = {table.Columns(0)}
         Return table
+    End Function
+End Class
+
+' Converts DBNull to Nothing for reference types (to String as before: "").
+Public Class DBNullConverter
+    Inherits TypeConverter
+
+    Public Overrides Function CanConvertTo(context As ITypeDescriptorContext, destinationType As Type) As Boolean
+        Return Not destinationType.IsValueType
+    End Function
+
+    Public Overrides Function ConvertTo(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object, destinationType As Type) As Object
+        Return If(destinationType Is GetType(String), MyBase.ConvertTo(context, culture, value, destinationType), Nothing)
     End Function
 End Class
 
@@ -232,7 +251,6 @@ Namespace food_cost_xlDataSetTableAdapters
 
     ' Never filled: menu_engineering_rep lists the recipes of a segment with its own query.
     Public Class MEREPORT_RECinSEGTableAdapter : Inherits QueryAdapter : End Class
-    Public Class most_used_ings_timesTableAdapter : Inherits QueryAdapter : End Class
     Public Class order_listTableAdapter : Inherits QueryAdapter : End Class
 
     Public Class MER_GRAPH_POINTSTableAdapter
@@ -319,6 +337,15 @@ Namespace food_cost_xlDataSetTableAdapters
 
     Public Class PRINTOUT_INGREDIENTS_LISTTableAdapter
         Inherits ings_grid_printTableAdapter
+    End Class
+
+    Public Class most_used_ings_timesTableAdapter
+        Inherits QueryAdapter
+        Public Function Fill(t As DataTable) As Integer
+            Return Run(t, "SELECT i.code, i.title, COUNT(DISTINCT ri.code_recipe) AS times_used, SUM(ri.unit_val * u.gr_val) AS total_grams " &
+                "FROM recipe_ingredients ri INNER JOIN ingredient i ON i.code = ri.code_ingredient INNER JOIN measurement_unit u ON u.code = ri.code_unit " &
+                "GROUP BY i.code, i.title ORDER BY times_used DESC")
+        End Function
     End Class
 
     Public Class most_used_ings_volumeTableAdapter

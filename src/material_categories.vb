@@ -19,6 +19,7 @@ Public Class material_categories
         Try
             OpenFileDialog1.ShowDialog()
             PicPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
     End Sub
@@ -34,5 +35,16 @@ Public Class material_categories
             Material_categoryDataGridView.Rows(e.RowIndex).Cells(0).Value = Guid.NewGuid.ToString
         End If
 
+    End Sub
+
+    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
+    Private Sub Material_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Material_categoryBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        If Material_categoryDataGridView.Rows.Count > Material_categoryBindingSource.Count Then
+            Material_categoryBindingSource.ResetBindings(False)
+        Else
+            Material_categoryDataGridView_RowsAdded(Material_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
+            Material_categoryBindingSource.Position = e.NewIndex
+        End If
     End Sub
 End Class

@@ -31,6 +31,7 @@ Public Class menu_segments
             ' A cancelled dialog leaves FileName unchanged, so FromFile throws and the picture
             ' stays as it was.
             Me.PicPictureBox.Image = Image.FromFile(Me.OpenFileDialog1.FileName)
+            PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
 
         End Try
@@ -47,6 +48,17 @@ Public Class menu_segments
             Menu_segmentDataGridView.Rows(e.RowIndex).Cells(0).Value = Guid.NewGuid.ToString
         End If
 
+    End Sub
+
+    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
+    Private Sub Menu_segmentBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Menu_segmentBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        If Menu_segmentDataGridView.Rows.Count > Menu_segmentBindingSource.Count Then
+            Menu_segmentBindingSource.ResetBindings(False)
+        Else
+            Menu_segmentDataGridView_RowsAdded(Menu_segmentDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
+            Menu_segmentBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -167,7 +167,7 @@ Public Module Ui
             End SyncLock
             Seen.Add(Describe(dialog))
             Dim buttons = AllControls(dialog).OfType(Of Button)().ToList()
-            Dim boxes = AllControls(dialog).Where(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).ToList()
+            Dim boxes = AllControls(dialog).Where(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).ToList()
             Dim named As Func(Of String, Button) = Function(t) buttons.FirstOrDefault(Function(b) String.Equals(b.Text.Replace("&", ""), t, StringComparison.OrdinalIgnoreCase))
             Dim target As Button = If(reply Is Nothing, Nothing, named(reply))
             If target Is Nothing AndAlso reply IsNot Nothing AndAlso boxes.Count > 0 Then

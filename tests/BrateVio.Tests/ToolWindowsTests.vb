@@ -100,6 +100,22 @@ Public Class ToolWindowsTests
     End Sub
 
     <Fact>
+    Public Sub MostUsedIngredientsTimesCountsTheRecipesOfEachIngredient()
+        Exec("insert into measurement_unit (code, title, gr_val) values ('u1', 'γρ.', 1)")
+        Exec("insert into recipe (code, title) values ('r1', 'σούπα'), ('r2', 'σάλτσα')")
+        Exec("insert into ingredient (code, title) values ('i1', 'αλάτι'), ('i2', 'πιπέρι')")
+        Exec("insert into recipe_ingredients (code, code_recipe, code_ingredient, code_unit, unit_val) values " &
+             "('a', 'r1', 'i1', 'u1', 2), ('b', 'r2', 'i1', 'u1', 3), ('c', 'r2', 'i2', 'u1', 1)")
+        Dim rows = Ui.Run(Function()
+                              Dim f As New most_used_ingreds_times
+                              f.Show()
+                              Return f.most_used_ings_timesBindingSource.Cast(Of DataRowView).Select(Function(r) r("title") & "=" & r("times_used")).ToList()
+                          End Function)
+        Assert.Contains("αλάτι=2", rows)
+        Assert.Contains("πιπέρι=1", rows)
+    End Sub
+
+    <Fact>
     Public Sub QueryToolShowsSelectedRowsAndReportsRowsAffected()
         Exec("insert into ingredient (code, title) values ('i1', 'αλάτι'), ('i2', 'πιπέρι')")
         Dim shown = Ui.Run(Function()

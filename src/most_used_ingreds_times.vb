@@ -1,0 +1,31 @@
+Public Class most_used_ingreds_times
+
+    Private Sub most_used_ingreds_times_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.most_used_ings_timesTableAdapter.Fill(Me.food_cost_xlDataSet.most_used_ings_times)
+        Me.ReportViewer1.RefreshReport()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.ReportViewer1.PrintDialog()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
+        Try
+            Me.ReportViewer1.CurrentPage = Me.ReportViewer1.CurrentPage - 1
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
+        Try
+            Me.ReportViewer1.CurrentPage = Me.ReportViewer1.CurrentPage + 1
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class

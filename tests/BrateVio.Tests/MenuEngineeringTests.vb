@@ -1,0 +1,74 @@
+Imports System.IO
+Imports System.Reflection
+
+Public Class MenuEngineeringTests
+    Inherits DbTest
+
+    ' Four dishes at 10 € each; cost 2, 8, 3, 7 → contributions 8, 2, 7, 3 (average 5); the popularity line is 70 / 4 = 17 %.
+    Sub New()
+        Exec("insert into menu (code, title) values ('m', 'Χειμερινό')")
+        Exec("insert into menu_segment (code, title) values ('s', 'Κυρίως')")
+        Exec("insert into recipe (code, title, sell_price, PORTION_calc_cost) values ('a', 'Αρνί', 10, 2), ('b', 'Βακαλάος', 10, 8), ('c', 'Γεμιστά', 10, 3), ('d', 'Ντολμάδες', 10, 7)")
+        Exec("insert into menu_recipes (code, code_menu, code_recipe, code_segment) values ('1', 'm', 'a', 's'), ('2', 'm', 'b', 's'), ('3', 'm', 'c', 's'), ('4', 'm', 'd', 's')")
+    End Sub
+
+    ' Step 1: the menu's section lists its dishes, all selected.
+    Private Shared Function Open() As menu_engineering_rep
+        Dim f As New menu_engineering_rep
+        f.Show()
+        f.ListView3.Items(0).Selected = True
+        Return f
+    End Function
+
+    ' Step 2: each dish's sales typed into the InputBox its selection opens.
+    Private Shared Sub EnterSales(f As menu_engineering_rep, sales As Dictionary(Of String, String))
+        For Each item As ListViewItem In f.ListView1.Items
+            Ui.Answer(sales(item.SubItems(1).Text))
+            item.Selected = True
+            item.Selected = False
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SalesGiveEachDishItsClassAndTheChartIsSaved()
+        Dim jpg = Path.Combine(Dir, "chart.jpg")
+        Dim classes = Ui.Run(Function()
+                                 Dim f = Open()
+                                 f.Button1.PerformClick()
+                                 EnterSales(f, New Dictionary(Of String, String) From {{"a", "50"}, {"b", "30"}, {"c", "10"}, {"d", "10"}})
+                                 f.Button2.PerformClick()
+                                 Ui.Answer(jpg)
+                                 f.GetType().GetMethod("LinkLabel1_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
+                                 Return f.ListView2.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.SubItems(1).Text, Function(i) i.SubItems(2).Text)
+                             End Function)
+        Assert.Equal("STAR", classes("Αρνί"))        ' 50 %, 8 €
+        Assert.Equal("HORSE", classes("Βακαλάος"))   ' 30 %, 2 €
+        Assert.Equal("PUZZLE", classes("Γεμιστά"))   ' 10 %, 7 €
+        Assert.Equal("DOG", classes("Ντολμάδες"))    ' 10 %, 3 €
+        Assert.True(New FileInfo(jpg).Length > 0)
+    End Sub
+
+    <Fact>
+    Public Sub OneDishIsRefused()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.DataGridView1.ClearSelection()
+                   f.DataGridView1.Rows(0).Selected = True
+                   f.Button1.PerformClick()
+                   Assert.Equal(0, f.ListView1.Items.Count)
+               End Sub)
+        Assert.Contains("τουλάχιστον δυο πιάτα", Assert.Single(Ui.Seen))
+    End Sub
+
+    <Fact>
+    Public Sub AllSalesZeroIsRefused()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.Button1.PerformClick()
+                   f.Button2.PerformClick()
+                   Assert.Equal(0, f.ListView2.Items.Count)
+               End Sub)
+        Assert.Contains("Όλες οι πωλήσεις", Assert.Single(Ui.Seen))
+        Assert.Equal(0L, Scalar("select count(*) from MER_Store_Table"))
+    End Sub
+End Class
