@@ -199,6 +199,7 @@ Partial Public Class Form1
     Friend WithEvents nutr_explain As System.Windows.Forms.Label
     Friend WithEvents Label190 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel59 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel58 As System.Windows.Forms.LinkLabel
     Friend WithEvents TabControl7 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage29 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage30 As System.Windows.Forms.TabPage

@@ -183,3 +183,18 @@ Public Module Ui
         End Try
     End Sub
 End Module
+
+''' <summary>
+''' The program's main window as the program opens it: the default instance (other windows reach it as
+''' Form1), shown on the UI thread; the start-up messages are answered with their default button.
+''' </summary>
+Public Module MainWindow
+    Public Function Open() As Form1
+        Return Ui.Run(Function()
+                          Dim f As Form1 = BrateVio.My.MyProject.Forms.Form1
+                          f.Show()
+                          Application.DoEvents()
+                          Return f
+                      End Function)
+    End Function
+End Module
