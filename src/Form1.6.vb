@@ -249,6 +249,7 @@ Partial Public Class Form1
 
 
             PicPictureBox.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
+            PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             ' Validate and EndEdit push pending control edits into the current ingredient row, so
             ' Update writes them along with any other changed rows.
@@ -666,6 +667,7 @@ Partial Public Class Form1
         'Save Material
         Try
             Me.Validate()
+            PicPictureBox5.DataBindings("Image").WriteValue() ' a picture set or cleared in code reaches the row only so on Mono
             Me.MaterialBindingSource.EndEdit()
             Me.MaterialTableAdapter.Update(Me.Food_cost_xlDataSet.material)
 

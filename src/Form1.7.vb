@@ -103,6 +103,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog1.ShowDialog()
             PictureBox37.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox37.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
     End Sub

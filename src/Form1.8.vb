@@ -458,6 +458,7 @@ Partial Public Class Form1
         If bad1 = MsgBoxResult.Yes Then
             Try
                 PictureBox37.Image = Nothing
+                PictureBox37.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             Catch ex As Exception
             End Try
@@ -470,6 +471,7 @@ Partial Public Class Form1
         If bad1 = MsgBoxResult.Yes Then
             Try
                 PicPictureBox.Image = Nothing
+                PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
             Catch ex As Exception
             End Try
         End If

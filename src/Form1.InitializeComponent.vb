@@ -826,22 +826,22 @@ Partial Public Class Form1
         Me.Food_cost_xlDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.IngredientcategoryBindingSource.DataMember = "ingredient_category"
         Me.IngredientcategoryBindingSource.DataSource = Me.Food_cost_xlDataSet
-        Me.IngredientBindingSource.DataMember = "ingredient"
-        Me.IngredientBindingSource.DataSource = Me.Food_cost_xlDataSet
+        Me.IngredientBindingSource.DataSource = Me.IngredientcategoryBindingSource
+        Me.IngredientBindingSource.DataMember = "FK_ingredient_category"
         Me.IngredientcategoryBindingSource1.DataMember = "ingredient_category"
         Me.IngredientcategoryBindingSource1.DataSource = Me.Food_cost_xlDataSet
         Me.IngredientcategoryBindingSource2.DataMember = "ingredient_category"
         Me.IngredientcategoryBindingSource2.DataSource = Me.Food_cost_xlDataSet
         Me.Recipe_categoryBindingSource.DataMember = "recipe_category"
         Me.Recipe_categoryBindingSource.DataSource = Me.Food_cost_xlDataSet
-        Me.RecipeBindingSource.DataMember = "FK__recipe__0000000000000103"
         Me.RecipeBindingSource.DataSource = Me.Recipe_categoryBindingSource
+        Me.RecipeBindingSource.DataMember = "FK__recipe__0000000000000103"
         Me.RecipeBindingSource1.DataMember = "recipe"
         Me.RecipeBindingSource1.DataSource = Me.Food_cost_xlDataSet
         Me.MaterialcategoryBindingSource.DataMember = "material_category"
         Me.MaterialcategoryBindingSource.DataSource = Me.Food_cost_xlDataSet
-        Me.MaterialBindingSource.DataMember = "material"
-        Me.MaterialBindingSource.DataSource = Me.Food_cost_xlDataSet
+        Me.MaterialBindingSource.DataSource = Me.MaterialcategoryBindingSource
+        Me.MaterialBindingSource.DataMember = "FK_material_category"
         Me.SuppliercategoryBindingSource.DataMember = "supplier_category"
         Me.SuppliercategoryBindingSource.DataSource = Me.Food_cost_xlDataSet
         Me.SupplierBindingSource.DataMember = "supplier"
@@ -1374,15 +1374,12 @@ Partial Public Class Form1
         Me.TabPage1.Controls.Add(Me.aquablu)
         Me.TabPage1.Controls.Add(Me.Panel65)
         Me.TabPage1.Controls.Add(Me.Label127)
-        Me.TabPage1.Controls.Add(Me.LinkLabel41)
         Me.TabPage1.Controls.Add(Me.Label128)
         Me.TabPage1.Controls.Add(Me.Panel66)
         Me.TabPage1.Controls.Add(Me.Label129)
-        Me.TabPage1.Controls.Add(Me.LinkLabel42)
         Me.TabPage1.Controls.Add(Me.Label130)
         Me.TabPage1.Controls.Add(Me.Panel67)
         Me.TabPage1.Controls.Add(Me.Label120)
-        Me.TabPage1.Controls.Add(Me.RadioButton2)
         Me.TabPage1.Controls.Add(Me.Panel42)
         Me.TabPage1.Controls.Add(Me.Panel89)
         Me.TabPage1.Controls.Add(Me.PictureBox54)
@@ -1706,6 +1703,7 @@ Partial Public Class Form1
         Me.Panel39.Controls.Add(Me.Button31)
         Me.Panel39.Controls.Add(Me.Button89)
         Me.Panel39.Controls.Add(Me.Button90)
+        Me.Panel39.Controls.Add(Me.Panel61)
         Me.Panel39.Name = "Panel39"
         Me.Panel39.Dock = DockStyle.Top
         Me.Panel39.Height = 34
@@ -1724,13 +1722,27 @@ Partial Public Class Form1
         Me.Button89.Size = New Size(100, 26)
         Me.Button89.Name = "Button89"
         Me.Button89.Text = "Τιμές"
-        Me.Button89.Visible = False
         'Button90
         Me.Button90.Location = New Point(416, 4)
         Me.Button90.Size = New Size(100, 26)
         Me.Button90.Name = "Button90"
         Me.Button90.Text = "Κόστος"
-        Me.Button90.Visible = False
+        'Panel61
+        Me.Panel61.Controls.Add(Me.Button54)
+        Me.Panel61.Controls.Add(Me.Button60)
+        Me.Panel61.Location = New Point(530, 0)
+        Me.Panel61.Size = New Size(300, 34)
+        Me.Panel61.Name = "Panel61"
+        'Button54
+        Me.Button54.Location = New Point(0, 4)
+        Me.Button54.Size = New Size(140, 26)
+        Me.Button54.Name = "Button54"
+        Me.Button54.Text = "◄ Προηγούμενη σελίδα"
+        'Button60
+        Me.Button60.Location = New Point(146, 4)
+        Me.Button60.Size = New Size(140, 26)
+        Me.Button60.Name = "Button60"
+        Me.Button60.Text = "Επόμενη σελίδα ►"
         'TabPage29
         Me.TabPage29.Controls.Add(Me.ReportViewer1)
         Me.TabPage29.Name = "TabPage29"
@@ -1870,7 +1882,7 @@ Partial Public Class Form1
         Me.Label67.Location = New Point(60, 4)
         Me.Label67.Size = New Size(300, 18)
         Me.Label67.Name = "Label67"
-        Me.Label67.DataBindings.Add(New Binding("Text", Me.menu_printoutBindingSource, "title", True))
+        Me.Label67.DataBindings.Add(New Binding("Text", Me.menu_printoutBindingSource, "title2", True))
         'Label66
         Me.Label66.Location = New Point(370, 4)
         Me.Label66.Size = New Size(180, 18)
@@ -1910,10 +1922,6 @@ Partial Public Class Form1
         Me.TabPage3.Controls.Add(Me.Label23)
         Me.TabPage3.Controls.Add(Me.PictureBox40)
         Me.TabPage3.Controls.Add(Me.Panel14)
-        Me.TabPage3.Controls.Add(Me.LinkLabel27)
-        Me.TabPage3.Controls.Add(Me.LinkLabel28)
-        Me.TabPage3.Controls.Add(Me.LinkLabel29)
-        Me.TabPage3.Controls.Add(Me.LinkLabel30)
         Me.TabPage3.Controls.Add(Me.PictureBox142)
         Me.TabPage3.Controls.Add(Me.Panel10)
         Me.TabPage3.Controls.Add(Me.Panel11)
@@ -1929,7 +1937,6 @@ Partial Public Class Form1
         Me.TabPage3.Controls.Add(Me.Panel13)
         Me.TabPage3.Controls.Add(Me.PictureBox41)
         Me.TabPage3.Controls.Add(Me.internet_status)
-        Me.TabPage3.Controls.Add(Me.Label33)
         Me.TabPage3.Controls.Add(Me.Panel31)
         Me.TabPage3.Controls.Add(Me.Panel35)
         Me.TabPage3.Controls.Add(Me.Label151)
@@ -2047,9 +2054,10 @@ Partial Public Class Form1
         Me.Panel14.Controls.Add(Me.LinkLabel45)
         Me.Panel14.Controls.Add(Me.LinkLabel46)
         Me.Panel14.Controls.Add(Me.LinkLabel47)
-        Me.Panel14.Controls.Add(Me.Button1)
         Me.Panel14.Controls.Add(Me.Button10)
         Me.Panel14.Controls.Add(Me.Button11)
+        Me.Panel14.Controls.Add(Me.Label33)
+        Me.Panel14.Controls.Add(Me.Button1)
         Me.Panel14.Location = New Point(700, 46)
         Me.Panel14.Size = New Size(550, 540)
         Me.Panel14.Name = "Panel14"
@@ -2121,21 +2129,25 @@ Partial Public Class Form1
         Me.LinkLabel47.Size = New Size(80, 18)
         Me.LinkLabel47.Name = "LinkLabel47"
         Me.LinkLabel47.Text = "Twitter"
+        'Button10
+        Me.Button10.Location = New Point(334, 136)
+        Me.Button10.Size = New Size(200, 28)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Text = "Άνοιγμα συνταγής"
+        'Button11
+        Me.Button11.Location = New Point(334, 170)
+        Me.Button11.Size = New Size(200, 28)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Text = "Εκτύπωση συνταγής"
+        'Label33
+        Me.Label33.Location = New Point(334, 206)
+        Me.Label33.Size = New Size(210, 70)
+        Me.Label33.Name = "Label33"
         'Button1
         Me.Button1.Location = New Point(4, 360)
         Me.Button1.Size = New Size(10, 10)
         Me.Button1.Name = "Button1"
         Me.Button1.Visible = False
-        'Button10
-        Me.Button10.Location = New Point(4, 360)
-        Me.Button10.Size = New Size(10, 10)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Visible = False
-        'Button11
-        Me.Button11.Location = New Point(4, 360)
-        Me.Button11.Size = New Size(10, 10)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Visible = False
         'TabPage4
         Me.TabPage4.Controls.Add(Me.Panel51)
         Me.TabPage4.Controls.Add(Me.DataRepeater3)
@@ -2157,18 +2169,14 @@ Partial Public Class Form1
         Me.TabPage4.Controls.Add(Me.Panel59)
         Me.TabPage4.Controls.Add(Me.Panel60)
         Me.TabPage4.Controls.Add(Me.Label118)
-        Me.TabPage4.Controls.Add(Me.LinkLabel36)
         Me.TabPage4.Controls.Add(Me.Label119)
         Me.TabPage4.Controls.Add(Me.Label117)
-        Me.TabPage4.Controls.Add(Me.LinkLabel35)
         Me.TabPage4.Controls.Add(Me.Label116)
         Me.TabPage4.Controls.Add(Me.Panel63)
         Me.TabPage4.Controls.Add(Me.Label123)
-        Me.TabPage4.Controls.Add(Me.LinkLabel40)
         Me.TabPage4.Controls.Add(Me.Label124)
         Me.TabPage4.Controls.Add(Me.Panel88)
         Me.TabPage4.Controls.Add(Me.Panel87)
-        Me.TabPage4.Controls.Add(Me.LinkLabel58)
         Me.TabPage4.Controls.Add(Me.PictureBox51)
         Me.TabPage4.Controls.Add(Me.Panel83)
         Me.TabPage4.Controls.Add(Me.PictureBox69)
@@ -2178,10 +2186,6 @@ Partial Public Class Form1
         Me.TabPage4.Controls.Add(Me.Panel16)
         Me.TabPage4.Controls.Add(Me.TextBox2)
         Me.TabPage4.Controls.Add(Me.TextBox19)
-        Me.TabPage4.Controls.Add(Me.Label125)
-        Me.TabPage4.Controls.Add(Me.Panel61)
-        Me.TabPage4.Controls.Add(Me.Button60)
-        Me.TabPage4.Controls.Add(Me.Button54)
         Me.TabPage4.Controls.Add(Me.PictureBox31)
         Me.TabPage4.Controls.Add(Me.Label152)
         Me.TabPage4.Controls.Add(Me.Label153)
@@ -2618,6 +2622,7 @@ Partial Public Class Form1
         Me.TextBox3.Font = New Font("Microsoft Sans Serif", 1!, FontStyle.Regular)
         Me.TextBox3.BorderStyle = BorderStyle.None
         Me.TextBox3.DataBindings.Add(New Binding("Text", Me.IngredientBindingSource, "cost_in", True))
+        Me.TextBox3.DataBindings(0).DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         'Label20
         Me.Label20.Location = New Point(8, 42)
         Me.Label20.Size = New Size(110, 18)
@@ -2648,6 +2653,7 @@ Partial Public Class Form1
         Me.TextBox20.Font = New Font("Microsoft Sans Serif", 1!, FontStyle.Regular)
         Me.TextBox20.BorderStyle = BorderStyle.None
         Me.TextBox20.DataBindings.Add(New Binding("Text", Me.IngredientBindingSource, "supplier", True))
+        Me.TextBox20.DataBindings(0).DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         'Button70
         Me.Button70.Location = New Point(120, 100)
         Me.Button70.Size = New Size(160, 26)
@@ -2664,6 +2670,7 @@ Partial Public Class Form1
         Me.Panel86.Controls.Add(Me.Label194)
         Me.Panel86.Controls.Add(Me.nutr_fat)
         Me.Panel86.Controls.Add(Me.Label190)
+        Me.Panel86.Controls.Add(Me.LinkLabel58)
         Me.Panel86.Controls.Add(Me.LinkLabel59)
         Me.Panel86.Name = "Panel86"
         Me.Panel86.Dock = DockStyle.Fill
@@ -2725,11 +2732,16 @@ Partial Public Class Form1
         Me.Label190.Name = "Label190"
         Me.Label190.Text = "ανά 100 γραμμάρια"
         Me.Label190.ForeColor = Color.DimGray
+        'LinkLabel58
+        Me.LinkLabel58.Location = New Point(220, 72)
+        Me.LinkLabel58.Size = New Size(200, 18)
+        Me.LinkLabel58.Name = "LinkLabel58"
+        Me.LinkLabel58.Text = "Θερμίδες (thermides.gr)"
         'LinkLabel59
-        Me.LinkLabel59.Location = New Point(220, 72)
-        Me.LinkLabel59.Size = New Size(10, 10)
+        Me.LinkLabel59.Location = New Point(220, 94)
+        Me.LinkLabel59.Size = New Size(200, 18)
         Me.LinkLabel59.Name = "LinkLabel59"
-        Me.LinkLabel59.Visible = False
+        Me.LinkLabel59.Text = "USDA (ndb.nal.usda.gov)"
         'Button12
         Me.Button12.Location = New Point(8, 420)
         Me.Button12.Size = New Size(130, 28)
@@ -2876,7 +2888,6 @@ Partial Public Class Form1
         'DataRepeater5
         Me.DataRepeater5.ItemTemplate.Controls.Add(Me.TitleLabel6)
         Me.DataRepeater5.ItemTemplate.Controls.Add(Me.PicPictureBox4)
-        Me.DataRepeater5.ItemTemplate.Controls.Add(Me.LinkLabel7)
         Me.DataRepeater5.Location = New Point(252, 46)
         Me.DataRepeater5.Size = New Size(320, 520)
         Me.DataRepeater5.Name = "DataRepeater5"
@@ -2893,11 +2904,6 @@ Partial Public Class Form1
         Me.PicPictureBox4.Name = "PicPictureBox4"
         Me.PicPictureBox4.SizeMode = PictureBoxSizeMode.Zoom
         Me.PicPictureBox4.DataBindings.Add(New Binding("Image", Me.MaterialBindingSource, "pic", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
-        'LinkLabel7
-        Me.LinkLabel7.Location = New Point(4, 40)
-        Me.LinkLabel7.Size = New Size(10, 4)
-        Me.LinkLabel7.Name = "LinkLabel7"
-        Me.LinkLabel7.Visible = False
         'Panel17
         Me.Panel17.Controls.Add(Me.Label145)
         Me.Panel17.Controls.Add(Me.Label164)
@@ -2909,6 +2915,7 @@ Partial Public Class Form1
         Me.Panel17.Controls.Add(Me.Label171)
         Me.Panel17.Controls.Add(Me.SupplierComboBox1)
         Me.Panel17.Controls.Add(Me.PicPictureBox5)
+        Me.Panel17.Controls.Add(Me.LinkLabel7)
         Me.Panel17.Controls.Add(Me.PictureBox65)
         Me.Panel17.Controls.Add(Me.Button14)
         Me.Panel17.Controls.Add(Me.Button63)
@@ -2984,6 +2991,11 @@ Partial Public Class Form1
         Me.PicPictureBox5.BorderStyle = BorderStyle.FixedSingle
         Me.PicPictureBox5.SizeMode = PictureBoxSizeMode.Zoom
         Me.PicPictureBox5.DataBindings.Add(New Binding("Image", Me.MaterialBindingSource, "pic", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        'LinkLabel7
+        Me.LinkLabel7.Location = New Point(432, 150)
+        Me.LinkLabel7.Size = New Size(130, 18)
+        Me.LinkLabel7.Name = "LinkLabel7"
+        Me.LinkLabel7.Text = "Αλλαγή εικόνας"
         'PictureBox65
         Me.PictureBox65.Location = New Point(410, 150)
         Me.PictureBox65.Size = New Size(16, 16)
@@ -3096,18 +3108,6 @@ Partial Public Class Form1
         Me.Panel4.Name = "Panel4"
         'Panel5
         Me.Panel5.Name = "Panel5"
-        'LinkLabel27
-        Me.LinkLabel27.Name = "LinkLabel27"
-        Me.LinkLabel27.Visible = False
-        'LinkLabel28
-        Me.LinkLabel28.Name = "LinkLabel28"
-        Me.LinkLabel28.Visible = False
-        'LinkLabel29
-        Me.LinkLabel29.Name = "LinkLabel29"
-        Me.LinkLabel29.Visible = False
-        'LinkLabel30
-        Me.LinkLabel30.Name = "LinkLabel30"
-        Me.LinkLabel30.Visible = False
         'PictureBox142
         Me.PictureBox142.Name = "PictureBox142"
         Me.PictureBox142.Visible = False
@@ -3123,52 +3123,34 @@ Partial Public Class Form1
         Me.Panel60.Name = "Panel60"
         'Label118
         Me.Label118.Name = "Label118"
-        'LinkLabel36
-        Me.LinkLabel36.Name = "LinkLabel36"
-        Me.LinkLabel36.Visible = False
         'Label119
         Me.Label119.Name = "Label119"
         'Label117
         Me.Label117.Name = "Label117"
-        'LinkLabel35
-        Me.LinkLabel35.Name = "LinkLabel35"
-        Me.LinkLabel35.Visible = False
         'Label116
         Me.Label116.Name = "Label116"
         'Panel63
         Me.Panel63.Name = "Panel63"
         'Label123
         Me.Label123.Name = "Label123"
-        'LinkLabel40
-        Me.LinkLabel40.Name = "LinkLabel40"
-        Me.LinkLabel40.Visible = False
         'Label124
         Me.Label124.Name = "Label124"
         'Panel65
         Me.Panel65.Name = "Panel65"
         'Label127
         Me.Label127.Name = "Label127"
-        'LinkLabel41
-        Me.LinkLabel41.Name = "LinkLabel41"
-        Me.LinkLabel41.Visible = False
         'Label128
         Me.Label128.Name = "Label128"
         'Panel66
         Me.Panel66.Name = "Panel66"
         'Label129
         Me.Label129.Name = "Label129"
-        'LinkLabel42
-        Me.LinkLabel42.Name = "LinkLabel42"
-        Me.LinkLabel42.Visible = False
         'Label130
         Me.Label130.Name = "Label130"
         'Panel67
         Me.Panel67.Name = "Panel67"
         'Label120
         Me.Label120.Name = "Label120"
-        'RadioButton2
-        Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Visible = False
         'Panel42
         Me.Panel42.Name = "Panel42"
         'Panel89
@@ -3177,9 +3159,6 @@ Partial Public Class Form1
         Me.Panel88.Name = "Panel88"
         'Panel87
         Me.Panel87.Name = "Panel87"
-        'LinkLabel58
-        Me.LinkLabel58.Name = "LinkLabel58"
-        Me.LinkLabel58.Visible = False
         'Label195
         Me.Label195.Name = "Label195"
         'PictureBox51
@@ -3232,8 +3211,6 @@ Partial Public Class Form1
         Me.PictureBox41.Visible = False
         'internet_status
         Me.internet_status.Name = "internet_status"
-        'Label33
-        Me.Label33.Name = "Label33"
         'Panel16
         Me.Panel16.Name = "Panel16"
         'Panel31
@@ -3263,16 +3240,6 @@ Partial Public Class Form1
         'TextBox19
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Visible = False
-        'Label125
-        Me.Label125.Name = "Label125"
-        'Panel61
-        Me.Panel61.Name = "Panel61"
-        'Button60
-        Me.Button60.Name = "Button60"
-        Me.Button60.Visible = False
-        'Button54
-        Me.Button54.Name = "Button54"
-        Me.Button54.Visible = False
         'PictureBox31
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Visible = False
@@ -3337,7 +3304,7 @@ Partial Public Class Form1
         Me.ToolTip1.SetToolTip(Me.PictureBox65, "Αφαίρεση εικόνας")
         Me.ToolTip1.SetToolTip(Me.PictureBox33, "Ανανέωση")
         ' PAGES 5-14 (from the pages helper)
-        ' PLACED: TabControl2, TabPage14, Panel21, TitleTextBox2, DescrTextBox2, AddressTextBox, PhoneTextBox, EMailTextBox, LinkLabel39, WEBSITETextBox, Label40, ComboBox2, LogoPictureBox1, LinkLabel13, PictureBox66, TabPage15, DataGridView2, IngcatDataGridViewTextBoxColumn, IngDataGridViewTextBoxColumn, DataRepeater6, TitleLabel8, DescrLabel4, AddressLabel1, Panel22, PhoneLabel1, EMailLinkLabel, LogoPictureBox, Label70, Panel20, Button16, Button9, Button24, PictureBox148, LinkLabel19, Button75, Button76, Label142, SplitContainer2, DataRepeater7, Label49, Label50, PictureBox24, Label51, TextBox4, Label52, TextBox5, Label53, TextBox6, Label54, TextBox7, Label55, TextBox8, Label56, TextBox9, Label57, TextBox10, Label58, TextBox11, Label60, nday_day, Label61, nday_month, DateTimePicker1, Button34, PictureBox25, LinkLabel15, PictureBox67, Label72, Panel24, Label59, ComboBox5, Button26, Button25, Button35, PictureBox149, LinkLabel20, DataRepeater10, Label75, DateTimePicker2, Label78, TextBox14, Label77, Label76, MonthCalendar1, Label74, Button39, Button40, Panel46, Label73, Button36, Button38, Button37, Button78, DataRepeater11, Label79, Label87, PictureBox151, Label86, Panel50, Label80, TextBox15, Label81, TextBox16, Label82, TextBox17, Button44, Button42, Label83, DateTimePicker3, Panel49, Label85, Button45, Button43, Button41, Label88, TextBox18, Button46, Button47, DataRepeater12, Panel53, Label91, PictureBox32, Label94, Panel25, Label92, TextBox21, Label93, TextBox22, PictureBox154, LinkLabel26, food_guide_ie, Panel54, Label95, Button50, Button49, PictureBox155, Label96, PictureBox46, Label154, Label97, TextBox23, Button51, Button52, Panel26, Panel23, Panel64, Label71, TabControl3, TabPage16, Panel74, Button66, Button67, Button68, Button80, Button72, Button71, TabPage17, WebBrowser2, TabPage18, Panel27, Label41, Label42, NumericUpDown1, Label43, ComboBox3, Label44, ComboBox4, Button23, Button22, Panel28, Label46, Label45, WebBrowser1, TabPage20, Panel68, web_activate_panel, Label113, LinkLabel37, Label121, web_machine_code, Label122, TextBox24, Button6, LinkLabel55, Label101, LOCAL_BOXCODE, Label104, LOCAL_FULLNAME, Label102, LOCAL_PHONE, Label103, LOCAL_EMAIL, RadioButton1, Button5, Panel34, Label100, LinkLabel56, TabPage19, WebBrowser4, WebBrowser3, Panel29, Label148, FlowLayoutPanel1, Button17, Button18, Button19, Button20, Button65, Button21, Button55, Button56, Button57, Button58, Button59, FOODCAPITAL_BROWSER, Panel70, Label136, DataRepeater14, Label139, PictureBox55, DataRepeater13, Label131, Label132, PictureBox48, Panel72, Label140, Label141, LinkLabel38, Panel71, Label138, PictureBox47, Label155, Panel62, help_browser, ComboBox9, Panel69, Label137, Button61, Button62, Label135, Panel90, Panel91, Label196, Label197, LinkLabel60, Button91, Panel92, Label198, Label199, LinkLabel61, Button92, Panel93, Label200, Label201, LinkLabel62, Button93, Panel94, Label202, Label203, LinkLabel63, Button94, Panel56, Label106, Label107, Label108, Label109, Label112, Button53, Panel55, Label111
+        ' PLACED: TabControl2, TabPage14, Panel21, TitleTextBox2, DescrTextBox2, AddressTextBox, PhoneTextBox, EMailTextBox, LinkLabel39, WEBSITETextBox, Label40, ComboBox2, LogoPictureBox1, LinkLabel13, PictureBox66, TabPage15, DataGridView2, IngcatDataGridViewTextBoxColumn, IngDataGridViewTextBoxColumn, DataRepeater6, TitleLabel8, DescrLabel4, AddressLabel1, Panel22, PhoneLabel1, EMailLinkLabel, LogoPictureBox, Label70, Panel20, Button16, Button9, Button24, PictureBox148, LinkLabel19, Button75, Button76, Label142, SplitContainer2, DataRepeater7, Label49, Label50, PictureBox24, Label51, TextBox4, Label52, TextBox5, Label53, TextBox6, Label54, TextBox7, Label55, TextBox8, Label56, TextBox9, Label57, TextBox10, Label58, TextBox11, Label60, nday_day, Label61, nday_month, DateTimePicker1, Button34, PictureBox25, LinkLabel15, PictureBox67, Label72, Panel24, Label59, ComboBox5, Button26, Button25, Button35, PictureBox149, LinkLabel20, DataRepeater10, Label75, DateTimePicker2, Label78, TextBox14, Label77, Label76, MonthCalendar1, Label74, Button39, Button40, Panel46, Label73, Button36, Button38, Button37, Button78, DataRepeater11, Label79, Label87, PictureBox151, Label86, Panel50, Label80, TextBox15, Label81, TextBox16, Label82, TextBox17, Button44, Button42, Label83, DateTimePicker3, Panel49, Label85, Button45, Button43, Button41, Label88, TextBox18, Button46, Button47, DataRepeater12, Panel53, Label91, PictureBox32, Label94, Panel25, Label92, TextBox21, Label93, TextBox22, PictureBox154, LinkLabel26, food_guide_ie, Panel54, Label95, Button50, Button49, PictureBox155, Label96, PictureBox46, Label154, Label97, TextBox23, Button51, Button52, Panel26, Panel23, Panel64, Label71, TabControl3, TabPage16, Panel74, Button66, Button67, Button68, Button80, Button72, Button71, TabPage17, WebBrowser2, TabPage18, Panel27, Label41, Label42, NumericUpDown1, Label43, ComboBox3, Label44, ComboBox4, Button23, Button22, Panel28, Label46, Label45, WebBrowser1, TabPage20, Panel68, web_activate_panel, Label113, LinkLabel37, Label121, web_machine_code, Label122, TextBox24, Button6, LinkLabel55, Label101, LOCAL_BOXCODE, Label104, LOCAL_FULLNAME, Label102, LOCAL_PHONE, Label103, LOCAL_EMAIL, RadioButton1, Button5, Panel34, Label100, LinkLabel56, TabPage19, WebBrowser4, WebBrowser3, Panel29, Label148, FlowLayoutPanel1, Button17, Button18, Button19, Button20, Button65, Button21, Button55, Button56, Button57, Button58, Button59, FOODCAPITAL_BROWSER, Panel70, Label136, DataRepeater14, Label139, PictureBox55, DataRepeater13, Label131, Label132, PictureBox48, Panel72, Label140, Label141, LinkLabel38, Panel71, Label138, PictureBox47, Label155, Panel62, help_browser, ComboBox9, Panel69, Label137, Button61, Button62, Label135, Panel90, Panel91, Label196, Label197, LinkLabel60, Button91, Panel92, Label198, Label199, LinkLabel61, Button92, Panel93, Label200, Label201, LinkLabel62, Button93, Panel94, Label202, Label203, LinkLabel63, Button94, Panel56, Label106, Label107, Label108, Label109, Label112, Button53, Panel55, Label111, LinkLabel27, LinkLabel28, LinkLabel29, LinkLabel30, Label125, LinkLabel35, LinkLabel36, LinkLabel40, LinkLabel41, LinkLabel42, RadioButton2
         ' Pages 5-14 of TabControl1 (TabPage6..TabPage13, TabPage21, TabPage22): statements pasted by the CORE into
         ' Form1.InitializeComponent. Caption labels the declarations lack are designer locals (GenerateMember off).
         Dim SupCap_title As New System.Windows.Forms.Label()
@@ -3466,7 +3433,6 @@ Partial Public Class Form1
         Me.LinkLabel39.Size = New System.Drawing.Size(110, 18)
         Me.LinkLabel39.Name = "LinkLabel39"
         Me.LinkLabel39.Text = "Ιστοσελίδα"
-        Me.LinkLabel39.LinkArea = New System.Windows.Forms.LinkArea(0, 0)
         Me.Panel21.Controls.Add(Me.LinkLabel39)
         Me.WEBSITETextBox.Location = New System.Drawing.Point(130, 246)
         Me.WEBSITETextBox.Size = New System.Drawing.Size(400, 20)
@@ -4159,6 +4125,26 @@ Partial Public Class Form1
         Me.food_guide_ie.Name = "food_guide_ie"
         Me.food_guide_ie.Visible = False
         Me.Panel25.Controls.Add(Me.food_guide_ie)
+        Me.LinkLabel27.Location = New System.Drawing.Point(536, 440)
+        Me.LinkLabel27.Size = New System.Drawing.Size(100, 18)
+        Me.LinkLabel27.Name = "LinkLabel27"
+        Me.LinkLabel27.Text = "Google"
+        Me.Panel25.Controls.Add(Me.LinkLabel27)
+        Me.LinkLabel28.Location = New System.Drawing.Point(646, 440)
+        Me.LinkLabel28.Size = New System.Drawing.Size(100, 18)
+        Me.LinkLabel28.Name = "LinkLabel28"
+        Me.LinkLabel28.Text = "Google εικόνες"
+        Me.Panel25.Controls.Add(Me.LinkLabel28)
+        Me.LinkLabel29.Location = New System.Drawing.Point(536, 464)
+        Me.LinkLabel29.Size = New System.Drawing.Size(100, 18)
+        Me.LinkLabel29.Name = "LinkLabel29"
+        Me.LinkLabel29.Text = "YouTube"
+        Me.Panel25.Controls.Add(Me.LinkLabel29)
+        Me.LinkLabel30.Location = New System.Drawing.Point(646, 464)
+        Me.LinkLabel30.Size = New System.Drawing.Size(100, 18)
+        Me.LinkLabel30.Name = "LinkLabel30"
+        Me.LinkLabel30.Text = "WordPress"
+        Me.Panel25.Controls.Add(Me.LinkLabel30)
         Me.Panel54.Size = New System.Drawing.Size(1272, 44)
         Me.Panel54.Name = "Panel54"
         Me.Panel54.Dock = System.Windows.Forms.DockStyle.Top
@@ -4381,13 +4367,20 @@ Partial Public Class Form1
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Visible = False
         Me.TabPage18.Controls.Add(Me.WebBrowser1)
+        Me.Label125.Location = New System.Drawing.Point(16, 230)
+        Me.Label125.Size = New System.Drawing.Size(400, 18)
+        Me.Label125.Name = "Label125"
+        Me.Label125.Text = "Μονάδες μέτρησης και γραμμάρια ανά μονάδα..."
+        Me.Label125.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label125.ForeColor = System.Drawing.Color.Blue
+        Me.TabPage18.Controls.Add(Me.Label125)
         Me.TabPage20.Name = "TabPage20"
         Me.TabPage20.Text = "Ενεργοποίηση"
         Me.TabControl3.Controls.Add(Me.TabPage20)
         Me.Panel68.Name = "Panel68"
         Me.Panel68.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabPage20.Controls.Add(Me.Panel68)
-        Me.web_activate_panel.Location = New System.Drawing.Point(16, 16)
+        Me.web_activate_panel.Location = New System.Drawing.Point(16, 40)
         Me.web_activate_panel.Size = New System.Drawing.Size(720, 250)
         Me.web_activate_panel.Name = "web_activate_panel"
         Me.web_activate_panel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -4403,7 +4396,6 @@ Partial Public Class Form1
         Me.LinkLabel37.Size = New System.Drawing.Size(680, 36)
         Me.LinkLabel37.Name = "LinkLabel37"
         Me.LinkLabel37.Text = "Στείλτε μας τον κωδικό μηχανής και πληκτρολογήστε εδώ τον κωδικό ενεργοποίησης που θα λάβετε."
-        Me.LinkLabel37.LinkArea = New System.Windows.Forms.LinkArea(0, 0)
         Me.web_activate_panel.Controls.Add(Me.LinkLabel37)
         Me.Label121.Location = New System.Drawing.Point(16, 91)
         Me.Label121.Size = New System.Drawing.Size(180, 18)
@@ -4434,54 +4426,65 @@ Partial Public Class Form1
         Me.LinkLabel55.Name = "LinkLabel55"
         Me.LinkLabel55.Text = "Αίτηση κωδικού ενεργοποίησης"
         Me.web_activate_panel.Controls.Add(Me.LinkLabel55)
-        Me.Label101.Location = New System.Drawing.Point(760, 16)
-        Me.Label101.Size = New System.Drawing.Size(100, 20)
+        Me.RadioButton1.Location = New System.Drawing.Point(16, 8)
+        Me.RadioButton1.Size = New System.Drawing.Size(300, 20)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Text = "Έχω κωδικό ενεργοποίησης"
+        Me.RadioButton1.Checked = True
+        Me.Panel68.Controls.Add(Me.RadioButton1)
+        Me.RadioButton2.Location = New System.Drawing.Point(330, 8)
+        Me.RadioButton2.Size = New System.Drawing.Size(360, 20)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Text = "Ζητώ κωδικό ενεργοποίησης με τα στοιχεία μου"
+        Me.Panel68.Controls.Add(Me.RadioButton2)
+        Me.Label101.Location = New System.Drawing.Point(16, 40)
+        Me.Label101.Size = New System.Drawing.Size(150, 20)
         Me.Label101.Name = "Label101"
+        Me.Label101.Text = "Κωδικός κουτιού"
         Me.Label101.Visible = False
         Me.Panel68.Controls.Add(Me.Label101)
-        Me.LOCAL_BOXCODE.Location = New System.Drawing.Point(760, 16)
-        Me.LOCAL_BOXCODE.Size = New System.Drawing.Size(100, 20)
+        Me.LOCAL_BOXCODE.Location = New System.Drawing.Point(170, 40)
+        Me.LOCAL_BOXCODE.Size = New System.Drawing.Size(300, 20)
         Me.LOCAL_BOXCODE.Name = "LOCAL_BOXCODE"
         Me.LOCAL_BOXCODE.Visible = False
         Me.Panel68.Controls.Add(Me.LOCAL_BOXCODE)
-        Me.Label104.Location = New System.Drawing.Point(760, 16)
-        Me.Label104.Size = New System.Drawing.Size(100, 20)
+        Me.Label104.Location = New System.Drawing.Point(16, 70)
+        Me.Label104.Size = New System.Drawing.Size(150, 20)
         Me.Label104.Name = "Label104"
+        Me.Label104.Text = "Ονοματεπώνυμο"
         Me.Label104.Visible = False
         Me.Panel68.Controls.Add(Me.Label104)
-        Me.LOCAL_FULLNAME.Location = New System.Drawing.Point(760, 16)
-        Me.LOCAL_FULLNAME.Size = New System.Drawing.Size(100, 20)
+        Me.LOCAL_FULLNAME.Location = New System.Drawing.Point(170, 70)
+        Me.LOCAL_FULLNAME.Size = New System.Drawing.Size(300, 20)
         Me.LOCAL_FULLNAME.Name = "LOCAL_FULLNAME"
         Me.LOCAL_FULLNAME.Visible = False
         Me.Panel68.Controls.Add(Me.LOCAL_FULLNAME)
-        Me.Label102.Location = New System.Drawing.Point(760, 16)
-        Me.Label102.Size = New System.Drawing.Size(100, 20)
+        Me.Label102.Location = New System.Drawing.Point(16, 100)
+        Me.Label102.Size = New System.Drawing.Size(150, 20)
         Me.Label102.Name = "Label102"
+        Me.Label102.Text = "Τηλέφωνο"
         Me.Label102.Visible = False
         Me.Panel68.Controls.Add(Me.Label102)
-        Me.LOCAL_PHONE.Location = New System.Drawing.Point(760, 16)
-        Me.LOCAL_PHONE.Size = New System.Drawing.Size(100, 20)
+        Me.LOCAL_PHONE.Location = New System.Drawing.Point(170, 100)
+        Me.LOCAL_PHONE.Size = New System.Drawing.Size(300, 20)
         Me.LOCAL_PHONE.Name = "LOCAL_PHONE"
         Me.LOCAL_PHONE.Visible = False
         Me.Panel68.Controls.Add(Me.LOCAL_PHONE)
-        Me.Label103.Location = New System.Drawing.Point(760, 16)
-        Me.Label103.Size = New System.Drawing.Size(100, 20)
+        Me.Label103.Location = New System.Drawing.Point(16, 130)
+        Me.Label103.Size = New System.Drawing.Size(150, 20)
         Me.Label103.Name = "Label103"
+        Me.Label103.Text = "e-mail"
         Me.Label103.Visible = False
         Me.Panel68.Controls.Add(Me.Label103)
-        Me.LOCAL_EMAIL.Location = New System.Drawing.Point(760, 16)
-        Me.LOCAL_EMAIL.Size = New System.Drawing.Size(100, 20)
+        Me.LOCAL_EMAIL.Location = New System.Drawing.Point(170, 130)
+        Me.LOCAL_EMAIL.Size = New System.Drawing.Size(300, 20)
         Me.LOCAL_EMAIL.Name = "LOCAL_EMAIL"
         Me.LOCAL_EMAIL.Visible = False
         Me.Panel68.Controls.Add(Me.LOCAL_EMAIL)
-        Me.RadioButton1.Location = New System.Drawing.Point(760, 16)
-        Me.RadioButton1.Size = New System.Drawing.Size(100, 20)
-        Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Visible = False
-        Me.Panel68.Controls.Add(Me.RadioButton1)
-        Me.Button5.Location = New System.Drawing.Point(760, 16)
-        Me.Button5.Size = New System.Drawing.Size(100, 20)
+        Me.Button5.Location = New System.Drawing.Point(170, 160)
+        Me.Button5.Size = New System.Drawing.Size(300, 32)
         Me.Button5.Name = "Button5"
+        Me.Button5.Text = "Αποστολή αιτήματος κωδικού"
         Me.Button5.Visible = False
         Me.Panel68.Controls.Add(Me.Button5)
         Me.Panel34.Size = New System.Drawing.Size(1000, 40)
@@ -4521,9 +4524,34 @@ Partial Public Class Form1
         Me.Label148.Location = New System.Drawing.Point(8, 6)
         Me.Label148.Size = New System.Drawing.Size(600, 18)
         Me.Label148.Name = "Label148"
-        Me.Label148.Text = "Περιηγητής ιστού"
+        Me.Label148.Text = ""
         Me.Label148.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.Panel29.Controls.Add(Me.Label148)
+        Me.LinkLabel35.Location = New System.Drawing.Point(8, 6)
+        Me.LinkLabel35.Size = New System.Drawing.Size(245, 18)
+        Me.LinkLabel35.Name = "LinkLabel35"
+        Me.LinkLabel35.Text = "Μετατροπές μονάδων (recfoodcooking.org)"
+        Me.Panel29.Controls.Add(Me.LinkLabel35)
+        Me.LinkLabel36.Location = New System.Drawing.Point(258, 6)
+        Me.LinkLabel36.Size = New System.Drawing.Size(245, 18)
+        Me.LinkLabel36.Name = "LinkLabel36"
+        Me.LinkLabel36.Text = "Υπολογιστές κουζίνας (hungrymonster.com)"
+        Me.Panel29.Controls.Add(Me.LinkLabel36)
+        Me.LinkLabel40.Location = New System.Drawing.Point(508, 6)
+        Me.LinkLabel40.Size = New System.Drawing.Size(245, 18)
+        Me.LinkLabel40.Name = "LinkLabel40"
+        Me.LinkLabel40.Text = "Σελίδες συνταγών (recipes-page.example)"
+        Me.Panel29.Controls.Add(Me.LinkLabel40)
+        Me.LinkLabel41.Location = New System.Drawing.Point(758, 6)
+        Me.LinkLabel41.Size = New System.Drawing.Size(245, 18)
+        Me.LinkLabel41.Name = "LinkLabel41"
+        Me.LinkLabel41.Text = "Μαγειρέματα (mageiremata.gr)"
+        Me.Panel29.Controls.Add(Me.LinkLabel41)
+        Me.LinkLabel42.Location = New System.Drawing.Point(1008, 6)
+        Me.LinkLabel42.Size = New System.Drawing.Size(245, 18)
+        Me.LinkLabel42.Name = "LinkLabel42"
+        Me.LinkLabel42.Text = "I cook Greek (icookgreek.com)"
+        Me.Panel29.Controls.Add(Me.LinkLabel42)
         Me.FlowLayoutPanel1.Size = New System.Drawing.Size(1272, 44)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top
@@ -4661,7 +4689,7 @@ Partial Public Class Form1
         Me.LinkLabel38.Location = New System.Drawing.Point(1000, 6)
         Me.LinkLabel38.Size = New System.Drawing.Size(100, 18)
         Me.LinkLabel38.Name = "LinkLabel38"
-        Me.LinkLabel38.Visible = False
+        Me.LinkLabel38.Text = "Όλες οι κατηγορίες"
         Me.Panel72.Controls.Add(Me.LinkLabel38)
         Me.Panel71.Size = New System.Drawing.Size(1272, 44)
         Me.Panel71.Name = "Panel71"
@@ -4846,33 +4874,40 @@ Partial Public Class Form1
         Me.Panel56.Size = New System.Drawing.Size(1250, 120)
         Me.Panel56.Name = "Panel56"
         Me.TabPage22.Controls.Add(Me.Panel56)
-        Me.Label106.Location = New System.Drawing.Point(0, 0)
-        Me.Label106.Size = New System.Drawing.Size(800, 20)
+        Me.Label106.Location = New System.Drawing.Point(8, 4)
+        Me.Label106.Size = New System.Drawing.Size(600, 18)
         Me.Label106.Name = "Label106"
-        Me.Label106.Text = "Η εκτύπωση μενού βρίσκεται στην οθόνη «Μενού»."
+        Me.Label106.Text = "Αναφορά: όλοι οι προμηθευτές"
+        Me.Label106.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label106.ForeColor = System.Drawing.Color.Blue
         Me.Panel56.Controls.Add(Me.Label106)
-        Me.Label107.Location = New System.Drawing.Point(0, 26)
-        Me.Label107.Size = New System.Drawing.Size(800, 20)
+        Me.Label107.Location = New System.Drawing.Point(8, 26)
+        Me.Label107.Size = New System.Drawing.Size(600, 18)
         Me.Label107.Name = "Label107"
-        Me.Label107.Text = "Η εκτύπωση του σημειωματαρίου βρίσκεται στην οθόνη «Σημειωματάριο»."
+        Me.Label107.Text = "Αναφορά: όλες οι συνταγές"
+        Me.Label107.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label107.ForeColor = System.Drawing.Color.Blue
         Me.Panel56.Controls.Add(Me.Label107)
-        Me.Label108.Location = New System.Drawing.Point(0, 60)
-        Me.Label108.Size = New System.Drawing.Size(100, 18)
+        Me.Label108.Location = New System.Drawing.Point(8, 48)
+        Me.Label108.Size = New System.Drawing.Size(600, 18)
         Me.Label108.Name = "Label108"
-        Me.Label108.Text = ""
-        Me.Label108.Visible = False
+        Me.Label108.Text = "Αναφορά: όλες οι επαφές"
+        Me.Label108.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label108.ForeColor = System.Drawing.Color.Blue
         Me.Panel56.Controls.Add(Me.Label108)
-        Me.Label109.Location = New System.Drawing.Point(0, 60)
-        Me.Label109.Size = New System.Drawing.Size(100, 18)
+        Me.Label109.Location = New System.Drawing.Point(8, 70)
+        Me.Label109.Size = New System.Drawing.Size(600, 18)
         Me.Label109.Name = "Label109"
-        Me.Label109.Text = ""
-        Me.Label109.Visible = False
+        Me.Label109.Text = "Αναφορά: λίστα όλων των συστατικών"
+        Me.Label109.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label109.ForeColor = System.Drawing.Color.Blue
         Me.Panel56.Controls.Add(Me.Label109)
-        Me.Label112.Location = New System.Drawing.Point(0, 60)
-        Me.Label112.Size = New System.Drawing.Size(100, 18)
+        Me.Label112.Location = New System.Drawing.Point(8, 92)
+        Me.Label112.Size = New System.Drawing.Size(600, 18)
         Me.Label112.Name = "Label112"
-        Me.Label112.Text = ""
-        Me.Label112.Visible = False
+        Me.Label112.Text = "Αναφορά: menu engineering (ανάλυση μενού)"
+        Me.Label112.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label112.ForeColor = System.Drawing.Color.Blue
         Me.Panel56.Controls.Add(Me.Label112)
         Me.Button53.Location = New System.Drawing.Point(0, 60)
         Me.Button53.Size = New System.Drawing.Size(80, 28)

@@ -75,6 +75,9 @@ Partial Public Class food_cost_xlDataSet
         T("order_list", "", False)
         ' No constraint: recipe_category is refilled while recipe holds rows, and recipes may have no category.
         Relations.Add(New DataRelation("FK__recipe__0000000000000103", recipe_category.Columns("code"), recipe.Columns("category"), False))
+        ' Form1 lists the ingredients and consumables of the chosen category through these two.
+        Relations.Add(New DataRelation("FK_ingredient_category", ingredient_category.Columns("code"), ingredient.Columns("category"), False))
+        Relations.Add(New DataRelation("FK_material_category", material_category.Columns("code"), material.Columns("category"), False))
     End Sub
 
     Private Function T(name As String, columns As String, Optional keyed As Boolean = True) As DataTable
