@@ -254,7 +254,7 @@ Partial Public Class new_recipe_food
                     If Me.subrec_grams.BackColor = Color.Red Or Me.subrec_grams.Value = 0 Then sub_rec_un_ok = False
 
                     If sub_rec_un_ok = True Then
-                        com.CommandText = "insert into ingredient (code,category,title,unit_cost,wastage,cost_in,cost_val_in,ref_recipe) values (@code,'0',@title," & Me.PORTION_calc_costNumericUpDown.Value.ToString.Replace(",", ".") & "," & Me.subrec_wastage.Value.ToString.Replace(",", ".") & ",'0'," & (total_ings_val / NumericUpDown3.Value).ToString.Replace(",", ".") & ",@ref_recipe) "
+                        com.CommandText = "insert into ingredient (code,category,title,unit_cost,wastage,cost_in,cost_val_in,ref_recipe) values (@code,'0',@title," & Me.PORTION_calc_costNumericUpDown.Value.ToString.Replace(",", ".") & "," & Me.subrec_wastage.Value.ToString.Replace(",", ".") & ",'0'," & (subrec_grams.Value / NumericUpDown3.Value).ToString.Replace(",", ".") & ",@ref_recipe) "
                         com.Parameters.Clear()
                         com.Parameters.AddWithValue("@code", new_id)
                         com.Parameters.AddWithValue("@title", Me.TextBox1.Text.Replace("'", "`"))

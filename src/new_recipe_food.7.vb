@@ -465,6 +465,8 @@ Partial Public Class new_recipe_food
         Try
             OpenFileDialog1.ShowDialog()
             PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox1.DataBindings("Image").WriteValue()
+            RecipeBindingSource.EndEdit()
             ' Writes pending changes in the recipe DataTable back to the database.
             RecipeTableAdapter.Update(Food_cost_xlDataSet.recipe)
         Catch ex As Exception

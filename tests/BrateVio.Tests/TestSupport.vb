@@ -26,7 +26,7 @@ Public MustInherit Class DbTest
             Directory.CreateDirectory(home)
         End If
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Dir, "config"))
-        Ui.Seen.Clear()
+        Ui.Reset()
     End Sub
 
     Private Function Command(con As SqlCeConnection, sql As String, args As Object()) As SqlCeCommand
@@ -124,6 +124,14 @@ Public Module Ui
         Run(Sub() result = work())
         Return result
     End Function
+
+    ''' <summary>Forgets the dialogs seen and the answers an earlier test left unused.</summary>
+    Public Sub Reset()
+        Seen.Clear()
+        SyncLock answers
+            answers.Clear()
+        End SyncLock
+    End Sub
 
     ''' <summary>Lets pending WinForms events run.</summary>
     Public Sub Pump()
