@@ -43,6 +43,7 @@ Partial Public Class Form1
             ' FromFile throw, and the picture stays as it was.
             OpenFileDialog1.ShowDialog()
             PictureBox25.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox25.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
     End Sub
@@ -259,6 +260,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog1.ShowDialog()
             LogoPictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            LogoPictureBox1.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
     End Sub
@@ -540,6 +542,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog1.ShowDialog()
             PictureBox154.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox154.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
     End Sub

@@ -495,6 +495,7 @@ Partial Public Class Form1
         If bad1 = MsgBoxResult.Yes Then
             Try
                 LogoPictureBox1.Image = Nothing
+                LogoPictureBox1.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
             Catch ex As Exception
             End Try
         End If
@@ -507,6 +508,7 @@ Partial Public Class Form1
         If bad1 = MsgBoxResult.Yes Then
             Try
                 PictureBox25.Image = Nothing
+                PictureBox25.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
             Catch ex As Exception
             End Try
         End If

@@ -87,6 +87,7 @@ Public Class ing_cats_edit
         Try
             OpenFileDialog1.ShowDialog()
             PictureBox2.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox2.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             Me.Validate()
             Me.Ingredient_categoryBindingSource.EndEdit()
@@ -111,6 +112,7 @@ Public Class ing_cats_edit
 
     Private Sub Ingredient_categoryDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ingredient_categoryDataGridView.SelectionChanged
         ' Code "0" marks the sub-recipe category, which cannot be deleted.
+        If Ingredient_categoryDataGridView.SelectedRows.Count = 0 Then Return ' Mono clears the selection first and says so
         If Ingredient_categoryDataGridView.SelectedRows(0).Cells(0).Value = "0" Then
             BindingNavigatorDeleteItem.Enabled = False
 
@@ -160,5 +162,21 @@ Public Class ing_cats_edit
             BindingNavigatorDeleteItem.Enabled = True
         End If
 
+    End Sub
+
+    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
+    Private Sub Ingredient_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ingredient_categoryBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        If Ingredient_categoryDataGridView.Rows.Count > Ingredient_categoryBindingSource.Count Then
+            Ingredient_categoryBindingSource.ResetBindings(False)
+        Else
+            Ingredient_categoryDataGridView_RowsAdded(Ingredient_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
+            Ingredient_categoryBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
+    ' Mono's navigator sets its buttons after the handlers above: Delete stays off on the sub-recipe category.
+    Private Sub BindingNavigatorDeleteItem_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.EnabledChanged
+        If Label2.Text = "0" Then BindingNavigatorDeleteItem.Enabled = False
     End Sub
 End Class

@@ -22,8 +22,6 @@ Namespace System.Deployment.Application
     End Class
 
     Public Class ApplicationDeployment
-        ' The first-run answer stays the same for the whole run, per data folder.
-        Private Shared ReadOnly firstRuns As New Dictionary(Of String, Boolean)
         Private ReadOnly program As Assembly
 
         Private Sub New(program As Assembly)
@@ -58,18 +56,13 @@ Namespace System.Deployment.Application
             End Get
         End Property
 
-        ' True only the first time this version runs with this data folder; remembered in a file there.
+        ' True only the first time this version asks with this data folder; remembered in a file there.
         Public ReadOnly Property IsFirstRun As Boolean
             Get
                 Dim file = Path.Combine(DataDirectory, "first_run.txt")
-                Dim key = file & "|" & CurrentVersion.ToString()
-                SyncLock firstRuns
-                    If Not firstRuns.ContainsKey(key) Then
-                        firstRuns(key) = Not IO.File.Exists(file) OrElse IO.File.ReadAllText(file) <> CurrentVersion.ToString()
-                        IO.File.WriteAllText(file, CurrentVersion.ToString())
-                    End If
-                    Return firstRuns(key)
-                End SyncLock
+                Dim first = Not IO.File.Exists(file) OrElse IO.File.ReadAllText(file) <> CurrentVersion.ToString()
+                IO.File.WriteAllText(file, CurrentVersion.ToString())
+                Return first
             End Get
         End Property
 

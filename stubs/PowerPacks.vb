@@ -24,6 +24,8 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Private lastCount As Integer
 
         Public Sub New()
+            ' Mono's ListBox with no room for a line scrolls past its last line and fails selecting it.
+            list.MinimumSize = New Size(0, 2 * list.ItemHeight)
             Controls.Add(list)
             Controls.Add(ItemTemplate)
             AddHandler list.SelectedIndexChanged, Sub() If bs IsNot Nothing AndAlso list.SelectedIndex >= 0 Then bs.Position = list.SelectedIndex
@@ -58,7 +60,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 If bs IsNot Nothing Then
                     AddHandler bs.ListChanged, AddressOf OnListChanged
                     AddHandler bs.PositionChanged, Sub()
-                                                       If list.SelectedIndex <> bs.Position AndAlso bs.Position < list.Items.Count Then list.SelectedIndex = bs.Position
+                                                       Mark()
                                                        For Each b As Binding In bs.CurrencyManager.Bindings ' Mono updates them after this event
                                                            b.ReadValue()
                                                        Next
@@ -82,11 +84,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Next
         End Function
 
-        ' One line per row: the values the template's visible bound controls show.
+        ' One line per row: the texts the template's visible bound controls show (not code carriers kept tiny or same-colour).
         Private Function Line(i As Integer) As String
             Dim props = bs.GetItemProperties(Nothing)
             Return String.Join("  ", From b In Bindings(ItemTemplate)
-                                     Where b.DataSource Is bs AndAlso b.Control.Visible
+                                     Where b.DataSource Is bs AndAlso b.PropertyName = "Text" AndAlso b.Control.Visible AndAlso
+                                         b.Control.Font.Size >= 4 AndAlso b.Control.ForeColor <> b.Control.BackColor
                                      Let p = props.Find(b.BindingMemberInfo.BindingField, True)
                                      Where p IsNot Nothing
                                      Select Convert.ToString(p.GetValue(bs(i))))
@@ -99,7 +102,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 list.Items.Add(Line(i))
             Next
             list.EndUpdate()
-            If bs.Position >= 0 AndAlso bs.Position < list.Items.Count Then list.SelectedIndex = bs.Position
+            Mark()
+        End Sub
+
+        ' Selects the current row's line.
+        Private Sub Mark()
+            If list.SelectedIndex <> bs.Position AndAlso bs.Position < list.Items.Count Then list.SelectedIndex = bs.Position
         End Sub
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
@@ -113,6 +121,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Else
                 Fill()
             End If
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Mark)) ' the position may have moved before the lines did
             If bs.Count > lastCount Then RaiseEvent ItemsAdded(Me, New DataRepeaterAddRemoveItemsEventArgs())
             lastCount = bs.Count
         End Sub
