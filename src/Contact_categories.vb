@@ -25,15 +25,8 @@ Public Class contact_categories
         End If
     End Sub
 
-    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
     Private Sub Contact_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Contact_categoryBindingSource.ListChanged
-        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
-        If Contact_categoryDataGridView.Rows.Count > Contact_categoryBindingSource.Count Then
-            Contact_categoryBindingSource.ResetBindings(False)
-        Else
-            Contact_categoryDataGridView_RowsAdded(Contact_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
-            Contact_categoryBindingSource.Position = e.NewIndex
-        End If
+        grid_row_added(Contact_categoryDataGridView, Contact_categoryBindingSource, e, AddressOf Contact_categoryDataGridView_RowsAdded)
     End Sub
 
 End Class

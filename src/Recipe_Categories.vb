@@ -97,15 +97,8 @@ Public Class Recipe_Categories
 
     End Sub
 
-    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
     Private Sub Recipe_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Recipe_categoryBindingSource.ListChanged
-        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
-        If Recipe_categoryDataGridView.Rows.Count > Recipe_categoryBindingSource.Count Then
-            Recipe_categoryBindingSource.ResetBindings(False)
-        Else
-            Recipe_categoryDataGridView_RowsAdded(Recipe_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
-            Recipe_categoryBindingSource.Position = e.NewIndex
-        End If
+        grid_row_added(Recipe_categoryDataGridView, Recipe_categoryBindingSource, e, AddressOf Recipe_categoryDataGridView_RowsAdded)
     End Sub
 
     Private Sub SplitContainer1_Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles SplitContainer1.Panel2.Paint

@@ -36,4 +36,19 @@ Module common
         Return codes.ToArray()
     End Function
 
+    ''' <summary>
+    ''' Mono's grid raises no RowsAdded for the rows its BindingSource adds, keeps the position on the old
+    ''' row after AddNew and shows a committed new row twice: the editors call this from the source's
+    ''' ListChanged, so their own RowsAdded handler gives the new row its code.
+    ''' </summary>
+    Sub grid_row_added(ByVal grid As DataGridView, ByVal bs As BindingSource, ByVal e As System.ComponentModel.ListChangedEventArgs, ByVal rows_added As DataGridViewRowsAddedEventHandler)
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        If grid.Rows.Count > bs.Count Then
+            bs.ResetBindings(False)
+        Else
+            rows_added(grid, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
+            bs.Position = e.NewIndex
+        End If
+    End Sub
+
 End Module

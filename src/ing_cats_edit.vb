@@ -164,15 +164,8 @@ Public Class ing_cats_edit
 
     End Sub
 
-    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
     Private Sub Ingredient_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ingredient_categoryBindingSource.ListChanged
-        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
-        If Ingredient_categoryDataGridView.Rows.Count > Ingredient_categoryBindingSource.Count Then
-            Ingredient_categoryBindingSource.ResetBindings(False)
-        Else
-            Ingredient_categoryDataGridView_RowsAdded(Ingredient_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
-            Ingredient_categoryBindingSource.Position = e.NewIndex
-        End If
+        grid_row_added(Ingredient_categoryDataGridView, Ingredient_categoryBindingSource, e, AddressOf Ingredient_categoryDataGridView_RowsAdded)
     End Sub
 
     ' Mono's navigator sets its buttons after the handlers above: Delete stays off on the sub-recipe category.

@@ -37,14 +37,7 @@ Public Class material_categories
 
     End Sub
 
-    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
     Private Sub Material_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Material_categoryBindingSource.ListChanged
-        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
-        If Material_categoryDataGridView.Rows.Count > Material_categoryBindingSource.Count Then
-            Material_categoryBindingSource.ResetBindings(False)
-        Else
-            Material_categoryDataGridView_RowsAdded(Material_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
-            Material_categoryBindingSource.Position = e.NewIndex
-        End If
+        grid_row_added(Material_categoryDataGridView, Material_categoryBindingSource, e, AddressOf Material_categoryDataGridView_RowsAdded)
     End Sub
 End Class

@@ -50,15 +50,8 @@ Public Class menu_segments
 
     End Sub
 
-    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
     Private Sub Menu_segmentBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Menu_segmentBindingSource.ListChanged
-        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
-        If Menu_segmentDataGridView.Rows.Count > Menu_segmentBindingSource.Count Then
-            Menu_segmentBindingSource.ResetBindings(False)
-        Else
-            Menu_segmentDataGridView_RowsAdded(Menu_segmentDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
-            Menu_segmentBindingSource.Position = e.NewIndex
-        End If
+        grid_row_added(Menu_segmentDataGridView, Menu_segmentBindingSource, e, AddressOf Menu_segmentDataGridView_RowsAdded)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -30,14 +30,7 @@ Public Class supplier_categories
         End If
     End Sub
 
-    ' Mono's grid raises no RowsAdded for its data source's rows and shows a committed new row twice; AddNew keeps the position.
     Private Sub Supplier_categoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Supplier_categoryBindingSource.ListChanged
-        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
-        If Supplier_categoryDataGridView.Rows.Count > Supplier_categoryBindingSource.Count Then
-            Supplier_categoryBindingSource.ResetBindings(False)
-        Else
-            Supplier_categoryDataGridView_RowsAdded(Supplier_categoryDataGridView, New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
-            Supplier_categoryBindingSource.Position = e.NewIndex
-        End If
+        grid_row_added(Supplier_categoryDataGridView, Supplier_categoryBindingSource, e, AddressOf Supplier_categoryDataGridView_RowsAdded)
     End Sub
 End Class
