@@ -16,6 +16,7 @@ Public MustInherit Class DbTest
     Protected ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "bratevio-" & Guid.NewGuid().ToString("N"))
 
     Sub New()
+        Ui.Reset()
         Directory.CreateDirectory(Dir)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "food_cost_xl.sdf"), Path.Combine(Dir, "food_cost_xl.sdf"))
         AppDomain.CurrentDomain.SetData("DataDirectory", Dir)
@@ -26,7 +27,6 @@ Public MustInherit Class DbTest
             Directory.CreateDirectory(home)
         End If
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Dir, "config"))
-        Ui.Reset()
     End Sub
 
     Private Function Command(con As SqlCeConnection, sql As String, args As Object()) As SqlCeCommand
@@ -91,18 +91,24 @@ Public Module Ui
 
     Private Sub Start()
         If Host IsNot Nothing Then Return
-        Dim ready As New ManualResetEvent(False)
+        Dim ready As New ManualResetEvent(False), failure As Exception = Nothing
         Dim t As New Thread(Sub()
-                                Host = New Form With {.ShowInTaskbar = False}
-                                Dim h As IntPtr = Host.Handle
-                                answerer = New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                Try
+                                    Dim f As New Form With {.ShowInTaskbar = False}
+                                    Dim h As IntPtr = f.Handle
+                                    answerer = New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                    Host = f
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
                                 ready.Set()
-                                Application.Run()
+                                If failure Is Nothing Then Application.Run()
                             End Sub)
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        ready.WaitOne()
+        ' A UI thread that cannot start (no display) fails the test instead of hanging the run.
+        If Not ready.WaitOne(60000) OrElse failure IsNot Nothing Then Throw New InvalidOperationException("The UI thread did not start", failure)
     End Sub
 
     ''' <summary>Runs a block on the UI thread and waits for it; its exception is rethrown here.</summary>
@@ -125,8 +131,9 @@ Public Module Ui
         Return result
     End Function
 
-    ''' <summary>Forgets the dialogs seen and the answers an earlier test left unused.</summary>
+    ''' <summary>Starts the UI thread before a test first needs it; forgets the dialogs seen and the answers an earlier test left unused.</summary>
     Public Sub Reset()
+        Start()
         Seen.Clear()
         SyncLock answers
             answers.Clear()
