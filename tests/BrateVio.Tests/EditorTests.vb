@@ -103,10 +103,7 @@ Public Class EditorTests
     <InlineData(GetType(menu_segments), "menu_segment", True)>
     Public Sub ChangedPictureIsSaved(type As Type, table As String, save As Boolean)
         Exec("insert into " & table & " (code, title) values ('c', 'Σούπες')")
-        Dim png = Path.Combine(Dir, "pic.png")
-        Using b As New Bitmap(4, 4)
-            b.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png = PictureFile()
         Ui.Answer(png)
         Ui.Run(Sub()
                    Dim f = Open(type)

@@ -44,18 +44,6 @@ Public Class MainWindowJobs1Tests
         box.Text = text
     End Sub
 
-    Private Function Png() As String
-        Dim p = Path.Combine(Dir, "pic.png")
-        Using b As New Bitmap(4, 4)
-            b.Save(p, Imaging.ImageFormat.Png)
-        End Using
-        Return p
-    End Function
-
-    Private Function Said(text As String) As Boolean
-        Return Ui.Seen.Any(Function(s) s.Contains(text))
-    End Function
-
     Private Shared Function Opened(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).Single()
     End Function
@@ -77,7 +65,7 @@ Public Class MainWindowJobs1Tests
 
     <Fact>
     Public Sub MenuDetailsAndPictureAreSaved()
-        Ui.Answer(Png())
+        Ui.Answer(PictureFile())
         Go(f.PictureBox11, Sub()
                                Raise(f.Button73)
                                Enter(f.TextBox12, "Καλοκαίρι 2026")
@@ -274,7 +262,7 @@ Public Class MainWindowJobs1Tests
 
     <Fact>
     Public Sub IngredientPictureIsChangedAndCleared()
-        Ui.Answer(Png(), "OK", "Yes")
+        Ui.Answer(PictureFile(), "OK", "Yes")
         Go(f.PictureBox13, Sub()
                                f.ComboBox1.SelectedValue = "ic1"
                                Raise(f.LinkLabel1, "OnLinkClicked")
@@ -374,7 +362,7 @@ Public Class MainWindowJobs1Tests
 
     <Fact>
     Public Sub ConsumablePictureIsChangedAndCleared()
-        Ui.Answer(Png(), "OK", "Yes")
+        Ui.Answer(PictureFile(), "OK", "Yes")
         Go(f.PictureBox14, Sub() Raise(f.LinkLabel7, "OnLinkClicked"))
         Assert.True(Said("Η εικόνα του αναλωσίμου άλλαξε!"))
         Assert.IsType(Of Byte())(Scalar("select pic from material where code = 'm1'"))

@@ -19,14 +19,6 @@ Public Class MainWindowJobs2Tests
         leaveTo.Focus()
     End Sub
 
-    Private Function Picture() As String
-        Dim p = Path.Combine(Dir, "pic.png")
-        Using b As New Bitmap(4, 4)
-            b.Save(p, Imaging.ImageFormat.Png)
-        End Using
-        Return p
-    End Function
-
     ' The main window on a page, its start-up messages forgotten.
     Private Shared Function Open(Optional page As Integer = 0) As Form1
         Dim f = MainWindow.Open()
@@ -41,7 +33,7 @@ Public Class MainWindowJobs2Tests
 
     <Fact>
     Public Sub SupplierIsAddedEditedGivenALogoAndDeletedFreeingItsIngredients()
-        Dim pic = Picture()
+        Dim pic = PictureFile()
         Dim code = Ui.Run(Function()
                               Dim f = Open(5)
                               f.Button16.PerformClick()
@@ -74,7 +66,7 @@ Public Class MainWindowJobs2Tests
     <Fact>
     Public Sub ContactIsAddedSavedGivenAPhotoClearedAndDeleted()
         Exec("insert into contact_category (code, title) values ('cc', 'Φίλοι')")
-        Dim pic = Picture()
+        Dim pic = PictureFile()
         Dim code = Ui.Run(Function()
                               Dim f = Open(6)
                               f.Button26.PerformClick()
@@ -153,7 +145,7 @@ Public Class MainWindowJobs2Tests
     <Fact>
     Public Sub FoodGuideEntryIsAddedSavedWithAPictureFoundAndDeleted()
         Exec("insert into food_guide (code, title) values ('g2', 'Ελιές')")
-        Dim pic = Picture()
+        Dim pic = PictureFile()
         Ui.Run(Sub()
                    Dim f = Open(9)
                    f.Button50.PerformClick()
@@ -178,7 +170,7 @@ Public Class MainWindowJobs2Tests
 
     <Fact>
     Public Sub GalleryRefreshShowsTheRecipePhotosByCategory()
-        Dim pic = File.ReadAllBytes(Picture())
+        Dim pic = File.ReadAllBytes(PictureFile())
         Exec("insert into recipe_category (code, title) values ('rc', 'Σαλάτες')")
         Ui.Run(Sub()
                    Dim f = Open(12)

@@ -168,10 +168,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub IngredientCategoryPictureIsSavedAtOnce()
         Exec("insert into ingredient_category (code, title) values ('c', 'Όσπρια')")
-        Dim png = Path.Combine(Dir, "pic.png")
-        Using b As New Bitmap(4, 4)
-            b.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png = PictureFile()
         Ui.Answer(png)
         Ui.Run(Sub()
                    Dim f As New ing_cats_edit

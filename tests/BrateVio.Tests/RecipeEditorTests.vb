@@ -22,10 +22,6 @@ Public Class RecipeEditorTests
         Exec("insert into recipe_ingredients (code, code_recipe, code_ingredient, code_unit, unit_val, descr, list_order) values ('l1', 'r', 'pot', '0', 600, ' ', 0)")
     End Sub
 
-    Private Shared Function Seen(text As String) As Boolean
-        Return Ui.Seen.Any(Function(s) s.Contains(text))
-    End Function
-
     Private Shared Function Editor() As new_recipe_food
         Return Application.OpenForms.OfType(Of new_recipe_food).Last()
     End Function
@@ -92,7 +88,7 @@ Public Class RecipeEditorTests
                    Assert.Equal(1.65D, f.PORTION_calc_costNumericUpDown.Value) ' round(4.95 / 3, 2)
                    SelectLine(f, "Πατάτες")
                    Link(f.LinkLabel6)
-                   Assert.True(Seen("Τιμή : 2 € ανά 1 κιλά" & vbNewLine & "Απώλεια : 20 %"))
+                   Assert.True(Said("Τιμή : 2 € ανά 1 κιλά" & vbNewLine & "Απώλεια : 20 %"))
                    Link(f.LinkLabel3)
                    Assert.Equal(0.4D, f.PORTION_calc_costNumericUpDown.Value)
                    Assert.Equal("200", f.Label18.Text)
@@ -108,10 +104,10 @@ Public Class RecipeEditorTests
                    Dim f = OpenExisting("r")
                    Assert.Equal(0.75D, f.PORTION_calc_costNumericUpDown.Value)
                    f.Button6.PerformClick() ' no price yet
-                   Assert.True(Seen("δώστε πρώτα τιμή πώλησης"))
+                   Assert.True(Said("δώστε πρώτα τιμή πώλησης"))
                    f.NumericUpDown5.Value = 100
                    f.Button7.PerformClick()
-                   Assert.True(Seen("μικρότερο από 100%"))
+                   Assert.True(Said("μικρότερο από 100%"))
                    f.NumericUpDown5.Value = 40
                    f.Button7.PerformClick()
                    Assert.Equal(1.25D, f.NumericUpDown6.Value) ' 0.75 / (1 - 0.40)
@@ -121,11 +117,11 @@ Public Class RecipeEditorTests
                    Assert.Equal(75D, f.NumericUpDown5.Value) ' (3 - 0.75) / 3
                    f.NumericUpDown6.Value = 0
                    f.Button4.PerformClick()
-                   Assert.True(Seen("δε μπορεί να έχει τιμή πώλησης μηδέν διότι συμμετέχει σε μενού"))
+                   Assert.True(Said("δε μπορεί να έχει τιμή πώλησης μηδέν διότι συμμετέχει σε μενού"))
                    f.NumericUpDown6.Value = 0.5D
                    Ui.Answer("No")
                    f.Button4.PerformClick()
-                   Assert.True(Seen("μικρότερη από το κόστος μερίδας"))
+                   Assert.True(Said("μικρότερη από το κόστος μερίδας"))
                    Assert.Equal(0.0, Scalar("select sell_price from recipe where code = 'r'"))
                    Ui.Answer("Yes")
                    f.Button4.PerformClick()
@@ -157,12 +153,12 @@ Public Class RecipeEditorTests
         Ui.Run(Sub()
                    Dim f = OpenNew()
                    f.Button4.PerformClick()
-                   Assert.True(Seen("δώστε ένα τίτλο για τη συνταγή σας!" & vbNewLine & " - Παρακαλούμε προσθέστε συστατικά"))
+                   Assert.True(Said("δώστε ένα τίτλο για τη συνταγή σας!" & vbNewLine & " - Παρακαλούμε προσθέστε συστατικά"))
                    AddLine(f, "pot", "0", 600)
                    f.TextBox1.Text = "Πουρές"
                    f.ComboBox3.SelectedValue = "soups"
                    f.Button4.PerformClick()
-                   Assert.True(Seen("Η νέα συνταγή σας ενημερώθηκε επιτυχώς!"))
+                   Assert.True(Said("Η νέα συνταγή σας ενημερώθηκε επιτυχώς!"))
                End Sub)
         Dim r = Table("select category, portions, PORTION_calc_cost, total_grams from recipe where title = 'Πουρές'").Rows(0)
         Assert.Equal({"soups", 1L, 1.5, 600.0}, r.ItemArray)
@@ -196,7 +192,7 @@ Public Class RecipeEditorTests
                    Exec("insert into recipe_ingredients (code, code_recipe, code_ingredient, code_unit, unit_val) values ('l2', 'r2', 'r', '0', 100)")
                    f.CheckBox1.Checked = False
                    f.Button4.PerformClick()
-                   Assert.True(Seen("H υποσυνταγή συμμετέχει σε συνταγές"))
+                   Assert.True(Said("H υποσυνταγή συμμετέχει σε συνταγές"))
                    Assert.True(f.CheckBox1.Checked)
                    Assert.Equal(1L, Scalar("select count(*) from ingredient where code = 'r'"))
                    Exec("delete from recipe_ingredients where code = 'l2'")
@@ -242,7 +238,7 @@ Public Class RecipeEditorTests
                    f.Button8.PerformClick()
                    Ui.Answer("Yes")
                    f.Button8.PerformClick()
-                   Assert.True(Seen("Η συνταγή συμμετέχει σε μενού"))
+                   Assert.True(Said("Η συνταγή συμμετέχει σε μενού"))
                    Exec("delete from menu_recipes")
                    Ui.Answer("Yes")
                    f.Button8.PerformClick()
@@ -277,10 +273,7 @@ Public Class RecipeEditorTests
     <Fact>
     Public Sub PictureIsChangedShrunkAndRemoved()
         Soup()
-        Dim png = Path.Combine(Dir, "pic.png")
-        Using b As New Bitmap(400, 400)
-            b.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png = PictureFile(400)
         Ui.Run(Sub()
                    Dim f = OpenExisting("r")
                    Ui.Answer(png)

@@ -66,6 +66,20 @@ Public MustInherit Class DbTest
                               End Function)
     End Function
 
+    ''' <summary>A picture file in the test's folder, for the file dialogs that pick one.</summary>
+    Protected Function PictureFile(Optional side As Integer = 4) As String
+        Dim p = Path.Combine(Dir, "pic.png")
+        Using b As New Bitmap(side, side)
+            b.Save(p, Imaging.ImageFormat.Png)
+        End Using
+        Return p
+    End Function
+
+    ''' <summary>Whether a dialog answered so far showed this text.</summary>
+    Protected Shared Function Said(text As String) As Boolean
+        Return Ui.Seen.Any(Function(s) s.Contains(text))
+    End Function
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(Sub()
                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
