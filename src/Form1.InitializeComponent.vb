@@ -995,7 +995,6 @@ Partial Public Class Form1
         Me.TabControl1.ItemSize = New Size(0, 1)
         'Panel2
         Me.Panel2.Controls.Add(Me.Clock_Label)
-        Me.Panel2.Controls.Add(Me.Label39)
         Me.Panel2.Controls.Add(Me.PictureBox143)
         Me.Panel2.Controls.Add(Me.Label98)
         Me.Panel2.Controls.Add(Me.PictureBox158)
@@ -1018,12 +1017,13 @@ Partial Public Class Form1
         Me.Clock_Label.Padding = New Padding(0, 6, 8, 0)
         Me.Clock_Label.Cursor = Cursors.Hand
         'Label39
-        Me.Label39.Location = New Point(8, 6)
-        Me.Label39.Size = New Size(60, 16)
+        Me.Label39.Location = New Point(600, 6)
+        Me.Label39.Size = New Size(60, 62)
         Me.Label39.Name = "Label39"
         Me.Label39.Text = "Αρχική"
-        Me.Label39.ForeColor = Color.DarkGreen
+        Me.Label39.ForeColor = Color.White
         Me.Label39.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
+        Me.Label39.TextAlign = ContentAlignment.MiddleCenter
         Me.Label39.Cursor = Cursors.Hand
         'PictureBox143
         Me.PictureBox143.Location = New Point(80, 5)
@@ -1119,9 +1119,10 @@ Partial Public Class Form1
         Me.Panel37.Controls.Add(Me.Label174)
         Me.Panel37.Controls.Add(Me.PictureBox22)
         Me.Panel37.Controls.Add(Me.Label175)
+        Me.Panel37.Controls.Add(Me.Label39)
         Me.Panel37.Name = "Panel37"
         Me.Panel37.Dock = DockStyle.Left
-        Me.Panel37.Width = 600
+        Me.Panel37.Width = 660
         'Panel52
         Me.Panel52.Controls.Add(Me.Label156)
         Me.Panel52.Name = "Panel52"

@@ -6,15 +6,16 @@ Public Class querytool
         Try
             Using con As New SqlCeConnection(System.Configuration.ConfigurationManager.ConnectionStrings("CONSTR").ConnectionString)
                 con.Open()
-                If TextBox1.Text.Trim.StartsWith("select", StringComparison.OrdinalIgnoreCase) Then
+                ' The tool only reads: one SELECT statement.
+                Dim query As String = TextBox1.Text.Trim.TrimEnd(";"c)
+                If query.StartsWith("select", StringComparison.OrdinalIgnoreCase) And Not query.Contains(";") Then
                     Dim dt As New DataTable
-                    Dim da As New SqlCeDataAdapter(TextBox1.Text, con)
+                    Dim da As New SqlCeDataAdapter(query, con)
                     da.Fill(dt)
                     DataGridView1.DataSource = dt
                     Label1.Text = dt.Rows.Count & " εγγραφές"
                 Else
-                    Dim com As New SqlCeCommand(TextBox1.Text, con)
-                    Label1.Text = com.ExecuteNonQuery() & " εγγραφές επηρεάστηκαν"
+                    MsgBox("Το εργαλείο εκτελεί μόνο ένα ερώτημα ανάγνωσης (SELECT)!", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου! ®")
                 End If
             End Using
         Catch ex As Exception

@@ -1,7 +1,8 @@
 ' Stands in for System.Data.SqlServerCe, the ADO.NET provider of Microsoft SQL Server Compact:
 ' the same classes, handing every statement on to SQLite through Mono.Data.Sqlite (native libsqlite3).
 ' SQL CE behaviour the program relies on is kept: newid(), getdate(), datepart(part, x), division by
-' zero as an error, foreign keys enforced, case-insensitive LIKE, |DataDirectory| in the Data Source.
+' zero as an error, foreign keys enforced, case-insensitive LIKE, |DataDirectory| in the Data Source,
+' a parameter whose value is Nothing refused.
 ' Results are read whole when a command runs, so a reader left open holds no lock on the file.
 Imports System.Data.Common
 Imports System.Globalization
@@ -118,7 +119,9 @@ Namespace System.Data.SqlServerCe
         Private Function Run(Of T)(work As Func(Of SqliteCommand, T)) As T
             Using c As New SqliteCommand(Rewrite(CommandText), CType(Connection, SqlCeConnection).Inner)
                 For Each p As SqlCeParameter In Parameters.List
-                    Dim v = If(p.Value, DBNull.Value)
+                    ' As in SQL CE, a parameter whose value is Nothing (not DBNull) is missing.
+                    If p.Value Is Nothing Then Throw New SqlCeException("A parameter is missing. [ Parameter ordinal = " & Parameters.List.IndexOf(p) + 1 & " ]", Nothing)
+                    Dim v = p.Value
                     If TypeOf v Is Decimal OrElse (p.Real AndAlso TypeOf v Is String) Then v = CDbl(v)
                     c.Parameters.AddWithValue("@" & p.ParameterName.TrimStart("@"c), v)
                 Next

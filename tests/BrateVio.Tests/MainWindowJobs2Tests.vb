@@ -244,6 +244,10 @@ Public Class MainWindowJobs2Tests
     <Fact>
     Public Sub BackupIsTakenToTheChosenFileAndRestoredFromIt()
         Dim kmn = Path.Combine(Dir, "copy.kmn")
+        ' A later start inside the trial, which has read the trial's user data.
+        Dim first = MainWindow.Open()
+        Ui.Run(Sub() first.Dispose())
+        Ui.Answer("No")
         Ui.Run(Sub()
                    Dim f = Open(10)
                    ' The trial disables both buttons (Form1.5.vb); activation enables them.

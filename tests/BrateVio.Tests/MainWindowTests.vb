@@ -57,7 +57,26 @@ Public Class MainWindowTests
                    Assert.Equal(10, f.TabControl1.SelectedIndex)
                    Assert.Equal(3, f.TabControl3.SelectedIndex)
                    Assert.False(f.Bottom_Options_Bar.Enabled)
+                   Assert.False(f.Label39.Enabled)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExpiredCopyThatRestoresABackupStartsLockedAgain()
+        Dim f = MainWindow.Open()
+        Dim kmn = Path.Combine(Dir, "trial.kmn")
+        File.Copy(Path.Combine(Dir, "food_cost_xl.sdf"), kmn)
+        Exec("update ops set install_date = @p0", Date.Now.AddDays(-3))
+        Ui.Answer("Yes")
+        f = Restart(f)
+        ' The start after the expiry finds no user data: Restore is enabled, and the restored copy's trial row is dropped.
+        f = Restart(f)
+        Assert.True(Ui.Run(Function() f.Button67.Enabled))
+        Ui.Answer("Yes", "Yes", kmn, "Yes")
+        Assert.Throws(Of Exception)(Sub() Ui.Run(Sub() Click(f.Button67)))
+        Assert.Equal(0L, Scalar("select count(*) from user_data"))
+        f = Restart(f)
+        Assert.False(Ui.Run(Function() f.Bottom_Options_Bar.Enabled))
     End Sub
 
     <Fact>

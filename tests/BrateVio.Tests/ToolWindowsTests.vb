@@ -116,8 +116,9 @@ Public Class ToolWindowsTests
     End Sub
 
     <Fact>
-    Public Sub QueryToolShowsSelectedRowsAndReportsRowsAffected()
-        Exec("insert into ingredient (code, title) values ('i1', 'αλάτι'), ('i2', 'πιπέρι')")
+    Public Sub QueryToolShowsSelectedRowsAndRefusesAnythingElse()
+        Exec("insert into ingredient (code, title, wastage) values ('i1', 'αλάτι', 1), ('i2', 'πιπέρι', 2)")
+        Ui.Answer("OK", "OK")
         Dim shown = Ui.Run(Function()
                                Dim f As New querytool
                                f.Show()
@@ -126,10 +127,13 @@ Public Class ToolWindowsTests
                                Dim titles = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
                                f.TextBox1.Text = "update ingredient set wastage = 5"
                                f.Button1.PerformClick()
+                               f.TextBox1.Text = "select 1; delete from ingredient"
+                               f.Button1.PerformClick()
                                Return String.Join(",", titles) & "|" & f.Label1.Text
                            End Function)
-        Assert.Equal("αλάτι,πιπέρι|2 εγγραφές επηρεάστηκαν", shown)
-        Assert.Equal(10.0, CDbl(Scalar("select sum(wastage) from ingredient")))
+        Assert.Equal("αλάτι,πιπέρι|2 εγγραφές", shown)
+        Assert.Equal(2, Ui.Seen.Where(Function(s) s.Contains("μόνο ένα ερώτημα ανάγνωσης")).Count())
+        Assert.Equal(3.0, CDbl(Scalar("select sum(wastage) from ingredient")))
     End Sub
 
     <Fact>
