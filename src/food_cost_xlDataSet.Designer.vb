@@ -64,7 +64,8 @@ Partial Public Class food_cost_xlDataSet
         "NUTR_Calories:f NUTR_Proteins:f NUTR_Hydrades:f NUTR_Fat:f"
 
     ' Mono's Binding ignores formattingEnabled:=True, so a NULL picture bound to PictureBox.Image throws (DBNull is
-    ' no Image); the DataView swallows that and the grids never hear of rows. As .NET formats it: no picture.
+    ' no Image), as does a NULL number or flag bound to a NumericUpDown or CheckBox; the DataView swallows that, and
+    ' the grids and the row's other bound controls never hear of it. As .NET formats it: no picture, 0, unticked.
     Shared Sub New()
         TypeDescriptor.AddAttributes(GetType(DBNull), New TypeConverterAttribute(GetType(DBNullConverter)))
     End Sub
@@ -93,12 +94,12 @@ Partial Public Class food_cost_xlDataSet
     End Function
 End Class
 
-' Converts DBNull to Nothing for reference types (to String as before: "").
+' Converts DBNull to Nothing (to String as before: ""; a value type takes its default).
 Public Class DBNullConverter
     Inherits TypeConverter
 
     Public Overrides Function CanConvertTo(context As ITypeDescriptorContext, destinationType As Type) As Boolean
-        Return Not destinationType.IsValueType
+        Return True
     End Function
 
     Public Overrides Function ConvertTo(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object, destinationType As Type) As Object
@@ -168,13 +169,25 @@ Namespace food_cost_xlDataSetTableAdapters
         Friend Function Save(t As DataTable, states As DataViewRowState) As Integer
             Dim rows = t.Select("", "", states)
             If rows.Length = 0 Then Return 0
+            Dim cols = Columns(t)
             If Adapter.DeleteCommand Is Nothing Then
-                Dim cols = Columns(t)
                 Adapter.InsertCommand = Command("INSERT INTO " & t.TableName & " (" & String.Join(", ", cols) & ") VALUES (@" & String.Join(", @", cols) & ")", cols)
-                Adapter.UpdateCommand = Command("UPDATE " & t.TableName & " SET " & String.Join(", ", cols.Select(Function(c) c & " = @" & c)) & " WHERE code = @Original_code", cols)
                 Adapter.DeleteCommand = Command("DELETE FROM " & t.TableName & " WHERE code = @Original_code", {})
             End If
-            Return Adapter.Update(rows)
+            Dim n = 0
+            For Each r In rows
+                If r.RowState = DataRowState.Modified Then
+                    ' Only the columns changed since the row was read are written: the forms store others by their own SQL.
+                    Dim changed = cols.Where(Function(c) Not r(c, DataRowVersion.Original).Equals(r(c))).ToArray()
+                    If changed.Length = 0 Then
+                        r.AcceptChanges()
+                        Continue For
+                    End If
+                    Adapter.UpdateCommand = Command("UPDATE " & t.TableName & " SET " & String.Join(", ", changed.Select(Function(c) c & " = @" & c)) & " WHERE code = @Original_code", changed)
+                End If
+                n += Adapter.Update({r})
+            Next
+            Return n
         End Function
 
         Private Function Command(sql As String, cols As String()) As SqlCeCommand

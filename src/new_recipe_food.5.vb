@@ -90,23 +90,24 @@ Partial Public Class new_recipe_food
         End If
 
         If verify_is_valid = False Then
-            ' Yes lets the form close without writing anything in this handler. No reopens the
-            ' editor after listing the missing fields.
+            ' Yes closes the form without saving: a new recipe's row, inserted on opening, is deleted
+            ' with its lines. No reopens the editor after listing the missing fields.
             If MsgBox("Η συνταγή σας έχει ελλειπή στοιχεία, θέλετε να γίνει έξοδος χωρίς αποθήκευση;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") <> MsgBoxResult.Yes Then
                 MsgBox("Πρέπει να συμπληρώσετε όλα τα υποχρεωτικά πεδία προτού αποθηκεύσετε τη συνταγή σας : " & vbNewLine & sb, MsgBoxStyle.OkOnly, "Κοστολόγιο με...Νου! ®")
                 e.Cancel = True
                 Exit Sub
             End If
-            Exit Sub
-        Else
-
-            If ComboBox3.SelectedIndex = -1 Or TextBox1.Text.Trim = "" And ListView1.Items.Count = 0 Then
-                com.CommandText = "Delete from recipe where code = @code"
+            If isedit = False Then
+                com.CommandText = "delete from recipe_ingredients where code_recipe = @code"
                 com.Parameters.Clear()
                 com.Parameters.AddWithValue("@code", new_id)
                 com.ExecuteNonQuery()
-                Exit Sub
+                com.CommandText = "delete from recipe_materials where code_recipe = @code"
+                com.ExecuteNonQuery()
+                com.CommandText = "Delete from recipe where code = @code"
+                com.ExecuteNonQuery()
             End If
+            Exit Sub
         End If
 
         ' New recipe. Answering No discards it, including the rows already written for it.

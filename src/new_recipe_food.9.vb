@@ -72,13 +72,8 @@ Partial Public Class new_recipe_food
         m.Show()
     End Sub
 
-    ''' <summary>Prints the recipe as stored, after writing the fields shown to its row.</summary>
+    ''' <summary>Prints the recipe as stored.</summary>
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
-        Try
-            RecipeBindingSource.EndEdit()
-            RecipeTableAdapter.Update(Food_cost_xlDataSet.recipe)
-        Catch ex As Exception
-        End Try
         Dim p As New recipe_printout
         p.selrec = new_id
         p.Show()
@@ -245,6 +240,7 @@ Partial Public Class new_recipe_food
     Private Sub figures_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PORTION_calc_costNumericUpDown.ValueChanged, NumericUpDown5.ValueChanged, NumericUpDown6.ValueChanged
         assign_gross_profit_val()
         Label20.Text = PORTION_calc_costNumericUpDown.Value & " " & cur
+        Label28.Text = Label20.Text
         Label21.Text = NumericUpDown5.Value & " %"
         Label23.Text = NumericUpDown6.Value & " " & cur
     End Sub

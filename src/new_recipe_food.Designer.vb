@@ -1012,6 +1012,7 @@ Partial Class new_recipe_food
         'PictureBox7
         '
         Me.PictureBox7.BackColor = System.Drawing.Color.Maroon
+        Me.PictureBox7.Enabled = False
         Me.PictureBox7.Image = CType(resources.GetObject("PictureBox7.Image"), System.Drawing.Image)
         Me.PictureBox7.Location = New System.Drawing.Point(153, 85)
         Me.PictureBox7.Name = "PictureBox7"
@@ -1021,6 +1022,7 @@ Partial Class new_recipe_food
         Me.PictureBox7.TabStop = False
         Me.ToolTip1.SetToolTip(Me.PictureBox7, "Αφαιρέστε τη φωτογραφία από τη συνταγή/υποσυνταγή σας και αντικαταστήστε τη με μι" & _
                 "α κενή.")
+        Me.PictureBox7.Visible = False
         '
         'Label28
         '

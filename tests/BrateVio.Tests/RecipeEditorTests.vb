@@ -96,6 +96,16 @@ Public Class RecipeEditorTests
     End Sub
 
     <Fact>
+    Public Sub AnOpenedRecipeShowsItsSavedFields()
+        Soup()
+        Exec("update recipe set Preparation = 'Βράζουμε', isSub = NULL, Profit_margin = NULL where code = 'r'")
+        Ui.Run(Sub()
+                   Dim f = OpenExisting("r")
+                   Assert.Equal({"Σούπα", "soups", "2", "Βράζουμε", "r"}, {f.TextBox1.Text, CStr(f.ComboBox3.SelectedValue), CStr(f.NumericUpDown3.Value), f.TextBox5.Text, f.Label16.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PriceAndMarginAreComputedAndALowOrZeroPriceIsQuestioned()
         Soup()
         Exec("insert into menu (code, title) values ('m', 'Μενού')")
@@ -175,6 +185,38 @@ Public Class RecipeEditorTests
                    Assert.False(f.Visible)
                End Sub)
         Assert.Equal({"Βελουτέ", 1.05}, Table("select title, PORTION_calc_cost from recipe where code = 'r'").Rows(0).ItemArray) ' (1.50 + 0.60) / 2
+    End Sub
+
+    <Fact>
+    Public Sub PictureChangePrintAndCloseKeepTheSavedFigures()
+        Soup()
+        Dim pic = PictureFile()
+        Ui.Run(Sub()
+                   Dim f = OpenExisting("r")
+                   AddLine(f, "oil", Ml, 100)
+                   f.Button4.PerformClick()
+                   Ui.Answer(pic)
+                   Link(f.LinkLabel1)
+                   f.TextBox1.Text = "Βελουτέ"
+                   f.Button3.PerformClick()
+                   Assert.Equal("Σούπα", Scalar("select title from recipe where code = 'r'"))
+                   f.TextBox1.Text = "Σούπα"
+                   f.Button9.PerformClick()
+               End Sub)
+        Assert.Equal({1.05, 700.0}, Table("select PORTION_calc_cost, total_grams from recipe where code = 'r'").Rows(0).ItemArray)
+        Assert.NotEqual(DBNull.Value, Scalar("select pic from recipe where code = 'r'"))
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithoutSavingANewRecipeDeletesItsRowAndLines()
+        Ui.Run(Sub()
+                   Dim f = OpenNew()
+                   AddLine(f, "pot", "0", 600)
+                   Ui.Answer("Yes")
+                   f.Button9.PerformClick()
+               End Sub)
+        Assert.True(Said("έξοδος χωρίς αποθήκευση"))
+        Assert.Equal(0L, Scalar("select count(*) from recipe") + Scalar("select count(*) from recipe_ingredients"))
     End Sub
 
     <Fact>
