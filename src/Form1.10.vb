@@ -74,7 +74,7 @@ Partial Public Class Form1
             com.Parameters.Clear()
         Catch ex As Exception
             ' Any lookup error leaves no supplier selected.
-            SupplierComboBox1.SelectedValue = Nothing
+            SupplierComboBox1.SelectedIndex = -1
         End Try
     End Sub
 End Class

@@ -3,11 +3,13 @@ Partial Public Class Form1
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         'Άνοιγμα συνταγής: the preview's recipe opens in the editor, as a double click on its title does
+        If DataRepeater2.CurrentItem Is Nothing Then Exit Sub
         LinkLabel14_DoubleClick(sender, e)
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         'Εκτύπωση συνταγής
+        If DataRepeater2.CurrentItem Is Nothing Then Exit Sub
         Dim obj As New recipe_printout
         obj.selrec = CodeLabel1.Text
         obj.Show()

@@ -27,6 +27,12 @@ Partial Public Class Form1
         e_w.Show()
     End Sub
 
+    ' The photo gallery page, refilled as its own refresh picture does.
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+        TabControl1.SelectedIndex = 12
+        PictureBox47_Click(sender, e)
+    End Sub
+
     ' Food guide: the search links act on the entry's title, as LinkLabel31-34 do for a recipe.
     Private Sub DataRepeater12_CurrentItemIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataRepeater12.CurrentItemIndexChanged
 

@@ -39,9 +39,8 @@ Partial Public Class Form1
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
         Try
-            ' If the dialog is cancelled, FileName keeps its old value. An empty name makes
-            ' FromFile throw, and the picture stays as it was.
-            OpenFileDialog1.ShowDialog()
+            ' Cancel leaves the picture as it was.
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             PictureBox25.Image = Image.FromFile(OpenFileDialog1.FileName)
             PictureBox25.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
@@ -258,7 +257,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel13_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
         Try
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             LogoPictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
             LogoPictureBox1.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
@@ -540,7 +539,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel26_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
         Try
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             PictureBox154.Image = Image.FromFile(OpenFileDialog1.FileName)
             PictureBox154.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
@@ -554,6 +553,7 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         Me.Validate()
+        Me.FoodguideBindingSource.EndEdit()
         Me.Food_guideTableAdapter.Update(Me.Food_cost_xlDataSet.food_guide)
         Me.Food_guideTableAdapter.Fill(Me.Food_cost_xlDataSet.food_guide)
     End Sub

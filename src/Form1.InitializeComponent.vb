@@ -1017,7 +1017,7 @@ Partial Public Class Form1
         Me.Clock_Label.Padding = New Padding(0, 6, 8, 0)
         Me.Clock_Label.Cursor = Cursors.Hand
         'Label39
-        Me.Label39.Location = New Point(600, 6)
+        Me.Label39.Location = New Point(700, 6)
         Me.Label39.Size = New Size(60, 62)
         Me.Label39.Name = "Label39"
         Me.Label39.Text = "Αρχική"
@@ -1084,6 +1084,7 @@ Partial Public Class Form1
         Me.Label126.Location = New Point(610, 6)
         Me.Label126.Size = New Size(330, 16)
         Me.Label126.Name = "Label126"
+        Me.Label126.Text = "Ενεργοποιήστε τώρα!"
         Me.Label126.ForeColor = Color.Red
         Me.Label126.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
         Me.Label126.Visible = False
@@ -1122,7 +1123,7 @@ Partial Public Class Form1
         Me.Panel37.Controls.Add(Me.Label39)
         Me.Panel37.Name = "Panel37"
         Me.Panel37.Dock = DockStyle.Left
-        Me.Panel37.Width = 660
+        Me.Panel37.Width = 760
         'Panel52
         Me.Panel52.Controls.Add(Me.Label156)
         Me.Panel52.Name = "Panel52"
@@ -4527,7 +4528,6 @@ Partial Public Class Form1
         Me.Label148.Name = "Label148"
         Me.Label148.Text = ""
         Me.Label148.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Panel29.Controls.Add(Me.Label148)
         Me.LinkLabel35.Location = New System.Drawing.Point(8, 6)
         Me.LinkLabel35.Size = New System.Drawing.Size(245, 18)
         Me.LinkLabel35.Name = "LinkLabel35"
@@ -4553,6 +4553,7 @@ Partial Public Class Form1
         Me.LinkLabel42.Name = "LinkLabel42"
         Me.LinkLabel42.Text = "I cook Greek (icookgreek.com)"
         Me.Panel29.Controls.Add(Me.LinkLabel42)
+        Me.Panel29.Controls.Add(Me.Label148)
         Me.FlowLayoutPanel1.Size = New System.Drawing.Size(1272, 44)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top
@@ -4910,12 +4911,12 @@ Partial Public Class Form1
         Me.Label112.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label112.ForeColor = System.Drawing.Color.Blue
         Me.Panel56.Controls.Add(Me.Label112)
-        Me.Button53.Location = New System.Drawing.Point(0, 60)
-        Me.Button53.Size = New System.Drawing.Size(80, 28)
+        Me.Button53.Location = New System.Drawing.Point(604, 20)
+        Me.Button53.Size = New System.Drawing.Size(90, 30)
         Me.Button53.Name = "Button53"
-        Me.Button53.Text = ""
-        Me.Button53.Visible = False
-        Me.Panel56.Controls.Add(Me.Button53)
+        Me.Button53.Text = "Φωτογραφίες"
+        Me.Button53.BackColor = System.Drawing.Color.Khaki
+        Me.Panel37.Controls.Add(Me.Button53)
         Me.Panel55.Size = New System.Drawing.Size(1272, 44)
         Me.Panel55.Name = "Panel55"
         Me.Panel55.Dock = System.Windows.Forms.DockStyle.Top

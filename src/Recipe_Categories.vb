@@ -149,4 +149,9 @@ Public Class Recipe_Categories
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
+
+    ' Mono's navigator sets its buttons after the handlers above: Delete stays off on the built-in category.
+    Private Sub BindingNavigatorDeleteItem_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.EnabledChanged
+        If Label1.Text = "87ae578d-3436-4b87-bb9a-ee4e1ac35341" Then BindingNavigatorDeleteItem.Enabled = False
+    End Sub
 End Class

@@ -23,9 +23,8 @@ Public Class menu_engineering_rep
 
         ' Only the first row is read for the two thresholds: column 3 becomes the horizontal line
         ' (y) and column 4 the vertical line (x). Rows(0) throws if the report has no rows.
-        ' Converting to Long rounds to a whole number, so 3.6 becomes 4.
-        Dim overall_item_sales As Long = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
-        Dim overall_average_contribution As Long
+        Dim overall_item_sales As Double = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
+        Dim overall_average_contribution As Double
         overall_average_contribution = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
 
         'Setup the GraphPane
@@ -66,7 +65,6 @@ Public Class menu_engineering_rep
             curve3 = .AddCurve("", pointList2, Color.DarkGreen)
 
             ' Sales
-            ' This is the long parameter, for larger numbers
             overall_item_sales = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
             overall_average_contribution = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
 
@@ -425,9 +423,8 @@ Public Class menu_engineering_rep
             com.ExecuteNonQuery()
 
             ' Popularity threshold per the 70% rule: each dish is expected to reach 70% of an
-            ' equal share of sales. Both operands are integer literals, so the division drops the
-            ' fraction: 4 dishes store 17, not 17.5, and 3 dishes store 23.
-            com.CommandText = "update mer_store_table set popular_sold = 70 / " & ListView1.Items.Count & " where mer_id = '" & repguid & "'"
+            ' equal share of sales: 4 dishes store 17.5, 3 dishes 23.33.
+            com.CommandText = "update mer_store_table set popular_sold = 70.0 / " & ListView1.Items.Count & " where mer_id = '" & repguid & "'"
             com.ExecuteNonQuery()
 
             com.CommandText = "update mer_store_table set popularity_performace = actual_sold - popular_sold where mer_id = '" + repguid + "'"

@@ -53,9 +53,9 @@ Module recipe_update_OOTB
             End If
 
 
-            ' Commas become dots so the SQL literal parses. E.g. 12 over 4 portions plus 0.5 extra
-            ' gives 3.5.
-            com.CommandText = "update recipe set portion_calc_cost = (" & rec_cost.ToString.Replace(",", ".") & "/portions) + PORTION_extra_cost where code = '" & recid & "'"
+            ' Commas become dots so the SQL literal parses; times 1.0 keeps a whole total from an
+            ' integer division. E.g. 12 over 4 portions plus 0.5 extra gives 3.5, 2 over 4 gives 0.5.
+            com.CommandText = "update recipe set portion_calc_cost = (" & rec_cost.ToString.Replace(",", ".") & " * 1.0 /portions) + PORTION_extra_cost where code = '" & recid & "'"
             com.ExecuteNonQuery()
             com.CommandText = "update recipe set profit_margin = ((sell_price - portion_calc_cost) / sell_price ) * 100 where code = '" & recid & "'"
 

@@ -1,5 +1,7 @@
 ' Stands in for Microsoft.VisualBasic.PowerPacks (Visual Basic Power Packs): DataRepeater and its helper types.
-' Lists every row of the BindingSource its template's controls are bound to and shows the template for the current row.
+' Lists every row of the BindingSource its template's controls are bound to and shows the template for the current row
+' (no template and no current item when there are no rows). A move of the current row while the list is being refilled
+' is reported once the program's own handler has finished, unless that handler has chosen a row itself.
 Imports System.ComponentModel
 
 Namespace Microsoft.VisualBasic.PowerPacks
@@ -22,6 +24,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Private ReadOnly list As New ListBox With {.Dock = DockStyle.Fill, .IntegralHeight = False}
         Private bs As BindingSource
         Private lastCount As Integer
+        Private movedInRefill As Boolean
 
         Public Sub New()
             ' Mono's ListBox with no room for a line scrolls past its last line and fails selecting it.
@@ -33,7 +36,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public ReadOnly Property CurrentItem As DataRepeaterItem
             Get
-                Return ItemTemplate
+                Return If(ItemCount = 0, Nothing, ItemTemplate)
             End Get
         End Property
 
@@ -64,7 +67,13 @@ Namespace Microsoft.VisualBasic.PowerPacks
                                                        For Each b As Binding In bs.CurrencyManager.Bindings ' Mono updates them after this event
                                                            b.ReadValue()
                                                        Next
-                                                       RaiseEvent CurrentItemIndexChanged(Me, EventArgs.Empty)
+                                                       ' The lines lag the rows while the list changes (they follow in OnListChanged).
+                                                       movedInRefill = bs.Count <> list.Items.Count AndAlso IsHandleCreated
+                                                       If movedInRefill Then
+                                                           BeginInvoke(New MethodInvoker(AddressOf ReportRefillMove))
+                                                       Else
+                                                           RaiseEvent CurrentItemIndexChanged(Me, EventArgs.Empty)
+                                                       End If
                                                    End Sub
                     lastCount = bs.Count
                     Fill()
@@ -95,7 +104,15 @@ Namespace Microsoft.VisualBasic.PowerPacks
                                      Select Convert.ToString(p.GetValue(bs(i))))
         End Function
 
+        Private Sub ReportRefillMove()
+            If movedInRefill Then
+                movedInRefill = False
+                RaiseEvent CurrentItemIndexChanged(Me, EventArgs.Empty)
+            End If
+        End Sub
+
         Private Sub Fill()
+            ItemTemplate.Visible = bs.Count > 0
             list.BeginUpdate()
             list.Items.Clear()
             For i = 0 To bs.Count - 1
@@ -112,6 +129,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             Dim n = list.Items.Count, i = e.NewIndex, t = e.ListChangedType
+            ItemTemplate.Visible = bs.Count > 0
             If t = ListChangedType.ItemAdded AndAlso n = bs.Count - 1 AndAlso i >= 0 AndAlso i <= n Then
                 list.Items.Insert(i, Line(i))
             ElseIf t = ListChangedType.ItemDeleted AndAlso n = bs.Count + 1 AndAlso i >= 0 AndAlso i < n Then

@@ -79,21 +79,18 @@ Public Class EditorTests
     <Fact>
     Public Sub SubRecipeCategoryCannotBeDeletedAndComesBackOnClosing()
         Exec("insert into recipe_category (code, title) values ('soups', 'Σούπες')")
-        Exec("delete from recipe_category where code = @p0", SubRecipes)
         Ui.Run(Sub()
                    Dim f As New Recipe_Categories
                    f.Show()
+                   Assert.False(f.BindingNavigatorDeleteItem.Enabled) ' the built-in category is the first row
+                   MoveTo(f, "soups")
+                   Assert.True(f.BindingNavigatorDeleteItem.Enabled)
+                   MoveTo(f, SubRecipes)
+                   Assert.False(f.BindingNavigatorDeleteItem.Enabled)
+                   Exec("delete from recipe_category where code = @p0", SubRecipes)
                    f.Close()
                End Sub)
         Assert.Equal("ι. Υποσυνταγές", Scalar("select title from recipe_category where code = @p0", SubRecipes))
-        Ui.Run(Sub()
-                   Dim f As New Recipe_Categories
-                   f.Show()
-                   MoveTo(f, SubRecipes)
-                   Assert.False(f.BindingNavigatorDeleteItem.Enabled)
-                   MoveTo(f, "soups")
-                   Assert.True(f.BindingNavigatorDeleteItem.Enabled)
-               End Sub)
     End Sub
 
     ' Recipe_Categories saves the picture at once; the other two with their Save button.

@@ -155,6 +155,28 @@ Public Class MainWindowJobs1Tests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyCategoryHasNoRecipeToOpenOrPrint()
+        Go(f.PictureBox12, Sub()
+                               f.DataRepeater1.CurrentItemIndex = 1
+                               f.DataRepeater1.CurrentItemIndex = 0 ' the built-in sub-recipes category, empty here
+                               f.Button10.PerformClick()
+                               f.Button11.PerformClick()
+                               Assert.Empty(Application.OpenForms.OfType(Of new_recipe_food))
+                               Assert.Empty(Application.OpenForms.OfType(Of recipe_printout))
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshKeepsTheChosenRecipeCategory()
+        Go(f.PictureBox12, Sub()
+                               f.DataRepeater1.CurrentItemIndex = 1
+                               Raise(f.PictureBox45)
+                               Assert.Equal("Σαλάτες", f.Label34.Text)
+                               Assert.Equal(2, f.DataRepeater2.ItemCount)
+                           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CopyingARecipeCopiesItsIngredientAndConsumableLines()
         Ui.Answer("Yes")
         Go(f.PictureBox12, Sub()
@@ -354,6 +376,11 @@ Public Class MainWindowJobs1Tests
                                f.DataRepeater4.CurrentItemIndex = 1
                                f.DataRepeater5.CurrentItemIndex = 1
                                f.Button63.PerformClick()
+                               Assert.Equal({"Χαρτοπετσέτα"}, f.MaterialBindingSource.Cast(Of DataRowView).Select(Function(r) r("title")))
+                               Application.DoEvents()
+                               Assert.Equal(Aquablu, f.SupplierComboBox1.SelectedValue) ' the details follow the refilled list
+                               f.DataRepeater4.CurrentItemIndex = 0
+                               Assert.Equal("Κουτί", f.TitleTextBox1.Text)
                            End Sub)
         Assert.Equal(1, Ui.Seen.Count)
         Assert.Contains("Το αναλώσιμο δεν μπορεί να διαγραφεί", Ui.Seen(0))

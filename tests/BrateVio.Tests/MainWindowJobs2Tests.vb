@@ -151,6 +151,7 @@ Public Class MainWindowJobs2Tests
                    f.Button50.PerformClick()
                    f.FoodguideBindingSource.Position = f.FoodguideBindingSource.Find("code", "g2") Xor 1
                    Assert.Equal(" - Νέο στοιχείο Food Guide", f.TextBox21.Text)
+                   CType(f.FoodguideBindingSource.Current, System.ComponentModel.IEditableObject).BeginEdit() ' as keys typed into a bound box do
                    Type(f.TextBox21, "", f.TextBox22)
                    Assert.False(f.LinkLabel27.Enabled)
                    Type(f.TextBox21, "Φέτα", f.TextBox22)
@@ -158,6 +159,7 @@ Public Class MainWindowJobs2Tests
                    Ui.Answer(pic)
                    Click(f.LinkLabel26)
                    f.Button49.PerformClick()
+                   Assert.Equal(1L, Scalar("select count(*) from food_guide where title = 'Φέτα' and pic is not null"))
                    f.TextBox23.Text = "Φέτ"
                    f.Button51.PerformClick()
                    Assert.Equal(1, f.DataRepeater12.ItemCount)
@@ -169,14 +171,33 @@ Public Class MainWindowJobs2Tests
     End Sub
 
     <Fact>
-    Public Sub GalleryRefreshShowsTheRecipePhotosByCategory()
+    Public Sub CancelInAPictureDialogLeavesThePictureAsItWas()
+        Exec("insert into contact (code, first_name) values ('c', 'Νίκος')")
+        Exec("insert into food_guide (code, title) values ('g', 'Ελιές')")
+        Dim pic = PictureFile()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.OpenFileDialog1.FileName = pic ' an earlier pick
+                   For Each p In {(6, f.LinkLabel15, f.PictureBox25), (5, f.LinkLabel13, f.LogoPictureBox1), (9, f.LinkLabel26, f.PictureBox154)}
+                       f.TabControl1.SelectedIndex = p.Item1
+                       Dim before = p.Item3.Image
+                       Ui.Answer("Cancel")
+                       Click(p.Item2)
+                       Assert.Same(before, p.Item3.Image)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GalleryOpensWithTheRecipePhotosByCategory()
         Dim pic = File.ReadAllBytes(PictureFile())
         Exec("insert into recipe_category (code, title) values ('rc', 'Σαλάτες')")
         Ui.Run(Sub()
-                   Dim f = Open(12)
+                   Dim f = Open()
                    Exec("insert into recipe (code, category, title, Pic) values ('r1', 'rc', 'Χωριάτικη', @p0)", pic)
                    Exec("insert into recipe (code, title, Pic) values ('r2', 'Μουσακάς', @p0)", pic)
-                   Click(f.PictureBox47)
+                   Click(f.Button53) ' the gallery's opener in the bar
+                   Assert.Equal(12, f.TabControl1.SelectedIndex)
                    Click(f.LinkLabel38)
                    Assert.Equal(2, f.DataRepeater13.ItemCount)
                    f.PHOTOCATS_Binding_Source.Position = f.PHOTOCATS_Binding_Source.Find("code", "rc")
@@ -321,6 +342,16 @@ Public Class MainWindowJobs2Tests
                    Assert.Equal({"B-17", "n@example.com"}, {c.contact_boxcode.Text, c.TextBox1.Text})
                    Assert.Contains("Νίκος Ζ.", c.TextBox2.Text)
                    Assert.Contains(f.web_machine_code.Text, c.TextBox2.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InternetLinksAreNotCovered()
+        Ui.Run(Sub()
+                   Dim f = Open(10)
+                   For Each l In {f.LinkLabel35, f.LinkLabel36}
+                       Assert.Same(l, f.Panel29.GetChildAtPoint(New Point(l.Left + 5, l.Top + 5)))
+                   Next
                End Sub)
     End Sub
 

@@ -57,7 +57,9 @@ Public Class MainWindowTests
                    Assert.Equal(10, f.TabControl1.SelectedIndex)
                    Assert.Equal(3, f.TabControl3.SelectedIndex)
                    Assert.False(f.Bottom_Options_Bar.Enabled)
-                   Assert.False(f.Label39.Enabled)
+                   Assert.False(f.Label39.Enabled OrElse f.Button53.Enabled)
+                   Assert.Equal("Ενεργοποιήστε τώρα!", f.Label126.Text)
+                   Assert.True(f.Label126.Visible)
                End Sub)
     End Sub
 

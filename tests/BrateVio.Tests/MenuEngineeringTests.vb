@@ -4,11 +4,11 @@ Imports System.Reflection
 Public Class MenuEngineeringTests
     Inherits DbTest
 
-    ' Four dishes at 10 € each; cost 2, 8, 3, 7 → contributions 8, 2, 7, 3 (average 5); the popularity line is 70 / 4 = 17 %.
+    ' Four dishes at 10 € each; cost 5, 6.7, 6.9, 6.1 → contributions 5, 3.3, 3.1, 3.9 (average 3.825); the popularity line is 70 / 4 = 17.5 %.
     Sub New()
         Exec("insert into menu (code, title) values ('m', 'Χειμερινό')")
         Exec("insert into menu_segment (code, title) values ('s', 'Κυρίως')")
-        Exec("insert into recipe (code, title, sell_price, PORTION_calc_cost) values ('a', 'Αρνί', 10, 2), ('b', 'Βακαλάος', 10, 8), ('c', 'Γεμιστά', 10, 3), ('d', 'Ντολμάδες', 10, 7)")
+        Exec("insert into recipe (code, title, sell_price, PORTION_calc_cost) values ('a', 'Αρνί', 10, 5), ('b', 'Βακαλάος', 10, 6.7), ('c', 'Γεμιστά', 10, 6.9), ('d', 'Ντολμάδες', 10, 6.1)")
         Exec("insert into menu_recipes (code, code_menu, code_recipe, code_segment) values ('1', 'm', 'a', 's'), ('2', 'm', 'b', 's'), ('3', 'm', 'c', 's'), ('4', 'm', 'd', 's')")
     End Sub
 
@@ -35,16 +35,16 @@ Public Class MenuEngineeringTests
         Dim classes = Ui.Run(Function()
                                  Dim f = Open()
                                  f.Button1.PerformClick()
-                                 EnterSales(f, New Dictionary(Of String, String) From {{"a", "50"}, {"b", "30"}, {"c", "10"}, {"d", "10"}})
+                                 EnterSales(f, New Dictionary(Of String, String) From {{"a", "450"}, {"b", "210"}, {"c", "172"}, {"d", "168"}})
                                  f.Button2.PerformClick()
                                  Ui.Answer(jpg)
                                  f.GetType().GetMethod("LinkLabel1_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
                                  Return f.ListView2.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.SubItems(1).Text, Function(i) i.SubItems(2).Text)
                              End Function)
-        Assert.Equal("STAR", classes("Αρνί"))        ' 50 %, 8 €
-        Assert.Equal("HORSE", classes("Βακαλάος"))   ' 30 %, 2 €
-        Assert.Equal("PUZZLE", classes("Γεμιστά"))   ' 10 %, 7 €
-        Assert.Equal("DOG", classes("Ντολμάδες"))    ' 10 %, 3 €
+        Assert.Equal("STAR", classes("Αρνί"))        ' 45 %, 5 €
+        Assert.Equal("HORSE", classes("Βακαλάος"))   ' 21 %, 3.3 €
+        Assert.Equal("DOG", classes("Γεμιστά"))      ' 17.2 %, 3.1 €
+        Assert.Equal("PUZZLE", classes("Ντολμάδες")) ' 16.8 %, 3.9 €
         Assert.True(New FileInfo(jpg).Length > 0)
     End Sub
 
