@@ -42,12 +42,12 @@ CREATE TABLE measurement_unit (
 
 CREATE TABLE supplier (
     code        TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
-    category    TEXT COLLATE NOCASE,                          -- -> supplier_category.code (not enforced, §3.2)
+    category    TEXT COLLATE NOCASE,                          -- -> supplier_category.code (not enforced)
     title       TEXT COLLATE NOCASE,
     descr       TEXT,
-    address     TEXT,                                         -- name guessed (ctl AddressTextBox)
-    phone       TEXT,                                         -- name guessed (ctl PhoneTextBox)
-    email       TEXT,                                         -- name guessed (ctl EMailTextBox)
+    address     TEXT,
+    phone       TEXT,
+    email       TEXT,
     website     TEXT,
     logo        BLOB
 );
@@ -102,7 +102,7 @@ CREATE TABLE material (
     descr       TEXT,
     unit_cost   REAL,
     supplier    TEXT COLLATE NOCASE,                          -- -> supplier.code (not enforced)
-    pic         BLOB                                          -- guess (ctl PicPictureBox4/5)
+    pic         BLOB
 );
 
 CREATE TABLE recipe_ingredients (
@@ -130,10 +130,10 @@ CREATE INDEX ix_recipe_materials_material ON recipe_materials(code_material);
 
 CREATE TABLE menu (                    -- column order matters: title must be column index 2 (menu_engineering_rep.vb:258)
     code        TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
-    descr       TEXT,                  -- guess (ctl TextBox12/13)
+    descr       TEXT,
     title       TEXT COLLATE NOCASE,
-    notes       TEXT,                  -- guess
-    pic         BLOB                   -- guess (ctl PictureBox37)
+    notes       TEXT,
+    pic         BLOB
 );
 
 CREATE TABLE menu_segment (            -- order as in  SELECT [code],[title],[pic],[description]  (menu_engineering_rep.vb:646)
@@ -160,34 +160,34 @@ CREATE TABLE contact (
     phone      TEXT,
     mobile     TEXT,
     email      TEXT,
-    address    TEXT,                   -- guess
+    address    TEXT,
     descr      TEXT,
-    birthday   DATETIME,               -- guess (ctl DateTimePicker1)
-    nday_day   INTEGER,                -- guess (ctl nday_day)
-    nday_month INTEGER,                -- guess (ctl nday_month)
-    pic        BLOB                    -- guess (ctl PictureBox25)
+    birthday   DATETIME,
+    nday_day   INTEGER,
+    nday_month INTEGER,
+    pic        BLOB
 );
 
 CREATE TABLE notebook (                -- exactly 3 columns, this order (Form1.7.vb:354 inserts without column list)
     code      TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
-    note_date DATETIME,                -- name free (guess)
-    note_text TEXT                     -- name free (guess)
+    note_date DATETIME,
+    note_text TEXT
 );
 
 CREATE TABLE article (
     code      TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
-    title     TEXT COLLATE NOCASE,     -- guess
-    descr     TEXT,                    -- guess
-    url       TEXT,                    -- guess (Label87 / TextBox17 are opened as URLs)
+    title     TEXT COLLATE NOCASE,
+    descr     TEXT,
+    url       TEXT,
     dateadded DATETIME
 );
 
 CREATE TABLE food_guide (
     code      TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
     title     TEXT COLLATE NOCASE,
-    descr     TEXT,                    -- guess (ctl TextBox21/22)
-    source    TEXT,                    -- guess
-    pic       BLOB,                    -- guess (ctl PictureBox154)
+    descr     TEXT,
+    source    TEXT,
+    pic       BLOB,
     crdate    DATETIME
 );
 
@@ -195,7 +195,7 @@ CREATE TABLE user_data (               -- exactly 4 columns, this order (inserts
     code            TEXT COLLATE NOCASE,
     boxcode         TEXT COLLATE NOCASE,
     fullcode        TEXT,
-    activation_date DATETIME           -- name free (guess)
+    activation_date DATETIME
 );
 
 CREATE TABLE ops (                     -- as created by Form1.5.vb:125-128 (defaults dropped: inserts always give both values)
@@ -224,11 +224,11 @@ CREATE INDEX ix_mer_store_mer_id ON MER_Store_Table(mer_id);
 -- Rows the code relies on: sub-recipe category/unit ('0'), the fixed category codes it writes, a few units.
 INSERT INTO ingredient_category (code, title) VALUES ('0', 'Υποσυνταγές');
 INSERT INTO recipe_category (code, title) VALUES ('87ae578d-3436-4b87-bb9a-ee4e1ac35341', 'ι. Υποσυνταγές');
-INSERT INTO measurement_unit (code, title, gr_val) VALUES ('0', 'γραμμάρια', 1);            -- GUESS title; gr_val 1 is required
-INSERT INTO supplier_category (code, title) VALUES ('87081e39-ff7e-4bad-b308-f7bb3d0e4232', 'Γενικοί προμηθευτές');  -- GUESS title
-INSERT INTO supplier (code, category, title) VALUES ('0', '87081e39-ff7e-4bad-b308-f7bb3d0e4232', '-');            -- GUESS: "no supplier"
-INSERT INTO supplier (code, category, title) VALUES ('717de520-1346-46a8-a7aa-0bc975395e1b', '87081e39-ff7e-4bad-b308-f7bb3d0e4232', 'Aquablu');  -- optional, GUESS title
--- optional starter units (GUESS; fresh codes, never reuse the 12 codes deleted at Form1.5.vb:637-715):
+INSERT INTO measurement_unit (code, title, gr_val) VALUES ('0', 'γραμμάρια', 1);            -- gr_val 1 is required
+INSERT INTO supplier_category (code, title) VALUES ('87081e39-ff7e-4bad-b308-f7bb3d0e4232', 'Γενικοί προμηθευτές');
+INSERT INTO supplier (code, category, title) VALUES ('0', '87081e39-ff7e-4bad-b308-f7bb3d0e4232', '-');            -- "no supplier"
+INSERT INTO supplier (code, category, title) VALUES ('717de520-1346-46a8-a7aa-0bc975395e1b', '87081e39-ff7e-4bad-b308-f7bb3d0e4232', 'Aquablu');
+-- starter units (fresh codes, never reuse the 12 codes deleted at Form1.5.vb:637-715):
 INSERT INTO measurement_unit (code, title, gr_val) VALUES ('a0e78917-eb8e-41f0-8f5c-b9ed97e72461', 'κιλά', 1000);
 INSERT INTO measurement_unit (code, title, gr_val) VALUES ('6ca6dc63-68d3-46a7-a4b2-9b7cf2f87192', 'ml', 1);
 INSERT INTO measurement_unit (code, title, gr_val) VALUES ('1bc4ac53-f27b-42ee-a1e1-870190fe8726', 'λίτρα', 1000);

@@ -199,14 +199,16 @@ Public Class MainWindowJobs1Tests
     End Sub
 
     <Fact>
-    Public Sub WebSearchOpensTheBrowserWithTheRecipeTitle()
-        ' Mono here cannot start a browser: the call itself is what is seen.
+    Public Sub WebSearchLinkHandsTheShellAnAddressForTheChosenRecipe()
+        ' Mono here cannot start a browser, nor tell which address it was given: the link's own call to the shell is what is seen.
         Dim failure = Assert.ThrowsAny(Of Exception)(Sub() Go(f.PictureBox12, Sub()
                                                                                    f.DataRepeater1.CurrentItemIndex = 1
                                                                                    Assert.Equal("Χωριάτικη", f.TitleLabel4.Text)
                                                                                    Raise(f.LinkLabel34)
                                                                                End Sub))
-        Assert.IsType(Of ComponentModel.Win32Exception)(failure.GetBaseException())
+        Dim shell = Assert.IsType(Of ComponentModel.Win32Exception)(failure.GetBaseException())
+        Assert.Contains("Process.Start", shell.StackTrace)
+        Assert.Contains("LinkLabel34_Click", shell.StackTrace)
     End Sub
 
     ' ---- ingredients
