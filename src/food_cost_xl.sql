@@ -83,7 +83,7 @@ CREATE TABLE ingredient (
     fccode        TEXT,
     descr         TEXT,
     unit_cost     REAL,
-    wastage       REAL,
+    wastage       REAL CHECK (typeof(wastage) <> 'text'),       -- a word is refused as SQL CE refuses it; '12.5' is stored as 12.5
     cost_val_in   REAL,
     cost_in       TEXT COLLATE NOCASE,                        -- -> measurement_unit.code (not enforced)
     supplier      TEXT COLLATE NOCASE,                        -- -> supplier.code, '0' = none (not enforced)

@@ -285,6 +285,28 @@ Public Class MainWindowJobs1Tests
     End Sub
 
     <Fact>
+    Public Sub AWordTypedAsWastageIsRefusedAndADecimalCommaStoredAsANumber()
+        Dim before = Scalar("select wastage from ingredient where code = 'i1'")
+        Go(f.PictureBox13, Sub()
+                               f.ComboBox1.SelectedValue = "ic1"
+                               Enter(f.WastageTextBox, "δέκα")
+                               f.Button12.Focus()
+                               f.Button12.PerformClick()
+                               Raise(f.PictureBox35)
+                               Assert.Equal(3, f.Food_cost_xlDataSet.ingredient.Rows.Count)
+                           End Sub)
+        Assert.False(Said("Οι αλλαγές στα συστατικά σας έγιναν επιτυχώς!"))
+        Assert.Equal(before, Scalar("select wastage from ingredient where code = 'i1'"))
+        Go(f.PictureBox13, Sub()
+                               f.ComboBox1.SelectedValue = "ic1"
+                               Enter(f.WastageTextBox, "12,5")
+                               f.Button12.Focus()
+                               f.Button12.PerformClick()
+                           End Sub)
+        Assert.Equal(12.5, Scalar("select wastage from ingredient where code = 'i1'"))
+    End Sub
+
+    <Fact>
     Public Sub IngredientPictureIsChangedAndCleared()
         Ui.Answer(PictureFile(), "OK", "Yes")
         Go(f.PictureBox13, Sub()
