@@ -294,10 +294,8 @@ Public Class MainWindowJobs1Tests
                                f.Button12.PerformClick()
                                Raise(f.PictureBox35)
                                Assert.Equal(3, f.Food_cost_xlDataSet.ingredient.Rows.Count)
-                           End Sub)
-        Assert.False(Said("Οι αλλαγές στα συστατικά σας έγιναν επιτυχώς!"))
-        Assert.Equal(before, Scalar("select wastage from ingredient where code = 'i1'"))
-        Go(f.PictureBox13, Sub()
+                               Assert.False(Said("Οι αλλαγές στα συστατικά σας έγιναν επιτυχώς!"))
+                               Assert.Equal(before, Scalar("select wastage from ingredient where code = 'i1'"))
                                f.ComboBox1.SelectedValue = "ic1"
                                Enter(f.WastageTextBox, "12,5")
                                f.Button12.Focus()
