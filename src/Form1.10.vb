@@ -21,8 +21,8 @@ Partial Public Class Form1
                 Dim str1 As String = ""
                 While (dr.Read())
                     str1 = " - " & str1 & vbNewLine & dr.GetString(0).ToString()
-                    dr.NextResult()
                 End While
+                dr.Close()
                 ' Every row read adds " - ", so str1 is never blank once a recipe matches, even
                 ' one with an empty title, and deletion stays blocked.
                 If str1.Trim = "" Then
@@ -50,7 +50,7 @@ Partial Public Class Form1
                     MsgBox("Το συστατικό συμμετέχει σε συνταγές και πρέπει πρώτα να το αφαιρέσετε από εκεί : " & vbNewLine & vbNewLine & str1, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
                 End If
             Catch ex As Exception
-
+                MsgBox("Πρόβλημα με την αφαίρεση του συστατικού! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
             End Try
         End If
 

@@ -98,7 +98,8 @@ Partial Public Class Form1
         flength = file.Length
         fs = New System.IO.FileStream(spath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
         binreader = New System.IO.BinaryReader(fs)
-        Return binreader.ReadBytes(Integer.Parse(flength))
+        readfile = binreader.ReadBytes(Integer.Parse(flength))
+        binreader.Close()
     End Function
 
     Function authenticate()
@@ -246,7 +247,7 @@ Partial Public Class Form1
             mcom.Parameters.Add(p_Pic)
 
 
-            mcom.CommandText = "insert into recipe (code,category,title,FCCode,isSub,Descr,Preparation,Portions,Profit_Margin,PORTION_Extra_Cost,PORTION_Calc_Cost,PORTION_Calories,PORTION_Proteins,PORTION_hydrades,PORTION_FAT,Video_url,Sell_price,FCCode2,total_grams,Pic) values (@code,@category,@title,@FCCode,@isSub,@Descr,@Preparation,@Portions,@Profit_Margin,@PORTION_Extra_Cost,@PORTION_Calc_Cost,@PORTION_Calories,@PORTION_Proteins,@PORTION_hydrades,@PORTION_FAT,@Video_url,@Sell_price,@FCCode2,@total_grams,@Pic)"
+            mcom.CommandText = "insert into recipe (code,category,title,FCCode,isSub,Descr,crDate,Preparation,Portions,Profit_Margin,PORTION_Extra_Cost,PORTION_Calc_Cost,PORTION_Calories,PORTION_Proteins,PORTION_hydrades,PORTION_FAT,Video_url,Sell_price,FCCode2,total_grams,Pic) values (@code,@category,@title,@FCCode,@isSub,@Descr,@crDate,@Preparation,@Portions,@Profit_Margin,@PORTION_Extra_Cost,@PORTION_Calc_Cost,@PORTION_Calories,@PORTION_Proteins,@PORTION_hydrades,@PORTION_FAT,@Video_url,@Sell_price,@FCCode2,@total_grams,@Pic)"
             While rr.Read
                 p_code.Value = mcode
                 p_category.Value = rr.Item("category").ToString
@@ -434,8 +435,8 @@ Partial Public Class Form1
             Dim sourceFile As String
 
             destinationFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\KMN_AutoBackup.kmn"
-            sourceFile = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory + "\food_cost_xl.sdf"
             Try
+                sourceFile = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory + "\food_cost_xl.sdf"
                 System.IO.File.Copy(sourceFile, destinationFile, True)
             Catch ex As Exception
 
@@ -498,16 +499,16 @@ Partial Public Class Form1
                 Dim sourceFile As String
 
                 destinationFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\KMN_AutoBackup.kmn"
-                sourceFile = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory + "\food_cost_xl.sdf"
                 Try
+                    sourceFile = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory + "\food_cost_xl.sdf"
                     System.IO.File.Copy(sourceFile, destinationFile, True)
                 Catch ex As Exception
 
                 End Try
 
                 destinationFile = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\KMN_AutoBackup.kmn"
-                sourceFile = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory + "\food_cost_xl.sdf"
                 Try
+                    sourceFile = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory + "\food_cost_xl.sdf"
                     System.IO.File.Copy(sourceFile, destinationFile, True)
                 Catch ex As Exception
                 End Try

@@ -94,7 +94,7 @@ Partial Public Class Form1
         'Login Initialize
         ms = New MemoryStream()
         aquablu.Image.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-        bytes = ms.GetBuffer()
+        bytes = ms.ToArray()
         imgParam = New SqlCeParameter("logo", bytes)
         com.Parameters.Clear()
         com.CommandText = "update supplier set logo = @logo where code ='717de520-1346-46a8-a7aa-0bc975395e1b' "

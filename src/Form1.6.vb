@@ -243,9 +243,9 @@ Partial Public Class Form1
         'Αλλαγή Εικόνας
 
         Try
-            ' The dialog result is not checked. Any exception from loading the chosen file is
-            ' swallowed, and then the image, the save and the message are all skipped.
-            OpenFileDialog1.ShowDialog()
+            ' Cancel leaves the picture as it was. An error loading the chosen file or saving it
+            ' is shown, and the image, the save and the message are skipped.
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
             PicPictureBox.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
@@ -261,6 +261,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
+            MsgBox("Η εικόνα του συστατικού δεν άλλαξε! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
 
         End Try
 
@@ -272,9 +273,8 @@ Partial Public Class Form1
 
     Private Sub LinkLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.Click
 
-        ' The title is appended to the query as typed, with no encoding, and the default browser
-        ' opens the address.
-        System.Diagnostics.Process.Start("http://www.google.gr/search?hl=el&source=hp&q=" & TitleTextBox.Text & "")
+        ' The title is encoded into the query, and the default browser opens the address.
+        System.Diagnostics.Process.Start("http://www.google.gr/search?hl=el&source=hp&q=" & Uri.EscapeDataString(TitleTextBox.Text) & "")
 
     End Sub
 
@@ -284,7 +284,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel3.Click
 
-        System.Diagnostics.Process.Start("http://images.google.gr/images?hl=el&q=" & TitleTextBox.Text & "")
+        System.Diagnostics.Process.Start("http://images.google.gr/images?hl=el&q=" & Uri.EscapeDataString(TitleTextBox.Text) & "")
 
 
     End Sub
@@ -295,7 +295,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel4.Click
 
-        System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & TitleTextBox.Text & "")
+        System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & Uri.EscapeDataString(TitleTextBox.Text) & "")
 
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        System.Diagnostics.Process.Start("http://el.wikipedia.org/w/index.php?search=" & TitleTextBox.Text & "")
+        System.Diagnostics.Process.Start("http://el.wikipedia.org/w/index.php?search=" & Uri.EscapeDataString(TitleTextBox.Text) & "")
 
     End Sub
 
@@ -614,9 +614,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' LinkClicked opens the same search as the Click handler above.
+    ''' The same search as the Click handler above, which alone is wired, so one click opens it once.
     ''' </summary>
-    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         System.Diagnostics.Process.Start("http://www.google.gr/search?hl=el&source=hp&q=" & TitleTextBox1.Text & "")
 
     End Sub
@@ -626,7 +626,7 @@ Partial Public Class Form1
         System.Diagnostics.Process.Start("http://images.google.gr/images?hl=el&q=" & TitleTextBox1.Text & "")
     End Sub
 
-    Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+    Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         System.Diagnostics.Process.Start("http://images.google.gr/images?hl=el&q=" & TitleTextBox1.Text & "")
     End Sub
 
@@ -635,7 +635,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & TitleTextBox1.Text & "")
 
     End Sub
@@ -678,7 +678,7 @@ Partial Public Class Form1
 
         ' Material saving is split into three independent Try blocks. The adapter save, the title,
         ' description and cost updates, and the supplier update can each fail without stopping the
-        ' others, and none of them report an error.
+        ' others; only the title, description and cost updates report an error.
         Try
             com.Parameters.Clear()
             Dim p_code As New Data.SqlServerCe.SqlCeParameter("code", Label145.Text)
@@ -700,6 +700,7 @@ Partial Public Class Form1
             com.CommandText = "update material set unit_cost = @val where code = @code"
             com.ExecuteNonQuery()
         Catch ex As Exception
+            MsgBox("Πρόβλημα με την αποθήκευση του αναλώσιμου! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
 
         End Try
 
@@ -742,7 +743,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Try
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             LogoPictureBox1.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
 

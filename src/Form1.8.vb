@@ -123,8 +123,8 @@ Partial Public Class Form1
                 Dim str As String = ""
                 While reader.Read
                     str = " - " & str & vbNewLine & reader.GetString(0).ToString
-                    reader.NextResult()
                 End While
+                reader.Close()
 
                 If str.Trim = "" Then
                     com.CommandText = "delete from ingredient where code = @code"
@@ -149,6 +149,7 @@ Partial Public Class Form1
 
 
             Catch ex As Exception
+                MsgBox("Πρόβλημα με την αφαίρεση του συστατικού! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
             Finally
                 com.Parameters.Clear()
             End Try
@@ -244,6 +245,8 @@ Partial Public Class Form1
                 End Try
                 MsgBox("Το αντίγραφο ασφαλείας σας δημιουργήθηκε με επιτυχία!", MsgBoxStyle.Information, "Κοστολόγιο με...Νου! ®")
             Catch ex As Exception
+                If con.State = ConnectionState.Closed Then con.Open()
+                MsgBox("Το αντίγραφο ασφαλείας δεν δημιουργήθηκε! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
             End Try
 
         End If
@@ -277,7 +280,13 @@ Partial Public Class Form1
                             con.Close()
                         Catch ex As Exception
                         End Try
-                        System.IO.File.Copy(userfile, sdfloc, True)
+                        Try
+                            System.IO.File.Copy(userfile, sdfloc, True)
+                        Catch ex As Exception
+                            con.Open()
+                            MsgBox("Η επαναφορά δεν έγινε! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
+                            Exit Sub
+                        End Try
                         Try
                             con.Open()
                         Catch ex As Exception

@@ -178,7 +178,7 @@ Partial Public Class Form1
                                         "με...Νού, κλείστε το πρόγραμμα και 'τρέξτε' το update.", MsgBoxStyle.Information, _
                                         "Κοστολόγιο με...Νού!")
 
-            Process.Start("http://www.seldatia.gr/Downloads/Kostologio_me_nou_mini.exe")
+            Process.Start("https://www.seldatia.gr/Downloads/Kostologio_me_nou_mini.exe")
         End If
 
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel51_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabel51.Click
-        System.Diagnostics.Process.Start("http://el.search.wordpress.com/?q=" & Me.TitleTextBox.Text & "&page=")
+        System.Diagnostics.Process.Start("http://el.search.wordpress.com/?q=" & Uri.EscapeDataString(Me.TitleTextBox.Text) & "&page=")
     End Sub
 
     Private Sub LinkLabel51_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel51.LinkClicked
@@ -233,8 +233,8 @@ Partial Public Class Form1
         Dim my_str As String
 
         my_str = ""
-        my_str = "http://www.google.com/search?hl=el&ie=UTF-8&q=" & Me.TitleTextBox.Text & _
-            "#q=" & Me.TitleTextBox.Text & _
+        my_str = "http://www.google.com/search?hl=el&ie=UTF-8&q=" & Uri.EscapeDataString(Me.TitleTextBox.Text) & _
+            "#q=" & Uri.EscapeDataString(Me.TitleTextBox.Text) & _
             "&hl=el&prmd=ivns&source=lnms&tbm=blg&ei=E3ysTdnvN4LpOcapvOsJ&sa=X&oi=mode_link&ct=mode&cd=7&ved=0CB0Q_AUoBg&prmdo=1&fp=b2713863b5d0b5a9"
 
         System.Diagnostics.Process.Start(my_str)
@@ -246,7 +246,7 @@ Partial Public Class Form1
 
     Private Sub LinkLabel49_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabel49.Click
 
-        System.Diagnostics.Process.Start("http://www.facebook.com/search.php?q=" & Me.TitleTextBox.Text & " &init=quick&tas=0.9883623532950878")
+        System.Diagnostics.Process.Start("http://www.facebook.com/search.php?q=" & Uri.EscapeDataString(Me.TitleTextBox.Text) & " &init=quick&tas=0.9883623532950878")
 
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel48_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabel48.Click
-        System.Diagnostics.Process.Start("http://twitter.com/#search?q=" & Me.TitleTextBox.Text)
+        System.Diagnostics.Process.Start("http://twitter.com/#search?q=" & Uri.EscapeDataString(Me.TitleTextBox.Text))
     End Sub
 
     Private Sub LinkLabel48_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel48.LinkClicked
@@ -533,7 +533,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel58_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel58.LinkClicked
-        Process.Start("http://thermides.gr/?q=" & Me.TitleTextBox.Text)
+        Process.Start("http://thermides.gr/?q=" & Uri.EscapeDataString(Me.TitleTextBox.Text))
     End Sub
 
     Private Sub LinkLabel59_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel59.LinkClicked
@@ -693,8 +693,8 @@ Partial Public Class Form1
             com.CommandText = "update ingredient set supplier = @value where code = @code"
             com.ExecuteNonQuery()
 
-            ' The bound dataset is pushed after the direct updates. Its failure is caught on its
-            ' own, so the direct updates stay in place and the success message still shows.
+            ' The bound dataset is pushed after the direct updates. Its failure goes on to the
+            ' error message below, and no success message shows.
             Try
 
                 Me.Validate()
@@ -702,13 +702,14 @@ Partial Public Class Form1
                 Me.IngredientTableAdapter.Update(Me.Food_cost_xlDataSet.ingredient)
 
             Catch ex As Exception
-
+                Throw
             End Try
 
             ' The OK/Cancel result is not read; both buttons behave the same.
             MsgBox("Οι αλλαγές στα συστατικά σας έγιναν επιτυχώς!", MsgBoxStyle.OkCancel, "Κοστολόγιο με...Νου! ®")
 
         Catch ex As Exception
+            MsgBox("Οι αλλαγές στα συστατικά σας δεν ολοκληρώθηκαν! Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
 
         Finally
             ' This runs on success and on failure, so the next handler that uses the shared com

@@ -295,6 +295,7 @@ Public Class MainWindowJobs1Tests
                                Raise(f.PictureBox35)
                                Assert.Equal(3, f.Food_cost_xlDataSet.ingredient.Rows.Count)
                                Assert.False(Said("Οι αλλαγές στα συστατικά σας έγιναν επιτυχώς!"))
+                               Assert.True(Said("Οι αλλαγές στα συστατικά σας δεν ολοκληρώθηκαν!"))
                                Assert.Equal(before, Scalar("select wastage from ingredient where code = 'i1'"))
                                f.ComboBox1.SelectedValue = "ic1"
                                Enter(f.WastageTextBox, "12,5")
@@ -302,6 +303,20 @@ Public Class MainWindowJobs1Tests
                                f.Button12.PerformClick()
                            End Sub)
         Assert.Equal(12.5, Scalar("select wastage from ingredient where code = 'i1'"))
+    End Sub
+
+    <Fact>
+    Public Sub AnIngredientDeletedMeanwhileIsNotReportedSaved()
+        Go(f.PictureBox13, Sub()
+                               f.ComboBox1.SelectedValue = "ic1"
+                               Exec("delete from recipe_ingredients")
+                               Exec("delete from ingredient where code = 'i1'")
+                               Enter(f.WastageTextBox, "15")
+                               f.Button12.Focus()
+                               f.Button12.PerformClick()
+                           End Sub)
+        Assert.False(Said("Οι αλλαγές στα συστατικά σας έγιναν επιτυχώς!"))
+        Assert.True(Said("Οι αλλαγές στα συστατικά σας δεν ολοκληρώθηκαν!"))
     End Sub
 
     <Fact>
@@ -318,6 +333,12 @@ Public Class MainWindowJobs1Tests
                    Assert.Null(f.PicPictureBox.Image)
                    f.Button12.PerformClick()
                End Sub)
+        Assert.Equal(DBNull.Value, Scalar("select pic from ingredient where code = 'i1'"))
+        ' Cancel leaves the cleared picture as it is.
+        Ui.Seen.Clear()
+        Ui.Answer("Cancel")
+        Ui.Run(Sub() Raise(f.LinkLabel1, "OnLinkClicked"))
+        Assert.False(Said("Η εικόνα του συστατικού άλλαξε!"))
         Assert.Equal(DBNull.Value, Scalar("select pic from ingredient where code = 'i1'"))
     End Sub
 
