@@ -520,6 +520,8 @@ Partial Public Class Form1
         End If
 
         dt.Dispose()
+        da.SelectCommand.Dispose()
+        da.Dispose()
 
     End Sub
 
