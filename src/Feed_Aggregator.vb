@@ -7,6 +7,7 @@ Public Class Feed_Aggregator
         Dim reader As New System.Xml.XmlTextReader(strURL)
         reader.XmlResolver = Nothing
         dsRSS.ReadXml(reader)
+        reader.Close()
         ' Takes the third table ReadXml infers from the feed's nesting, and fails if fewer than
         ' three tables are inferred.
         Return dsRSS.Tables(2)

@@ -10,7 +10,7 @@ Public Class Recipe_Categories
             Me.Validate()
             Me.Recipe_categoryBindingSource.EndEdit()
             ' Any failure here, not only deleting a category that still has recipes, shows the
-            ' same advice below.
+            ' same advice below, followed by the error's own message.
             Me.TableAdapterManager.UpdateAll(Me.Food_cost_xlDataSet)
 
         Catch ex As Exception
@@ -20,6 +20,7 @@ Public Class Recipe_Categories
             str += " 1." & vbTab & "να διαγράψετε κάθε μία από τις συνταγές της κατηγορίας, αν δεν τις χρειάζεστε, μέσα από την σελίδα της ανάλυσης της συνταγής, πρώτα και μετά να διαγράψετε την κατηγορία" & vbCrLf
             str += " 2." & vbTab & "να αλλάξετε την κατηγορία των συνταγών αυτής της κατηγορίας επιλέγοντας μια άλλη μέσα από την σελίδα της ανάλυσης της συνταγής και αφού «αδειάσει» από συνταγές να διαγράψετε την κατηγορία" & vbCrLf
             str += " 3." & vbTab & "να μετονομάσετε απλά την κατηγορία σε μία που επιθυμείτε και να επεξεργαστείτε κατόπιν της συνταγές της κατηγορίας με το νέο όνομα αφαιρώντας και προσθέτοντας συνταγές" & vbCrLf
+            str += " Το πρόβλημα είναι : " & ex.Message
             MsgBox(str, MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νού ®")
         End Try
 
@@ -47,6 +48,7 @@ Public Class Recipe_Categories
             com.CommandText = "insert into recipe_category (code,title) values ('87ae578d-3436-4b87-bb9a-ee4e1ac35341','ι. Υποσυνταγές')"
             com.ExecuteScalar()
         End If
+        con.Close()
     End Sub
 
     Private Sub Recipe_Categories_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -65,8 +67,9 @@ Public Class Recipe_Categories
             OpenFileDialog1.ShowDialog()
 
             ' If the dialog is cancelled, FileName keeps its previous value. Before any pick it is
-            ' "OpenFileDialog1", and FromFile throws into the catch below.
-            PicPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            ' "OpenFileDialog1", and reading it throws into the catch below. The file is read
+            ' whole, so it is not held open while the picture is shown.
+            PicPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             Me.Validate()

@@ -14,14 +14,14 @@ Public Class ing_cats_edit
             ' Every row still without a picture gets the small built-in image from PictureBox3,
             ' stored as JPEG, so each category ends up with a picture after a save.
             PictureBox3.Image.Save(MS, System.Drawing.Imaging.ImageFormat.Jpeg)
-            imageData = MS.GetBuffer
+            imageData = MS.ToArray
             Dim Param As New SqlCeParameter("pic", imageData)
             com.Parameters.Clear()
             com.CommandText = "update ingredient_category set pic = @pic where pic is null "
             com.Parameters.Add(Param)
             com.ExecuteNonQuery()
         Catch ex As Exception
-            MsgBox("Δε μπορείτε να διαγράψετε μια κατηγορία συστατικών όταν αυτή περιέχει συστατικά! Παρακαλούμε αφαιρέστε τα συστατικά ή αλλάξτε τη κατηγορία τους και στη συνέχεια διαγράψτε τη κατηγορία.", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου! ®")
+            MsgBox("Δε μπορείτε να διαγράψετε μια κατηγορία συστατικών όταν αυτή περιέχει συστατικά! Παρακαλούμε αφαιρέστε τα συστατικά ή αλλάξτε τη κατηγορία τους και στη συνέχεια διαγράψτε τη κατηγορία. Το πρόβλημα είναι : " & ex.Message, MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου! ®")
         End Try
         ' Runs even when the save failed; ClearBeforeFill is True, so unsaved edits are dropped
         ' and the grid shows what the database holds, including pictures written by the command
@@ -32,7 +32,7 @@ Public Class ing_cats_edit
     End Sub
 
     Private Sub ing_cats_edit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
+        con.Close()
     End Sub
 
     ''' <summary>
@@ -85,8 +85,8 @@ Public Class ing_cats_edit
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            OpenFileDialog1.ShowDialog()
-            PictureBox2.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            PictureBox2.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
             PictureBox2.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             Me.Validate()
@@ -94,7 +94,7 @@ Public Class ing_cats_edit
             Me.Ingredient_categoryTableAdapter.Update(Me.Food_cost_xlDataSet.ingredient_category)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
         End Try
 
     End Sub
@@ -122,7 +122,7 @@ Public Class ing_cats_edit
     End Sub
 
     Private Sub Ingredient_categoryDataGridView_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles Ingredient_categoryDataGridView.UserDeletingRow
-        If Ingredient_categoryDataGridView.SelectedRows(0).Cells(0).Value = "0" Then
+        If e.Row.Cells(0).Value = "0" Then
             BindingNavigatorDeleteItem.Enabled = False
             e.Cancel = True
 

@@ -269,6 +269,10 @@ Public Class menu_engineering_rep
 
     End Sub
 
+    Private Sub menu_engineering_rep_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        con.Close()
+    End Sub
+
     ''' <summary>
     ''' These adapters take con before Load runs. They keep the same object, so the connection
     ''' string and Open from Load apply to them.
@@ -281,9 +285,10 @@ Public Class menu_engineering_rep
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         recs_ds.Clear()
         recs_da.SelectCommand.Parameters.Clear()
-        recs_da.SelectCommand.Parameters.AddWithValue("@seg", If(CStr(ComboBox1.SelectedValue), ""))
+        recs_da.SelectCommand.Parameters.AddWithValue("@seg", If(TryCast(ComboBox1.SelectedValue, String), ""))
         ' menus must already hold a quoted list built in ListView3_SelectedIndexChanged. The
-        ' segment code goes in as a parameter, and an empty string is used when none is selected.
+        ' segment code goes in as a parameter, and an empty string is used when none is selected
+        ' or, while the list is bound before its ValueMember is set, the value is still a row.
         recs_da.SelectCommand.CommandText = "select code, title from recipe  where code in (select distinct code_recipe from menu_recipes where code_segment = @seg and code_menu in (" & menus & ") ) " & " order by title "
         recs_da.Fill(recs_ds)
         DataGridView1.DataSource = recs_ds
@@ -349,8 +354,8 @@ Public Class menu_engineering_rep
         Dim flag As Boolean = False
         For Each i As ListViewItem In ListView1.Items
             ' A report needs at least one non-zero sale. If every sale is zero, all_sales is zero
-            ' and the percentage step below divides by it.
-            If i.SubItems(3).Text <> 0 Then
+            ' and the percentage step below divides by it. Val reads a blank or a word as 0 sales.
+            If Val(i.SubItems(3).Text) <> 0 Then
                 flag = True
             End If
         Next
@@ -358,8 +363,8 @@ Public Class menu_engineering_rep
         If flag = True Then
             Dim overall_sales As Long = 0
             For Each i As ListViewItem In ListView1.Items
-                ' Sales text is converted to Long, so entries must be whole numbers.
-                overall_sales += i.SubItems(3).Text
+                ' The sum is a Long, so entries must be whole numbers.
+                overall_sales += Val(i.SubItems(3).Text)
             Next
 
             For Each i As ListViewItem In ListView1.Items
@@ -378,7 +383,7 @@ Public Class menu_engineering_rep
                 ' @code is still on the command from the lookups. The three value parameters are
                 ' added after both lookups, and all parameters are cleared at the start of the
                 ' next item.
-                com.Parameters.AddWithValue("@item_sales", i.SubItems(3).Text)
+                com.Parameters.AddWithValue("@item_sales", Val(i.SubItems(3).Text))
                 com.Parameters.AddWithValue("@selling_price", sell_price)
                 com.Parameters.AddWithValue("@food_cost", food_cost)
                 com.CommandText = "insert into MER_Store_Table (code,mer_id,mer_date,recipe,item_sales,selling_price,food_cost) values (newid(),'" + repguid + "',getdate(),@code,@item_sales,@selling_price,@food_cost)"

@@ -11,10 +11,10 @@ Public Class menu_segments
             Me.TableAdapterManager.UpdateAll(Me.Food_cost_xlDataSet)
 
         Catch ex As Exception
-            ' Deleting a section that still holds recipes makes UpdateAll throw, but this message
-            ' appears for any exception from the save.
+            ' Deleting a section that still holds recipes makes UpdateAll throw; the advice is for
+            ' that case, and the error's own message, added after it, tells any other failure apart.
             MsgBox("Δε μπορείτε να αφαιρέσετε τμήματα μενού που περιέχουν συνταγές! " & _
-                    "Παρακαλούμε αφαιρέστε τις συνταγές από το μενού και μετά αφαιρέστε το τμήμα!", _
+                    "Παρακαλούμε αφαιρέστε τις συνταγές από το μενού και μετά αφαιρέστε το τμήμα! Το πρόβλημα είναι : " & ex.Message, _
                     Microsoft.VisualBasic.MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου! ®")
         End Try
     End Sub
@@ -28,9 +28,9 @@ Public Class menu_segments
 
         Try
             Me.OpenFileDialog1.ShowDialog()
-            ' A cancelled dialog leaves FileName unchanged, so FromFile throws and the picture
+            ' A cancelled dialog leaves FileName unchanged, so reading it throws and the picture
             ' stays as it was.
-            Me.PicPictureBox.Image = Image.FromFile(Me.OpenFileDialog1.FileName)
+            Me.PicPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Me.OpenFileDialog1.FileName)))
             PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
 

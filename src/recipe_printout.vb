@@ -42,6 +42,7 @@ Public Class recipe_printout
 
             ReportViewer1.PrintDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου! ®")
         End Try
     End Sub
 End Class

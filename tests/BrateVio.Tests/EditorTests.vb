@@ -76,6 +76,22 @@ Public Class EditorTests
         Assert.Equal(1L, Scalar("select count(*) from " & table & " where code = 'used'"))
     End Sub
 
+    ' Another window removed the category meanwhile: the save fails, and the message says why.
+    <Theory>
+    <InlineData(GetType(menu_segments), "menu_segment")>
+    <InlineData(GetType(ing_cats_edit), "ingredient_category")>
+    Public Sub AFailedSaveShowsItsCause(type As Type, table As String)
+        Exec("insert into " & table & " (code, title) values ('c', 'Σούπες')")
+        Ui.Run(Sub()
+                   Dim f = Open(type)
+                   MoveTo(f, "c")
+                   Exec("delete from " & table & " where code = 'c'")
+                   CType(Source(f).Current, DataRowView)("title") = "Σούπες ημέρας"
+                   Save(f, table)
+               End Sub)
+        Assert.True(Said("the UpdateCommand affected 0 of the expected 1 records"))
+    End Sub
+
     <Fact>
     Public Sub SubRecipeCategoryCannotBeDeletedAndComesBackOnClosing()
         Exec("insert into recipe_category (code, title) values ('soups', 'Σούπες')")

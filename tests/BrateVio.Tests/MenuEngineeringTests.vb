@@ -48,6 +48,23 @@ Public Class MenuEngineeringTests
         Assert.True(New FileInfo(jpg).Length > 0)
     End Sub
 
+    ' A cancelled prompt leaves no figure and a word is no figure: both count as no sales.
+    <Fact>
+    Public Sub BlankOrWordSalesCountAsNone()
+        Dim classes = Ui.Run(Function()
+                                 Dim f = Open()
+                                 f.Button1.PerformClick()
+                                 EnterSales(f, New Dictionary(Of String, String) From {{"a", "450"}, {"b", "Cancel"}, {"c", "πολλά"}, {"d", "168"}})
+                                 f.Button2.PerformClick()
+                                 Return f.ListView2.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.SubItems(1).Text, Function(i) i.SubItems(2).Text)
+                             End Function)
+        Assert.Equal("STAR", classes("Αρνί"))        ' 72.8 %, 5 €
+        Assert.Equal("DOG", classes("Βακαλάος"))     ' 0 %, 3.3 €
+        Assert.Equal("DOG", classes("Γεμιστά"))      ' 0 %, 3.1 €
+        Assert.Equal("STAR", classes("Ντολμάδες"))   ' 27.2 %, 3.9 €
+        Assert.Equal(0.0, Scalar("select item_sales from MER_Store_Table where recipe = 'b'"))
+    End Sub
+
     <Fact>
     Public Sub OneDishIsRefused()
         Ui.Run(Sub()
