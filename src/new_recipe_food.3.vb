@@ -134,8 +134,8 @@ Partial Public Class new_recipe_food
 
         Try
             ' Raw weight has no wastage adjustment. Each line is rounded to 2 decimals before
-            ' summing.
-            com.CommandText = " Select sum(round((ri.unit_val * recipe_grams.gr_val) ,2))  from recipe_ingredients ri, measurement_unit recipe_grams, ingredient i    where(ri.code_unit = recipe_grams.code And ri.code_ingredient = i.code)  and ri.code_recipe = @recipe "
+            ' summing; a recipe with no lines weighs 0.
+            com.CommandText = " Select coalesce(sum(round((ri.unit_val * recipe_grams.gr_val) ,2)), 0)  from recipe_ingredients ri, measurement_unit recipe_grams, ingredient i    where(ri.code_unit = recipe_grams.code And ri.code_ingredient = i.code)  and ri.code_recipe = @recipe "
             com.Parameters.Clear()
             com.Parameters.AddWithValue("@recipe", new_id)
             Label18.Text = com.ExecuteScalar
@@ -146,9 +146,9 @@ Partial Public Class new_recipe_food
         Try
             ' Per-portion calories: nutrient per 100 gr × grams × edible fraction ÷ portions.
             ' Example: 300 gr at 50 per 100 gr with 10% wastage gives 135; with 2 portions that is
-            ' 67.5. A zero portion count fails the query, the error is ignored and the label keeps
-            ' its old text.
-            com.CommandText = "select round(sum((i.NUTR_Calories/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100))/@portions,2) " & _
+            ' 67.5. A recipe with no lines gives 0. A zero portion count fails the query, the error
+            ' is ignored and the label keeps its old text.
+            com.CommandText = "select round(coalesce(sum((i.NUTR_Calories/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100)), 0)/@portions,2) " & _
                               " from ingredient i " & _
                               " inner join recipe_ingredients ri " & _
                               " on ri.code_ingredient = i.code " & _
@@ -165,7 +165,7 @@ Partial Public Class new_recipe_food
         End Try
 
         Try
-            com.CommandText = "select round(sum((i.NUTR_Proteins/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100))/@portions,2) " & _
+            com.CommandText = "select round(coalesce(sum((i.NUTR_Proteins/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100)), 0)/@portions,2) " & _
                               " from ingredient i " & _
                               " inner join recipe_ingredients ri " & _
                               " on ri.code_ingredient = i.code " & _
@@ -181,7 +181,7 @@ Partial Public Class new_recipe_food
         End Try
 
         Try
-            com.CommandText = "select round(sum((i.NUTR_Hydrades/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100))/@portions,2) " & _
+            com.CommandText = "select round(coalesce(sum((i.NUTR_Hydrades/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100)), 0)/@portions,2) " & _
                               " from ingredient i " & _
                               " inner join recipe_ingredients ri " & _
                               " on ri.code_ingredient = i.code " & _
@@ -198,7 +198,7 @@ Partial Public Class new_recipe_food
 
 
         Try
-            com.CommandText = "select round(sum((i.NUTR_Fat/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100))/@portions,2) " & _
+            com.CommandText = "select round(coalesce(sum((i.NUTR_Fat/100) * (ri.unit_val * u.gr_val) * (1-i.wastage/100)), 0)/@portions,2) " & _
                               " from ingredient i " & _
                               " inner join recipe_ingredients ri " & _
                               " on ri.code_ingredient = i.code " & _

@@ -41,6 +41,7 @@ Partial Public Class new_recipe_food
         Dim Portion_calc_cost As New System.Data.SqlServerCe.SqlCeParameter("portion_calc_cost", System.Data.SqlDbType.Real)
         Dim Sell_price As New System.Data.SqlServerCe.SqlCeParameter("sell_price", System.Data.SqlDbType.Real)
         Dim Fccode2 As New System.Data.SqlServerCe.SqlCeParameter("fccode2", System.Data.SqlDbType.VarChar)
+        Dim Code As New System.Data.SqlServerCe.SqlCeParameter("code", System.Data.SqlDbType.VarChar)
         com2.Parameters.Add(Category)
         com2.Parameters.Add(Title)
         com2.Parameters.Add(Issub)
@@ -54,6 +55,7 @@ Partial Public Class new_recipe_food
         com2.Parameters.Add(Video_url)
         com2.Parameters.Add(Sell_price)
         com2.Parameters.Add(Fccode2)
+        com2.Parameters.Add(Code)
 
 
     End Function

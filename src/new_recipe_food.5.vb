@@ -36,12 +36,13 @@ Partial Public Class new_recipe_food
 
         Dim is_ok As Boolean = True
         Dim set_profit_margin_to_zero As Boolean = False
+        Dim exit_unsaved As Boolean = False
         Dim issavente As MsgBoxResult
         'check if sell price is bigger than 0 AND smaller than foodcost !!!
         If NumericUpDown6.Value > 0 And NumericUpDown6.Value < PORTION_calc_costNumericUpDown.Value And CheckBox1.Checked = False Then
 
-            ' Only Cancel keeps the form open. Yes keeps the on-screen price. No still goes on to
-            ' the save below, where the price already stored replaces the on-screen one.
+            ' Only Cancel keeps the form open. Yes keeps the on-screen price. No closes the form
+            ' without saving, as an exit without saving below does.
             issavente = MsgBox("H τιμή πώλησης μερίδας της συνταγής σας είναι μικρότερη από το κόστος μερίδας της συνταγής αυτής και το ποσοστό κέρδους είναι μηδενικό! Θέλετε να αποθηκευθεί η συνταγή/υποσυνταγή παρ'όλα αυτά με μηδενικό κέρδος;" & vbNewLine & vbNewLine & "Επιλέξτε " & MsgBoxResult.Yes.ToString & " για να αποθηκεύσετε τη συνταγή σας και να κλείσει το παράθυρο ή " & MsgBoxResult.No.ToString & " για να κλείσετε το παράθυρο επεξεργασίας της συνταγής χωρίς αποθήκευση ή " & MsgBoxResult.Cancel.ToString & " για να επιστρέψετε στην επεξεργασία της συνταγής σας.", MsgBoxStyle.YesNoCancel, "Κοστολόγιο με...Νού!")
             If issavente = MsgBoxResult.Yes Then
                 is_ok = True
@@ -50,6 +51,7 @@ Partial Public Class new_recipe_food
             If issavente = MsgBoxResult.No Then
                 is_ok = True
                 set_profit_margin_to_zero = False
+                exit_unsaved = True
             End If
             If issavente = MsgBoxResult.Cancel Then
                 e.Cancel = True
@@ -89,10 +91,11 @@ Partial Public Class new_recipe_food
             sb = sb & " - Παρακαλούμε προσθέστε συστατικά στη συνταγή σας!" & vbNewLine
         End If
 
-        If verify_is_valid = False Then
+        If verify_is_valid = False Or exit_unsaved Then
             ' Yes closes the form without saving: a new recipe's row, inserted on opening, is deleted
-            ' with its lines. No reopens the editor after listing the missing fields.
-            If MsgBox("Η συνταγή σας έχει ελλειπή στοιχεία, θέλετε να γίνει έξοδος χωρίς αποθήκευση;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") <> MsgBoxResult.Yes Then
+            ' with its lines. No reopens the editor after listing the missing fields. A No to the
+            ' below-cost prompt has already chosen to close without saving.
+            If exit_unsaved = False AndAlso MsgBox("Η συνταγή σας έχει ελλειπή στοιχεία, θέλετε να γίνει έξοδος χωρίς αποθήκευση;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") <> MsgBoxResult.Yes Then
                 MsgBox("Πρέπει να συμπληρώσετε όλα τα υποχρεωτικά πεδία προτού αποθηκεύσετε τη συνταγή σας : " & vbNewLine & sb, MsgBoxStyle.OkOnly, "Κοστολόγιο με...Νου! ®")
                 e.Cancel = True
                 Exit Sub
@@ -121,13 +124,15 @@ Partial Public Class new_recipe_food
 
                 If TextBox1.Text.Trim = "" Then TextBox1.Text = " - Χωρίς Τίτλο, δώστε τίτλο στη συνταγή σας - "
 
-                ' Errors from the bound adapter are ignored here. The per-column updates below
-                ' write each field directly by code, so those values are stored either way.
+                ' An error from the bound adapter is shown, and the save goes on: the per-column
+                ' updates below write each field directly by code, so those values are stored
+                ' either way.
                 Try
                     Me.Validate()
                     Me.RecipeBindingSource.EndEdit()
                     Me.RecipeTableAdapter.Update(Me.Food_cost_xlDataSet.recipe)
                 Catch ex As Exception
+                    MsgBox("Παρουσιάστηκε σφάλμα κατά την αποθήκευση της συνταγής σας! " & ex.Message, MsgBoxStyle.Critical, "Κοστολόγιο με...Νου!")
                 End Try
 
                 ' With no user picture, the picture in PictureBox6 is stored instead, so
@@ -135,7 +140,7 @@ Partial Public Class new_recipe_food
                 If Me.PictureBox1.Image Is Nothing Then
                     Dim sm As New System.IO.MemoryStream
                     Me.PictureBox6.Image.Save(sm, Imaging.ImageFormat.Jpeg)
-                    Dim ar() As Byte = sm.GetBuffer
+                    Dim ar() As Byte = sm.ToArray
 
                     com.CommandText = "update recipe set pic = @pic where code = @code"
                     Dim p As New SqlCeParameter("pic", ar)
@@ -311,7 +316,7 @@ Partial Public Class new_recipe_food
             If Me.PictureBox1.Image Is Nothing Then
                 Dim sm As New System.IO.MemoryStream
                 Me.PictureBox6.Image.Save(sm, Imaging.ImageFormat.Jpeg)
-                Dim ar() As Byte = sm.GetBuffer
+                Dim ar() As Byte = sm.ToArray
 
                 com.CommandText = "update recipe set pic = @pic where code = @code"
                 Dim p As New SqlCeParameter("pic", ar)
@@ -427,10 +432,10 @@ Partial Public Class new_recipe_food
             Dim ar_1() As Byte
             If Me.PictureBox1.Image Is Nothing Then
                 Me.PictureBox6.Image.Save(sm_1, Imaging.ImageFormat.Jpeg)
-                ar_1 = sm_1.GetBuffer
+                ar_1 = sm_1.ToArray
             Else
                 Me.PictureBox1.Image.Save(sm_1, Imaging.ImageFormat.Jpeg)
-                ar_1 = sm_1.GetBuffer
+                ar_1 = sm_1.ToArray
             End If
 
             Dim sub_rec_un_ok As Boolean = True
@@ -457,8 +462,8 @@ Partial Public Class new_recipe_food
                         Dim p9 As New SqlCeParameter("pic", SqlDbType.Image)
                         p9.Value = ar_1
 
-                        com.CommandText = "insert into ingredient (code,category,title,descr,unit_cost,wastage,cost_val_in,cost_in,pic) " & _
-                                        " values (@code,@category,@title,@descr,@unit_cost,@wastage,@cost_val_in,@cost_in,@pic)"
+                        com.CommandText = "insert into ingredient (code,category,title,descr,unit_cost,wastage,cost_val_in,cost_in,pic,ref_recipe) " & _
+                                        " values (@code,@category,@title,@descr,@unit_cost,@wastage,@cost_val_in,@cost_in,@pic,@ref_recipe)"
                         com.Parameters.Clear()
                         com.Parameters.Add(p_code)
                         com.Parameters.Add(p_category)

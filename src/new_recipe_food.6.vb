@@ -31,7 +31,7 @@ Partial Public Class new_recipe_food
         Dim imageData() As Byte
         Dim imgms As New MemoryStream
         PictureBox6.Image.Save(imgms, System.Drawing.Imaging.ImageFormat.Jpeg)
-        imageData = imgms.GetBuffer()
+        imageData = imgms.ToArray()
 
 
         If isedit = False Then
@@ -155,8 +155,8 @@ Partial Public Class new_recipe_food
             com.ExecuteNonQuery()
             populate_ingreds_list(new_id)
         Catch ex As Exception
-            ' Any failure of the insert shows this same message.
-            MsgBox("Παρακαλούμε επιλέξτε ένα συστατικό που υπάρχει ήδη στη λίστα σας.", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου!")
+            ' Any failure of the insert shows this message, followed by the error itself.
+            MsgBox("Παρακαλούμε επιλέξτε ένα συστατικό που υπάρχει ήδη στη λίστα σας." & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου!")
         End Try
         ' The ingredient list is refilled after every attempt, whether or not the insert
         ' succeeded.

@@ -83,7 +83,8 @@ Partial Public Class new_recipe_food
 
                             ' The new-recipe path only updates the recipe row with code new_id and
                             ' never inserts it, so that row must already exist. Answering No
-                            ' deletes it along with its ingredient and material rows.
+                            ' deletes it along with its ingredient and material rows and closes
+                            ' the editor.
                             If isedit = False Then
 
                                 If MsgBox("Να αποθηκευθεί η νέα σας συνταγή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου!") = MsgBoxResult.Yes Then
@@ -104,7 +105,7 @@ Partial Public Class new_recipe_food
                                         Dim myStream As New MemoryStream()
                                         Dim myByteArray As Byte()
                                         PictureBox6.Image.Save(myStream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                        myByteArray = myStream.GetBuffer
+                                        myByteArray = myStream.ToArray
                                         com.CommandText = "update recipe set pic = @pic where code = @code"
                                         Dim paramByteArray As New SqlCeParameter("pic", myByteArray)
                                         Dim param78 As New SqlCeParameter("code", new_id)
@@ -232,13 +233,17 @@ Partial Public Class new_recipe_food
                                     isedit = True
                                 Else
                                     ' Declining the first save removes the recipe and its child
-                                    ' rows.
+                                    ' rows, and the editor closes as after a delete: nothing is
+                                    ' left to edit.
                                     com.CommandText = "delete from recipe_ingredients where code_recipe = '" & new_id & "'"
                                     com.ExecuteNonQuery()
                                     com.CommandText = "delete from recipe_materials where code_recipe = '" & new_id & "'"
                                     com.ExecuteNonQuery()
                                     com.CommandText = "delete from recipe where code = '" & new_id & "'"
                                     com.ExecuteNonQuery()
+                                    RemoveHandler FormClosing, AddressOf new_recipe_food_FormClosing
+                                    Close()
+                                    Exit Sub
                                 End If
                             Else
                                 'edit
@@ -253,7 +258,7 @@ Partial Public Class new_recipe_food
                                     Dim picStream As New MemoryStream()
                                     Dim picByteArray As Byte()
                                     PictureBox6.Image.Save(picStream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                    picByteArray = picStream.GetBuffer
+                                    picByteArray = picStream.ToArray
                                     com.CommandText = "update recipe set pic = @pic where code = @code"
                                     Dim paramByteArray As New SqlCeParameter("pic", picByteArray)
                                     Dim param78 As New SqlCeParameter("code", new_id)
@@ -267,6 +272,11 @@ Partial Public Class new_recipe_food
                                 com.ExecuteNonQuery()
                                 com.CommandText = "update recipe set title = '" & TextBox1.Text.Replace("'", "`") & "' where code = '" & new_id & "'"
                                 com.ExecuteNonQuery()
+                                com.CommandText = "update recipe set descr = @descr where code = '" & new_id & "'"
+                                com.Parameters.Clear()
+                                com.Parameters.AddWithValue("@descr", TextBox2.Text.Replace("'", "`"))
+                                com.ExecuteNonQuery()
+                                com.Parameters.Clear()
                                 typo = 0
                                 If CheckBox1.Checked = True Then
                                     typo = 1
@@ -318,20 +328,19 @@ Partial Public Class new_recipe_food
                                 Dim myByteArray As Byte()
                                 If PictureBox1.Image Is Nothing Then
                                     PictureBox6.Image.Save(myStream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                    myByteArray = myStream.GetBuffer
+                                    myByteArray = myStream.ToArray
                                 Else
                                     PictureBox1.Image.Save(myStream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                    myByteArray = myStream.GetBuffer
+                                    myByteArray = myStream.ToArray
                                 End If
                                 Dim flag1_save2, flag2_save2 As Boolean
                                 flag1_save2 = True
                                 flag2_save2 = True
                                 ' This check runs whether or not the recipe is a sub-recipe. Zero
-                                ' or red-marked grams therefore also suppress the success message
-                                ' for an ordinary recipe in the edit path.
+                                ' or red-marked grams suppress the success message only for a
+                                ' sub-recipe, whose ingredient row is then not written.
                                 If (subrec_grams.BackColor = Color.Red) Or (subrec_grams.Value = 0) Then
                                     flag1_save2 = False
-                                    flag_save1 = False
                                 End If
                                 If CheckBox1.Checked = True Then
                                     If (flag1_save2) And (flag2_save2) Then
@@ -352,7 +361,7 @@ Partial Public Class new_recipe_food
                                             Dim paramByteArray As New SqlCeParameter("pic", Data.SqlDbType.Image)
                                             paramByteArray.Value = myByteArray
 
-                                            com.CommandText = "insert into ingredient (code,category,title,descr,unit_cost,wastage,cost_val_in,cost_in,pic)  values (@code,@category,@title,@descr,@unit_cost,@wastage,@cost_val_in,@cost_in,@pic)"
+                                            com.CommandText = "insert into ingredient (code,category,title,descr,unit_cost,wastage,cost_val_in,cost_in,pic,ref_recipe)  values (@code,@category,@title,@descr,@unit_cost,@wastage,@cost_val_in,@cost_in,@pic,@ref_recipe)"
 
                                             com.Parameters.Clear()
                                             com.Parameters.Add(param1)
@@ -402,6 +411,7 @@ Partial Public Class new_recipe_food
                                     Else
                                         If flag1_save2 = False Then
                                             MsgBox("Παρακαλούμε συμπληρώστε γραμμάρια μετά το μαγείρεμα για την υποσυνταγή σας.", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου!")
+                                            flag_save1 = False
                                         End If
                                         If flag2_save2 = False Then
                                             MsgBox("Παρακαλούμε συμπληρώστε την απώλεια για την υποσυνταγή σας.", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου!")
@@ -431,9 +441,9 @@ Partial Public Class new_recipe_food
                             End If
                         Catch ex As Exception
                             ' Any exception during the save shows this required-fields message,
-                            ' whatever its cause. Statements that ran before the exception stay
-                            ' applied.
-                            MsgBox("Παρακαλούμε βεβαιωθείτε ότι έχετε συμπληρώσει όλα τα υποχρεωτικά πεδία στη νέα σας συνταγή. Αυτά τα πεδία χαρακτηρίζονται από το * και πρέπει να συμπληρωθούν!", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου!")
+                            ' followed by the error itself. Statements that ran before the
+                            ' exception stay applied.
+                            MsgBox("Παρακαλούμε βεβαιωθείτε ότι έχετε συμπληρώσει όλα τα υποχρεωτικά πεδία στη νέα σας συνταγή. Αυτά τα πεδία χαρακτηρίζονται από το * και πρέπει να συμπληρωθούν!" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νου!")
                         End Try
                     End If
 
@@ -445,8 +455,8 @@ Partial Public Class new_recipe_food
                     Catch ex As Exception
 
                     End Try
-                    ' Set after every attempt that passed validation, so the next click updates
-                    ' rather than creates.
+                    ' Set after every attempt that passed validation and kept the recipe, so the
+                    ' next click updates rather than creates.
                     isedit = True
                 End If
 

@@ -262,8 +262,8 @@ Partial Public Class new_recipe_food
             Dim myPrice As Double = 0.0
             ' A missing material makes ExecuteScalar return Nothing, and CStr gives an empty
             ' string that Double.Parse rejects. No selected row also throws. Both cases show "?".
-            ' Commas in the quantity are turned into dots before parsing.
-            myPrice = Double.Parse(CStr(com.ExecuteScalar)) * Double.Parse(DataGridView1.SelectedRows.Item(0).Cells(2).Value.ToString.Replace(",", "."))
+            ' The quantity is written and parsed in the same culture, so its decimal separator holds.
+            myPrice = Double.Parse(CStr(com.ExecuteScalar)) * Double.Parse(DataGridView1.SelectedRows.Item(0).Cells(2).Value.ToString)
             recipe_material_cost.Text = CStr(Math.Round(myPrice, 2)) & " " & cur
             ' This is a Double division, so zero portions gives an infinite result, not an
             ' exception or the "?" text.
@@ -286,7 +286,7 @@ Partial Public Class new_recipe_food
             com.Parameters.Clear()
             com.Parameters.AddWithValue("code", material_code_selected.Text)
             Dim myPrice As Double = 0.0
-            myPrice = Double.Parse(CStr(com.ExecuteScalar)) * Double.Parse(DataGridView1.SelectedRows.Item(0).Cells(2).Value.ToString.Replace(",", "."))
+            myPrice = Double.Parse(CStr(com.ExecuteScalar)) * Double.Parse(DataGridView1.SelectedRows.Item(0).Cells(2).Value.ToString)
             recipe_material_cost.Text = CStr(Math.Round(myPrice, 2)) & " " & cur
             portion_material_cost.Text = CStr(Math.Round((myPrice / Convert.ToDouble(NumericUpDown3.Value)), 2)) & " " & cur
         Catch ex As Exception

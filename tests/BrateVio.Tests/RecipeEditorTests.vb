@@ -92,6 +92,9 @@ Public Class RecipeEditorTests
                    Link(f.LinkLabel3)
                    Assert.Equal(0.4D, f.PORTION_calc_costNumericUpDown.Value)
                    Assert.Equal("200", f.Label18.Text)
+                   SelectLine(f, "Λάδι")
+                   Link(f.LinkLabel3)
+                   Assert.Equal("0", f.Label18.Text)
                End Sub)
     End Sub
 
@@ -159,6 +162,25 @@ Public Class RecipeEditorTests
     End Sub
 
     <Fact>
+    Public Sub AConsumablesFractionalQuantityIsCostedInAGreekCulture()
+        Soup()
+        Exec("insert into recipe_materials (code, code_recipe, code_material, PORTION_quantity, descr, list_order) values ('m1', 'r', 'box', 2.4, ' ', 0)")
+        Ui.Run(Sub()
+                   Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("el-GR")
+                   Try
+                       Dim f = OpenExisting("r")
+                       f.ComboBox4.SelectedValue = "box"
+                       f.DataGridView1.Rows(0).Selected = True
+                       Raise(f.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                       Assert.Equal({CStr(0.6) & " €", CStr(0.3) & " €"}, {f.recipe_material_cost.Text, f.portion_material_cost.Text}) ' 2.4 x 0.25 €, over 2 portions
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ANewRecipeIsSavedOnceItsRequiredFieldsAreGiven()
         Ui.Run(Sub()
                    Dim f = OpenNew()
@@ -175,16 +197,59 @@ Public Class RecipeEditorTests
     End Sub
 
     <Fact>
+    Public Sub ANewRecipeNotToBeSavedIsDiscardedAndTheEditorCloses()
+        Ui.Run(Sub()
+                   Dim f = OpenNew()
+                   AddLine(f, "pot", "0", 600)
+                   f.TextBox1.Text = "Πουρές"
+                   f.ComboBox3.SelectedValue = "soups"
+                   Ui.Answer("No")
+                   f.Button4.PerformClick()
+                   Assert.False(f.Visible)
+               End Sub)
+        Assert.False(Said("ενημερώθηκε επιτυχώς"))
+        Assert.Equal(0L, Scalar("select count(*) from recipe") + Scalar("select count(*) from recipe_ingredients"))
+    End Sub
+
+    <Fact>
     Public Sub AnExistingRecipeIsSavedOnClosing()
         Soup()
         Ui.Run(Sub()
                    Dim f = OpenExisting("r")
                    f.TextBox1.Text = "Βελουτέ"
                    AddLine(f, "oil", Ml, 100)
+                   f.CheckBox1.Checked = True
+                   f.subrec_grams.Value = 800
                    f.Button9.PerformClick()
                    Assert.False(f.Visible)
                End Sub)
         Assert.Equal({"Βελουτέ", 1.05}, Table("select title, PORTION_calc_cost from recipe where code = 'r'").Rows(0).ItemArray) ' (1.50 + 0.60) / 2
+        Assert.Equal("r", Scalar("select ref_recipe from ingredient where code = 'r'"))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWithNoToABelowCostPriceSavesNothing()
+        Soup()
+        Ui.Run(Sub()
+                   Dim f = OpenExisting("r")
+                   f.TextBox1.Text = "Βελουτέ"
+                   f.NumericUpDown6.Value = 0.5D ' below the 0.75 € portion cost
+                   Ui.Answer("No")
+                   f.Button9.PerformClick()
+                   Assert.False(f.Visible)
+                   f = OpenNew()
+                   AddLine(f, "pot", "0", 600)
+                   f.TextBox1.Text = "Πουρές"
+                   f.ComboBox3.SelectedValue = "soups"
+                   f.NumericUpDown6.Value = 1
+                   Ui.Answer("No")
+                   f.Button9.PerformClick()
+                   Assert.False(f.Visible)
+               End Sub)
+        Assert.True(Said("χωρίς αποθήκευση"))
+        Assert.Equal({"Σούπα", 0.0}, Table("select title, sell_price from recipe where code = 'r'").Rows(0).ItemArray)
+        Assert.Equal(1L, Scalar("select count(*) from recipe"))
+        Assert.Equal(1L, Scalar("select count(*) from recipe_ingredients"))
     End Sub
 
     <Fact>
@@ -228,8 +293,10 @@ Public Class RecipeEditorTests
                    Assert.True(f.subrec_panel.Visible)
                    f.subrec_grams.Value = 800 ' cooked: 400 gr a portion
                    f.subrec_wastage.Value = 5
+                   f.TextBox2.Text = "Βάση για κρέμες"
                    f.Button4.PerformClick()
-                   Assert.Equal({"0", 0.75, 400.0, "0", 5.0}, Table("select category, unit_cost, cost_val_in, cost_in, wastage from ingredient where code = 'r'").Rows(0).ItemArray)
+                   Assert.Equal({"0", 0.75, 400.0, "0", 5.0, "r"}, Table("select category, unit_cost, cost_val_in, cost_in, wastage, ref_recipe from ingredient where code = 'r'").Rows(0).ItemArray)
+                   Assert.Equal("Βάση για κρέμες", Scalar("select descr from recipe where code = 'r'"))
                    Exec("insert into recipe (code, category, title) values ('r2', 'soups', 'Κρέμα')")
                    Exec("insert into recipe_ingredients (code, code_recipe, code_ingredient, code_unit, unit_val) values ('l2', 'r2', 'r', '0', 100)")
                    f.CheckBox1.Checked = False
