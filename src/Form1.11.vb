@@ -35,7 +35,7 @@ Partial Public Class Form1
         'Αλλαγή Εικόνας αναλωσίμου
         Try
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            PicPictureBox5.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
+            PicPictureBox5.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PicPictureBox5.DataBindings("Image").WriteValue()
             Me.MaterialBindingSource.EndEdit()
             Me.MaterialTableAdapter.Update(Me.Food_cost_xlDataSet.material)

@@ -248,7 +248,7 @@ Partial Public Class Form1
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
-            PicPictureBox.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
+            PicPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 
             ' Validate and EndEdit push pending control edits into the current ingredient row, so
@@ -745,7 +745,7 @@ Partial Public Class Form1
         Try
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-            LogoPictureBox1.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
+            LogoPictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
 
         Catch ex As Exception
 

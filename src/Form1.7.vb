@@ -41,7 +41,7 @@ Partial Public Class Form1
         Try
             ' Cancel leaves the picture as it was.
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            PictureBox25.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox25.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PictureBox25.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
@@ -102,7 +102,7 @@ Partial Public Class Form1
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
         Try
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            PictureBox37.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox37.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PictureBox37.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
@@ -258,7 +258,7 @@ Partial Public Class Form1
     Private Sub LinkLabel13_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
         Try
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            LogoPictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            LogoPictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             LogoPictureBox1.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try
@@ -540,7 +540,7 @@ Partial Public Class Form1
     Private Sub LinkLabel26_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
         Try
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            PictureBox154.Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox154.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PictureBox154.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception
         End Try

@@ -64,11 +64,10 @@ Public Class Recipe_Categories
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Try
-            OpenFileDialog1.ShowDialog()
+            ' Cancel leaves the picture as it was. The file is read whole, so it is not held open
+            ' while the picture is shown.
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-            ' If the dialog is cancelled, FileName keeps its previous value. Before any pick it is
-            ' "OpenFileDialog1", and reading it throws into the catch below. The file is read
-            ' whole, so it is not held open while the picture is shown.
             PicPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
 

@@ -27,9 +27,8 @@ Public Class menu_segments
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         Try
-            Me.OpenFileDialog1.ShowDialog()
-            ' A cancelled dialog leaves FileName unchanged, so reading it throws and the picture
-            ' stays as it was.
+            ' Cancel leaves the picture as it was.
+            If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             Me.PicPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Me.OpenFileDialog1.FileName)))
             PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
         Catch ex As Exception

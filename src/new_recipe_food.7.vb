@@ -468,13 +468,13 @@ Partial Public Class new_recipe_food
     End Sub
 
     ''' <summary>
-    ''' Loads a picture for the recipe from a file chosen by the user. Any failure, such as an
-    ''' unreadable image, is swallowed and leaves the current picture in place.
+    ''' Loads a picture for the recipe from a file chosen by the user. Cancel, or any failure such
+    ''' as an unreadable image, leaves the current picture in place.
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Try
-            OpenFileDialog1.ShowDialog()
-            PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             PictureBox1.DataBindings("Image").WriteValue()
             RecipeBindingSource.EndEdit()
             ' Writes pending changes in the recipe DataTable back to the database.
