@@ -29,17 +29,23 @@ Public Class MenuEngineeringTests
         Next
     End Sub
 
+    ' Steps 1 to 3: the dishes listed, their sales entered, the report computed; each dish's class.
+    Private Shared Function Compute(f As menu_engineering_rep, sales As Dictionary(Of String, String)) As Dictionary(Of String, String)
+        f.Button1.PerformClick()
+        EnterSales(f, sales)
+        f.Button2.PerformClick()
+        Return f.ListView2.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.SubItems(1).Text, Function(i) i.SubItems(2).Text)
+    End Function
+
     <Fact>
     Public Sub SalesGiveEachDishItsClassAndTheChartIsSaved()
         Dim jpg = Path.Combine(Dir, "chart.jpg")
         Dim classes = Ui.Run(Function()
                                  Dim f = Open()
-                                 f.Button1.PerformClick()
-                                 EnterSales(f, New Dictionary(Of String, String) From {{"a", "450"}, {"b", "210"}, {"c", "172"}, {"d", "168"}})
-                                 f.Button2.PerformClick()
+                                 Dim c = Compute(f, New Dictionary(Of String, String) From {{"a", "450"}, {"b", "210"}, {"c", "172"}, {"d", "168"}})
                                  Ui.Answer(jpg)
                                  f.GetType().GetMethod("LinkLabel1_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
-                                 Return f.ListView2.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.SubItems(1).Text, Function(i) i.SubItems(2).Text)
+                                 Return c
                              End Function)
         Assert.Equal("STAR", classes("Αρνί"))        ' 45 %, 5 €
         Assert.Equal("HORSE", classes("Βακαλάος"))   ' 21 %, 3.3 €
@@ -51,13 +57,7 @@ Public Class MenuEngineeringTests
     ' A cancelled prompt leaves no figure and a word is no figure: both count as no sales.
     <Fact>
     Public Sub BlankOrWordSalesCountAsNone()
-        Dim classes = Ui.Run(Function()
-                                 Dim f = Open()
-                                 f.Button1.PerformClick()
-                                 EnterSales(f, New Dictionary(Of String, String) From {{"a", "450"}, {"b", "Cancel"}, {"c", "πολλά"}, {"d", "168"}})
-                                 f.Button2.PerformClick()
-                                 Return f.ListView2.Items.Cast(Of ListViewItem).ToDictionary(Function(i) i.SubItems(1).Text, Function(i) i.SubItems(2).Text)
-                             End Function)
+        Dim classes = Ui.Run(Function() Compute(Open(), New Dictionary(Of String, String) From {{"a", "450"}, {"b", "Cancel"}, {"c", "πολλά"}, {"d", "168"}}))
         Assert.Equal("STAR", classes("Αρνί"))        ' 72.8 %, 5 €
         Assert.Equal("DOG", classes("Βακαλάος"))     ' 0 %, 3.3 €
         Assert.Equal("DOG", classes("Γεμιστά"))      ' 0 %, 3.1 €

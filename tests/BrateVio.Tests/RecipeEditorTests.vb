@@ -62,6 +62,13 @@ Public Class RecipeEditorTests
         f.Button2.PerformClick()
     End Sub
 
+    ' The required fields of a new recipe: a line, a title and a category.
+    Private Shared Sub Puree(f As new_recipe_food)
+        AddLine(f, "pot", "0", 600)
+        f.TextBox1.Text = "Πουρές"
+        f.ComboBox3.SelectedValue = "soups"
+    End Sub
+
     Private Shared Sub SelectLine(f As new_recipe_food, title As String)
         f.ListView1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = title).Selected = True
     End Sub
@@ -186,9 +193,7 @@ Public Class RecipeEditorTests
                    Dim f = OpenNew()
                    f.Button4.PerformClick()
                    Assert.True(Said("δώστε ένα τίτλο για τη συνταγή σας!" & vbNewLine & " - Παρακαλούμε προσθέστε συστατικά"))
-                   AddLine(f, "pot", "0", 600)
-                   f.TextBox1.Text = "Πουρές"
-                   f.ComboBox3.SelectedValue = "soups"
+                   Puree(f)
                    f.Button4.PerformClick()
                    Assert.True(Said("Η νέα συνταγή σας ενημερώθηκε επιτυχώς!"))
                End Sub)
@@ -200,9 +205,7 @@ Public Class RecipeEditorTests
     Public Sub ANewRecipeNotToBeSavedIsDiscardedAndTheEditorCloses()
         Ui.Run(Sub()
                    Dim f = OpenNew()
-                   AddLine(f, "pot", "0", 600)
-                   f.TextBox1.Text = "Πουρές"
-                   f.ComboBox3.SelectedValue = "soups"
+                   Puree(f)
                    Ui.Answer("No")
                    f.Button4.PerformClick()
                    Assert.False(f.Visible)
@@ -238,9 +241,7 @@ Public Class RecipeEditorTests
                    f.Button9.PerformClick()
                    Assert.False(f.Visible)
                    f = OpenNew()
-                   AddLine(f, "pot", "0", 600)
-                   f.TextBox1.Text = "Πουρές"
-                   f.ComboBox3.SelectedValue = "soups"
+                   Puree(f)
                    f.NumericUpDown6.Value = 1
                    Ui.Answer("No")
                    f.Button9.PerformClick()
