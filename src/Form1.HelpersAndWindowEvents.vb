@@ -6,7 +6,6 @@ Imports System.Drawing.Imaging
 Imports System.Security.Cryptography
 Imports Microsoft.VisualBasic.CallType
 Imports System.Windows.Forms
-Imports BrateVio.ExcelExportHelper
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
