@@ -122,7 +122,7 @@ Partial Public Class Form1
                 Dim reader As SqlCeDataReader = com.ExecuteReader
                 Dim str As String = ""
                 While reader.Read
-                    str = " - " & str & vbNewLine & reader.GetString(0).ToString
+                    str = " - " & str & vbNewLine & reader.GetString(0)
                 End While
                 reader.Close()
 

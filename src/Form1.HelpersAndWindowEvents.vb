@@ -13,7 +13,6 @@ Partial Public Class Form1
 
     Function monitor_zero_profit_oftb()
         Dim result_str As String = ""
-        result_str = ""
         
         Me.zero_profits_recs.Clear()
         Me.da.SelectCommand.CommandText = "select distinct code, title from recipe where round(profit_margin,0) = 0  and ( issub = 0 or issub is null ) "

@@ -20,7 +20,7 @@ Partial Public Class Form1
                 Dim dr As SqlCeDataReader = com.ExecuteReader()
                 Dim str1 As String = ""
                 While (dr.Read())
-                    str1 = " - " & str1 & vbNewLine & dr.GetString(0).ToString()
+                    str1 = " - " & str1 & vbNewLine & dr.GetString(0)
                 End While
                 dr.Close()
                 ' Every row read adds " - ", so str1 is never blank once a recipe matches, even

@@ -81,7 +81,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Label173_Click(sender As System.Object, e As System.EventArgs) Handles Label173.Click
         Dim mailtext As String
-        mailtext = ""
 
         mailtext = "" & " <h1>Κοστολόγιο με...Νού!</h1>" & _
            " <p><strong>Ένας φίλος σας προτείνει το πρόγραμμα Κοστολόγιο με...Νού!</strong></p> " & _
@@ -190,7 +189,6 @@ Partial Public Class Form1
     Private Sub LinkLabel45_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabel45.Click
         Dim my_str As String
 
-        my_str = ""
         ' The title is placed both in the query string and in the fragment after "#".
         my_str = "http://www.google.com/search?hl=el&ie=UTF-8&q=" & Me.TitleLabel4.Text & _
             "#q=" & Me.TitleLabel4.Text & _
@@ -232,7 +230,6 @@ Partial Public Class Form1
     Private Sub LinkLabel50_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabel50.Click
         Dim my_str As String
 
-        my_str = ""
         my_str = "http://www.google.com/search?hl=el&ie=UTF-8&q=" & Uri.EscapeDataString(Me.TitleTextBox.Text) & _
             "#q=" & Uri.EscapeDataString(Me.TitleTextBox.Text) & _
             "&hl=el&prmd=ivns&source=lnms&tbm=blg&ei=E3ysTdnvN4LpOcapvOsJ&sa=X&oi=mode_link&ct=mode&cd=7&ved=0CB0Q_AUoBg&prmdo=1&fp=b2713863b5d0b5a9"
@@ -273,7 +270,6 @@ Partial Public Class Form1
     Private Sub LinkLabel52_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabel52.Click
         Dim my_str As String
 
-        my_str = ""
         my_str = "http://www.google.com/search?hl=el&ie=UTF-8&q=" & Me.TitleTextBox1.Text & _
             "#q=" & Me.TitleTextBox1.Text & _
             "&hl=el&prmd=ivns&source=lnms&tbm=blg&ei=E3ysTdnvN4LpOcapvOsJ&sa=X&oi=mode_link&ct=mode&cd=7&ved=0CB0Q_AUoBg&prmdo=1&fp=b2713863b5d0b5a9"

@@ -156,8 +156,7 @@ Partial Public Class Form1
             com.CommandText = "insert into ingredient (code,category,title,fccode,descr,unit_cost,wastage,cost_val_in,cost_in,pic)  values (@code,@category,@title,@fccode,@descr,@unit_cost,@wastage,@cost_val_in,@cost_in,@pic)"
             ' Each new ingredient gets a fresh GUID string as its code, so two entries with the
             ' same title still get distinct keys.
-            Dim new_guid As Guid = Guid.NewGuid
-            Dim cod As String = new_guid.ToString()
+            Dim cod As String = Guid.NewGuid.ToString()
 
             Dim p_id As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("code", cod)
             Dim p_cat As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("category", new_ing_cat.SelectedValue)
@@ -169,7 +168,7 @@ Partial Public Class Form1
             ' dot.
             Dim p_unit_cost As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("unit_cost", Data.SqlDbType.Real)
             p_unit_cost.Value = new_ing_cost.Text
-            Dim p_wastage As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("wastage", new_ing_wastage.Text.ToString.Replace(",", "."))
+            Dim p_wastage As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("wastage", new_ing_wastage.Text.Replace(",", "."))
             Dim p_cost_val_in As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("cost_val_in", NumericUpDown4.Value.ToString.Replace(",", "."))
             Dim p_cost_in As Data.SqlServerCe.SqlCeParameter = New Data.SqlServerCe.SqlCeParameter("cost_in", ComboBox8.SelectedValue)
             com.Parameters.Clear()
@@ -595,7 +594,7 @@ Partial Public Class Form1
 
     Private Sub DataRepeater4_CurrentItemIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataRepeater4.CurrentItemIndexChanged
         Try
-            Dim my_label As New Label
+            Dim my_label As Label
             ' The label is found by control name inside the current repeater item. If Panel18 or
             ' Label36 is missing, the lookup yields Nothing, the Text access throws, and the
             ' caption falls back to "...".
@@ -695,8 +694,7 @@ Partial Public Class Form1
             com.CommandText = "update material set descr = @val where code = @code"
             com.ExecuteNonQuery()
 
-            Dim unit_cost As String = material_cost.Value.ToString.Replace(",", ".")
-            p_val.Value = unit_cost
+            p_val.Value = material_cost.Value.ToString.Replace(",", ".")
             com.CommandText = "update material set unit_cost = @val where code = @code"
             com.ExecuteNonQuery()
         Catch ex As Exception

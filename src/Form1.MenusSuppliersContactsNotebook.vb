@@ -65,10 +65,6 @@ Partial Public Class Form1
         vbCrLf & vbCrLf & " Αν έχετε ήδη αποθηκεύσει όλες τις συνταγές που θα χρησιμοποιήσετε στο νέο μενού σας, τότε μπορείτε να συνεχίσετε στην σύνθεση νέου μενού."
         MsgBox(infomsg, MsgBoxStyle.Information, "Κοστολόγιο με...Νου! ®")
         Dim title As String
-        title = ""
-        Dim editindex As Integer
-        editindex = 0
-        editindex = DataRepeater8.CurrentItemIndex
         title = InputBox("Δώστε το όνομα - τίτλο του καινούριου σας μενού...", "Νέο μενού", "Κοστολόγιο με...Νου! ® - Νέο μενού")
         If title = "" Then
             Exit Sub
@@ -125,7 +121,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim myLabel As New Label
+        Dim myLabel As Label
         ' The menu code is read from the current repeater item by control name. If no item is
         ' current, this line throws.
         myLabel = DataRepeater8.CurrentItem.Controls.Item("Label105")
@@ -184,10 +180,9 @@ Partial Public Class Form1
         If menu_rec_selected_price = 0 Then
             MsgBox("Η συνταγή ''" & ComboBox6.Text & "'' έχει τιμή 0 ( μηδέν ) και δε μπορείτε να προσθέσετε συνταγές με μηδενική τιμή σε κάποιο από τα μενού σας!" & vbCrLf & "Παρακαλούμε μεταβείτε στις συνταγές και στη συγκεκριμένη συνταγή και αλλάξτε τη τιμή της για να μπορέσετε να τη προσθέσετε στο μενού σας!", MsgBoxStyle.Exclamation, "Κοστολόγιο με...Νού!")
         Else
-            Dim myLabel As New Label
+            Dim myLabel As Label
             myLabel = DataRepeater8.CurrentItem.Controls.Item("Label105")
             Dim editindex As Integer
-            editindex = 0
             ' The index is saved before the menu table is refilled so that the same menu can be
             ' reselected afterwards.
             editindex = DataRepeater8.CurrentItemIndex
@@ -210,10 +205,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
-        Dim myLabel As New Label
+        Dim myLabel As Label
         myLabel = DataRepeater8.CurrentItem.Controls.Item("Label105")
 
-        Dim myLabel1 As New Label
+        Dim myLabel1 As Label
         ' The recipe line to remove is the current item of the recipe-line repeater, found by its
         ' control name.
         myLabel1 = DataRepeater9.CurrentItem.Controls.Item("Code1Label1")
@@ -266,7 +261,7 @@ Partial Public Class Form1
 
     Private Sub Button24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         If MsgBox("Είστε σίγουροι ότι θέλετε να διαγράψετε το προμηθευτή σας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®") = Microsoft.VisualBasic.MsgBoxResult.Yes Then
-            Dim myLabel As New Label
+            Dim myLabel As Label
             myLabel = DataRepeater6.CurrentItem.Controls.Item("Label70")
             com.Parameters.Clear()
             ' Ingredients are pointed at the code '0' before the supplier row is removed, so no
@@ -299,7 +294,6 @@ Partial Public Class Form1
         Me.ContactTableAdapter.Fill(Me.Food_cost_xlDataSet.contact)
         Try
             Dim editindex As Integer
-            editindex = 0
             ' The new contact is expected to be the last item after the refill. With an empty list
             ' the index is -1, and the Try ignores the failure.
             editindex = DataRepeater7.ItemCount - 1
@@ -339,7 +333,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
-        Dim myLabel As New Label
+        Dim myLabel As Label
         myLabel = DataRepeater10.CurrentItem.Controls.Item("Label76")
         com.Parameters.Clear()
         com.CommandText = "delete from notebook where code = @code"
@@ -374,7 +368,7 @@ Partial Public Class Form1
 
     Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
         If MsgBox("Να διαγραφεί το άρθρο;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®") = Microsoft.VisualBasic.MsgBoxResult.Yes Then
-            Dim myLabel As New Label
+            Dim myLabel As Label
             myLabel = DataRepeater11.CurrentItem.Controls.Item("Label86")
             com.Parameters.Clear()
             com.CommandText = "delete from article where code = @code"
@@ -387,7 +381,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
-        Dim myLabel As New Label
+        Dim myLabel As Label
         myLabel = DataRepeater11.CurrentItem.Controls.Item("Label87")
         Try
             ' The stored text is handed to the shell, which opens it with its default handler. A
@@ -479,7 +473,7 @@ Partial Public Class Form1
 
     Private Sub EMailLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles EMailLinkLabel.LinkClicked
         Try
-            Dim TextLabel As New LinkLabel
+            Dim TextLabel As LinkLabel
             TextLabel = DataRepeater6.CurrentItem.Controls.Item("Panel22").Controls.Item("EMailLinkLabel")
             ' The address is taken from the current supplier item's panel, not from the clicked
             ' control. The mailto: prefix hands it to the default mail program.
@@ -567,7 +561,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox155.Click
-        Dim myLabel As New Label
+        Dim myLabel As Label
         myLabel = DataRepeater12.CurrentItem.Controls.Item("Label94")
         com.Parameters.Clear()
         com.CommandText = "delete from food_guide where code = @code"

@@ -168,7 +168,7 @@ CREATE TABLE contact (
     pic        BLOB
 );
 
-CREATE TABLE notebook (                -- exactly 3 columns, this order (Form1.MenusSuppliersContactsNotebook.vb:354 inserts without column list)
+CREATE TABLE notebook (                -- exactly 3 columns, this order (Form1.MenusSuppliersContactsNotebook.vb:350 inserts without column list)
     code      TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
     note_date DATETIME,
     note_text TEXT
