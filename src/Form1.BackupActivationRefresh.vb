@@ -219,9 +219,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Θέλετε να δημιουργήσετε αντίγραφο ασφαλείας για τη βάση δεδομένων σας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Θέλετε να δημιουργήσετε αντίγραφο ασφαλείας για τη βάση δεδομένων σας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+        If answer = MsgBoxResult.Yes Then
             backupdialog.FileName = "Antigrafo_Asfaleias.kmn"
             If backupdialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                 MsgBox("Η διαδικασία ακυρώθηκε!", MsgBoxStyle.OkOnly, "Κοστολόγιο με...Νου! ®")
@@ -253,12 +253,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Με την επαναφορά δεδομένων μπορείτε να εισάγετε στο πρόγραμμα ένα αντίγραφο ασφαλείας που έχετε δημιουργήσει παλαιότερα. Μετά την επαναφορά τα δεδομένα που έχετε αυτή τη στιγμή στο Κοστολόγιο με...Νού ® θα χαθούν και θα αντικατασταθούν από αυτά του αντιγράφου ασφαλείας. Να προχωρήσουμε στην αντικατάσταση;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Με την επαναφορά δεδομένων μπορείτε να εισάγετε στο πρόγραμμα ένα αντίγραφο ασφαλείας που έχετε δημιουργήσει παλαιότερα. Μετά την επαναφορά τα δεδομένα που έχετε αυτή τη στιγμή στο Κοστολόγιο με...Νού ® θα χαθούν και θα αντικατασταθούν από αυτά του αντιγράφου ασφαλείας. Να προχωρήσουμε στην αντικατάσταση;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+        If answer = MsgBoxResult.Yes Then
 
-            bad1 = MsgBox("Τα τωρινά σας δεδομένα θα αντικατασταθούν από αυτά του αντιγράφου ασφαλείας, να συνεχίσουμε;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-            If bad1 = MsgBoxResult.Yes Then
+            answer = MsgBox("Τα τωρινά σας δεδομένα θα αντικατασταθούν από αυτά του αντιγράφου ασφαλείας, να συνεχίσουμε;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+            If answer = MsgBoxResult.Yes Then
                 Dim userfile As String = "no"
                 Dim sdfloc = Deployment.Application.ApplicationDeployment.CurrentDeployment.DataDirectory & "\food_cost_xl.sdf"
                 restoredialog.FileName = ""
@@ -274,8 +274,8 @@ Partial Public Class Form1
                 End Try
 
                 If userfile <> "no" Then
-                    bad1 = MsgBox("Είστε σίγουρος/η ότι θέλετε να αντικαταστήσετε τα δεδομένα σας με αυτά του αντιγράφου ασφαλείας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-                    If bad1 = MsgBoxResult.Yes Then
+                    answer = MsgBox("Είστε σίγουρος/η ότι θέλετε να αντικαταστήσετε τα δεδομένα σας με αυτά του αντιγράφου ασφαλείας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+                    If answer = MsgBoxResult.Yes Then
                         Try
                             con.Close()
                         Catch ex As Exception
@@ -388,15 +388,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Θέλετε να διαγράψετε πλήρως τα υπάρχοντα Μενού, Συνταγές και Συστατικά;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-        If bad1 = MsgBoxResult.Yes Then
-            bad1 = MsgBox("Αν επιλέξετε Ναι, θα διαγραφούν πλήρως όλα τα Μενού, οι Συνταγές και τα Συστατικά, να προχωρήσω;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-            If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Θέλετε να διαγράψετε πλήρως τα υπάρχοντα Μενού, Συνταγές και Συστατικά;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+        If answer = MsgBoxResult.Yes Then
+            answer = MsgBox("Αν επιλέξετε Ναι, θα διαγραφούν πλήρως όλα τα Μενού, οι Συνταγές και τα Συστατικά, να προχωρήσω;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+            If answer = MsgBoxResult.Yes Then
                 MsgBox("Συνιστούμε να κάνετε ένα αντίγραφο ασφάλειας των δεδομένων σας προτού προχωρήσετε με τη διαγραφή.", MsgBoxStyle.Information, "Κοστολόγιο με...Νου! ®")
                 Button66.PerformClick()
-                bad1 = MsgBox("Το πρόγραμμα θα διαγράψει όλα τα δεδομένα, να προχωρήσω;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
-                If bad1 = MsgBoxResult.Yes Then
+                answer = MsgBox("Το πρόγραμμα θα διαγράψει όλα τα δεδομένα, να προχωρήσω;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νου! ®")
+                If answer = MsgBoxResult.Yes Then
                     com.CommandText = "Delete from menu_recipes "
                     com.ExecuteNonQuery()
                     com.CommandText = "delete from menu "
@@ -462,9 +462,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox63.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
+        If answer = MsgBoxResult.Yes Then
             Try
                 PictureBox37.Image = Nothing
                 PictureBox37.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
@@ -475,9 +475,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox64.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
+        If answer = MsgBoxResult.Yes Then
             Try
                 PicPictureBox.Image = Nothing
                 PicPictureBox.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
@@ -487,9 +487,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox65.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
+        If answer = MsgBoxResult.Yes Then
             Try
                 PicPictureBox5.Image = Nothing
             Catch ex As Exception
@@ -499,9 +499,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox66.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
+        If answer = MsgBoxResult.Yes Then
             Try
                 LogoPictureBox1.Image = Nothing
                 LogoPictureBox1.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
@@ -512,9 +512,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox67.Click
-        Dim bad1 As MsgBoxResult
-        bad1 = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
-        If bad1 = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Να αφαιρεθεί η φωτογραφία και να αντικατασταθεί με μια κενή;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!")
+        If answer = MsgBoxResult.Yes Then
             Try
                 PictureBox25.Image = Nothing
                 PictureBox25.DataBindings("Image").WriteValue() ' Mono's Validate() does nothing, so nothing else hands the picture to the row
