@@ -532,13 +532,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
-        Dim igridtext As New ingredients_prices_grid
-        igridtext.Show()
+        Dim prices_grid As New ingredients_prices_grid
+        prices_grid.Show()
     End Sub
 
     Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
-        Dim igridtext As New ingredients_prices_grid
-        igridtext.Show()
+        Dim prices_grid As New ingredients_prices_grid
+        prices_grid.Show()
 
     End Sub
 End Class
