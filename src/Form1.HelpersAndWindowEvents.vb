@@ -6,7 +6,6 @@ Imports System.Drawing.Imaging
 Imports System.Security.Cryptography
 Imports Microsoft.VisualBasic.CallType
 Imports System.Windows.Forms
-Imports BrateVio.ExcelExportHelper
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -14,7 +13,6 @@ Partial Public Class Form1
 
     Function monitor_zero_profit_oftb()
         Dim result_str As String = ""
-        result_str = ""
         
         Me.zero_profits_recs.Clear()
         Me.da.SelectCommand.CommandText = "select distinct code, title from recipe where round(profit_margin,0) = 0  and ( issub = 0 or issub is null ) "
