@@ -11,8 +11,8 @@ Partial Public Class new_recipe_food
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        ' A return value of 6 is the Yes button, so only Yes starts the copy.
-        If MsgBox("Θέλετε νε δημιουργηθεί ένα αντίγραφο της συνταγής σας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") = 6 Then
+        ' Only Yes starts the copy.
+        If MsgBox("Θέλετε νε δημιουργηθεί ένα αντίγραφο της συνταγής σας;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") = MsgBoxResult.Yes Then
             ' The connection is shared by the form and may already be open, so it is opened only
             ' when needed.
             If con.State <> ConnectionState.Open Then
@@ -214,15 +214,15 @@ Partial Public Class new_recipe_food
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         ' Closing the panel this way saves nothing. It only hides the panel and enables ListView1
         ' again.
-        If MsgBox("Καμία αλλαγή δεν θα αποθηκευθεί στο συστατικό στη συνταγή σας, να κλείσει το παράθυρο;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") = 6 Then
+        If MsgBox("Καμία αλλαγή δεν θα αποθηκευθεί στο συστατικό στη συνταγή σας, να κλείσει το παράθυρο;", MsgBoxStyle.YesNo, "Κοστολόγιο με...Νού!") = MsgBoxResult.Yes Then
             edit_ri_panel.Visible = False
             ListView1.Enabled = True
         End If
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        ' Only Yes (6) saves. No and Cancel both leave the row unchanged.
-        If MsgBox("Να αποθηκευθούν οι αλλαγές που κάνατε στο συστατικό και στη βάση δεδομένων;", MsgBoxStyle.YesNoCancel, "Κοστολόγιο με...Νού!") = 6 Then
+        ' Only Yes saves. No and Cancel both leave the row unchanged.
+        If MsgBox("Να αποθηκευθούν οι αλλαγές που κάνατε στο συστατικό και στη βάση δεδομένων;", MsgBoxStyle.YesNoCancel, "Κοστολόγιο με...Νού!") = MsgBoxResult.Yes Then
             com.CommandText = "update recipe_ingredients set code_ingredient = @code_ingredient, code_unit = @code_unit, unit_val = @unit_val, descr = @descr, list_order = @list_order where code = @code"
             com.Parameters.Clear()
             ' An ingredient and a unit must be selected. These calls are outside any Try block, so
