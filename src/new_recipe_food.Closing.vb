@@ -447,17 +447,17 @@ Partial Public Class new_recipe_food
                     If new_ind_cnt = 0 Then
 
                         'new
-                        Dim p_code As New SqlCeParameter("code", CType(new_id, String))
-                        Dim p_category As New SqlCeParameter("category", CType("0", String))
-                        Dim p_title As New SqlCeParameter("title", CType(Me.TextBox1.Text.Replace("'", "`"), String))
-                        Dim p_descr As New SqlCeParameter("descr", CType(Me.TextBox5.Text.Replace("'", "`"), String))
-                        Dim p_unit_cost As New SqlCeParameter("unit_cost", CType(Me.PORTION_calc_costNumericUpDown.Value, Decimal))
-                        Dim p_wastage As New SqlCeParameter("wastage", CType(Me.subrec_wastage.Value, Decimal))
+                        Dim p_code As New SqlCeParameter("code", new_id)
+                        Dim p_category As New SqlCeParameter("category", "0")
+                        Dim p_title As New SqlCeParameter("title", Me.TextBox1.Text.Replace("'", "`"))
+                        Dim p_descr As New SqlCeParameter("descr", Me.TextBox5.Text.Replace("'", "`"))
+                        Dim p_unit_cost As New SqlCeParameter("unit_cost", Me.PORTION_calc_costNumericUpDown.Value)
+                        Dim p_wastage As New SqlCeParameter("wastage", Me.subrec_wastage.Value)
                         ' Grams after cooking per portion; for example, 800 g over 4 portions
                         ' gives 200.
-                        Dim p_cost_val_in As New SqlCeParameter("cost_val_in", CType(Me.subrec_grams.Value / Me.NumericUpDown3.Value, Decimal))
-                        Dim p_cost_in As New SqlCeParameter("cost_in", CType("0", String))
-                        Dim p_ref_recipe As New SqlCeParameter("ref_recipe", CType(new_id, String))
+                        Dim p_cost_val_in As New SqlCeParameter("cost_val_in", Me.subrec_grams.Value / Me.NumericUpDown3.Value)
+                        Dim p_cost_in As New SqlCeParameter("cost_in", "0")
+                        Dim p_ref_recipe As New SqlCeParameter("ref_recipe", new_id)
 
                         Dim p9 As New SqlCeParameter("pic", SqlDbType.Image)
                         p9.Value = ar_1
@@ -479,18 +479,18 @@ Partial Public Class new_recipe_food
 
                     Else
                         'update 
-                        Dim p_code As New SqlCeParameter("code", CType(new_id, String))
+                        Dim p_code As New SqlCeParameter("code", new_id)
                         ' Only the columns named in the UPDATE change. Category and ref_recipe
                         ' keep the values they were inserted with.
-                        Dim p_category As New SqlCeParameter("category", CType("0", String))
-                        Dim p_title As New SqlCeParameter("title", CType(Me.TextBox1.Text.Replace("'", "`"), String))
-                        Dim p_descr As New SqlCeParameter("descr", CType(Me.TextBox5.Text.Replace("'", "`"), String))
-                        Dim p_unit_cost As New SqlCeParameter("unit_cost", CType(Me.PORTION_calc_costNumericUpDown.Value, Decimal))
-                        Dim p_wastage As New SqlCeParameter("wastage", CType(Me.subrec_wastage.Value, Decimal))
-                        Dim p_cost_val_in As New SqlCeParameter("cost_val_in", CType(Me.subrec_grams.Value / Me.NumericUpDown3.Value, Decimal))
-                        Dim p_cost_in As New SqlCeParameter("cost_in", CType("0", String))
+                        Dim p_category As New SqlCeParameter("category", "0")
+                        Dim p_title As New SqlCeParameter("title", Me.TextBox1.Text.Replace("'", "`"))
+                        Dim p_descr As New SqlCeParameter("descr", Me.TextBox5.Text.Replace("'", "`"))
+                        Dim p_unit_cost As New SqlCeParameter("unit_cost", Me.PORTION_calc_costNumericUpDown.Value)
+                        Dim p_wastage As New SqlCeParameter("wastage", Me.subrec_wastage.Value)
+                        Dim p_cost_val_in As New SqlCeParameter("cost_val_in", Me.subrec_grams.Value / Me.NumericUpDown3.Value)
+                        Dim p_cost_in As New SqlCeParameter("cost_in", "0")
 
-                        Dim p_ref_recipe As New SqlCeParameter("ref_recipe", CType(new_id, String))
+                        Dim p_ref_recipe As New SqlCeParameter("ref_recipe", new_id)
 
                         Dim p9 As New SqlCeParameter("pic", SqlDbType.Image)
                         p9.Value = ar_1
