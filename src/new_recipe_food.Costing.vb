@@ -228,17 +228,15 @@ Partial Public Class new_recipe_food
 
     Function populate_materials(ByVal newid As String)
         Dim temp_materials_cost_val As Double = 0D
-        Dim comm_text As String
         ' GROUP BY returns no row when the recipe has no materials. CType(Nothing, Double) then
         ' yields 0.
-        comm_text = " select sum(m.unit_cost * rm.portion_quantity) " & _
-                    " from material m " & _
-                    " inner join recipe_materials rm " & _
-                    " on rm.code_material = m.code " & _
-                    " where rm.code_recipe = @recipe " & _
-                    " group by rm.code_recipe "
+        com.CommandText = " select sum(m.unit_cost * rm.portion_quantity) " & _
+                          " from material m " & _
+                          " inner join recipe_materials rm " & _
+                          " on rm.code_material = m.code " & _
+                          " where rm.code_recipe = @recipe " & _
+                          " group by rm.code_recipe "
 
-        com.CommandText = comm_text
         com.Parameters.Clear()
         com.Parameters.AddWithValue("@recipe", new_id)
         temp_materials_cost_val = CType(com.ExecuteScalar, Double)

@@ -316,9 +316,7 @@ Partial Public Class new_recipe_food
                                 ' stays 0 and an insert is attempted.
                                 Dim resp As Integer = 0
                                 Try
-                                    Dim expr As String
-                                    expr = "select count(*) from ingredient where code = '" & new_id & "'"
-                                    com.CommandText = expr
+                                    com.CommandText = "select count(*) from ingredient where code = '" & new_id & "'"
                                     resp = com.ExecuteScalar         '-count of recs
                                 Catch ex As Exception
                                 End Try
