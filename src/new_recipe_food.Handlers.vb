@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 
 ''' <summary>
-''' The editor's buttons, lists and fields that had no handler: they reuse the editor's own
+''' The handlers of the editor's buttons, lists and fields: they reuse the editor's own
 ''' functions (populate_ingreds_list, populate_materials, calculate_cost, calc_price, calc_profit,
 ''' assign_gross_profit_val).
 ''' </summary>
