@@ -13,22 +13,22 @@ Partial Public Class new_recipe_food
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim flag_save1 As Boolean = True
         Dim menu_check As Integer
-        Dim var1_check As Boolean
+        Dim is_into_menu As Boolean
         menu_check = 0
-        var1_check = True
+        is_into_menu = True
         com.CommandText = "select count(code_menu) from menu_recipes where code_recipe = '" & new_id & "'"
 
         ' The count of menus that use this recipe. Any count above zero means the recipe appears
         ' in at least one menu.
         If (com.ExecuteScalar Is DBNull.Value) Or (com.ExecuteScalar = 0) Then
-            var1_check = False
+            is_into_menu = False
         Else
-            var1_check = True
+            is_into_menu = True
             menu_check = CType(com.ExecuteScalar, Integer)
         End If
         ' A recipe that is in a menu may not be saved with a selling price of zero. Sub-recipes
         ' are exempt.
-        If var1_check And (NumericUpDown6.Value = 0) And CheckBox1.Checked = False Then
+        If is_into_menu And (NumericUpDown6.Value = 0) And CheckBox1.Checked = False Then
             MsgBox("Η συνταγή '" & TextBox1.Text & "' δε μπορεί να έχει τιμή πώλησης μηδέν διότι συμμετέχει σε μενού. Παρακαλώ αναγράψτε τιμή πώλησης. ", MsgBoxStyle.Critical, "Κοστολόγιο με...Νού!")
         Else
             Dim flag_save As Boolean = True
