@@ -62,9 +62,8 @@ Partial Public Class new_recipe_food
     Friend WithEvents Label49 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' In VB.NET every name before a single As clause takes that type, so cur and constr are both
-    ''' String. The same holds for com and com2, for the four Double fields below and for the three
-    ''' save flags.
+    ''' In VB.NET every name before a single As clause takes that type, as the four Double fields
+    ''' below and the three save flags do.
     ''' </summary>
     Dim constr As String
 
