@@ -1,6 +1,6 @@
 Public Class ings_used_in
 
-    Private Sub all_ingreds_list_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ings_used_in_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill must run before RefreshReport so the report shows the loaded rows.
         Me.ings_used_inTableAdapter.Fill(Me.food_cost_xlDataSet.ings_used_in)
         Me.ReportViewer1.RefreshReport()

@@ -1,6 +1,6 @@
 Public Class most_used_ingreds_vol
 
-    Private Sub all_ingreds_list_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub most_used_ingreds_vol_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill must come before RefreshReport, because the report reads this table through
         ' most_used_ings_volumeBindingSource.
         Me.most_used_ings_volumeTableAdapter.Fill(Me.food_cost_xlDataSet.most_used_ings_volume)                 'απλή συνδεση

@@ -1,6 +1,6 @@
 Public Class suppliers_ings
 
-    Private Sub all_suppliers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub suppliers_ings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The report reads this table through the bound source, so it must be filled before
         ' RefreshReport.
         Me.supplier_ingredients_repTableAdapter.Fill(Me.food_cost_xlDataSet.supplier_ingredients_rep)
