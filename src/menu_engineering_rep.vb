@@ -23,9 +23,9 @@ Public Class menu_engineering_rep
 
         ' Only the first row is read for the two thresholds: column 3 becomes the horizontal line
         ' (y) and column 4 the vertical line (x). Rows(0) throws if the report has no rows.
-        Dim overall_item_sales As Double = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
-        Dim overall_average_contribution As Double
-        overall_average_contribution = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
+        Dim average_contribution As Double = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
+        Dim popular_sold As Double
+        popular_sold = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
 
         'Setup the GraphPane
         With Me.ZGC1.GraphPane
@@ -48,25 +48,25 @@ Public Class menu_engineering_rep
 
             ' Vertical threshold line at x = column 4, running from 0 up to the top of the y
             ' range.
-            Dim target As Double = overall_average_contribution
+            Dim target As Double = popular_sold
             Dim pointList3 As New PointPairList()
-            pointList3.Add(overall_average_contribution, 0)
-            pointList3.Add(overall_average_contribution, overall_item_sales * 2)
+            pointList3.Add(popular_sold, 0)
+            pointList3.Add(popular_sold, average_contribution * 2)
             curve1 = .AddCurve("", pointList3, Color.DarkRed)
 
             Dim curve3 As LineItem
-            Dim target2 As Double = overall_average_contribution
+            Dim target2 As Double = popular_sold
 
             Dim pointList2 As New PointPairList()
             ' Horizontal threshold line at y = column 3, across the full 0 to 100 popularity
             ' range.
-            pointList2.Add(0, overall_item_sales)
-            pointList2.Add(100, overall_item_sales)
+            pointList2.Add(0, average_contribution)
+            pointList2.Add(100, average_contribution)
             curve3 = .AddCurve("", pointList2, Color.DarkGreen)
 
             ' Sales
-            overall_item_sales = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
-            overall_average_contribution = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
+            average_contribution = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
+            popular_sold = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
 
             '***** Spawn the Popularity vs Profitability Matrix Strategic Points  (M.E.A.) *******
 
@@ -92,23 +92,23 @@ Public Class menu_engineering_rep
                 ' inside the y range set below (2 × column 3). With threshold 10, a y of 25 is
                 ' drawn at 18. Since 1.8 × t is still above t for positive t, the clamp never
                 ' moves a point to another quadrant.
-                If Item_Contribution > (overall_item_sales * 2) Then
-                    Item_Contribution = (overall_item_sales * 1.8)
+                If Item_Contribution > (average_contribution * 2) Then
+                    Item_Contribution = (average_contribution * 1.8)
                 End If
 
                 ' Same clamp for x against the vertical threshold.
-                If Actual_Sold > (overall_average_contribution * 2) Then
-                    Actual_Sold = (overall_average_contribution * 1.8)
+                If Actual_Sold > (popular_sold * 2) Then
+                    Actual_Sold = (popular_sold * 1.8)
                 End If
 
                 ' A negative value is made positive and divided by the threshold so it plots near
                 ' the axis: −5 with threshold 10 becomes 0.5.
                 If Item_Contribution < 0 Then
-                    Item_Contribution = (Item_Contribution * -1) / overall_item_sales
+                    Item_Contribution = (Item_Contribution * -1) / average_contribution
                 End If
 
                 If Actual_Sold < 0 Then
-                    Actual_Sold = (Actual_Sold * -1) / overall_average_contribution
+                    Actual_Sold = (Actual_Sold * -1) / popular_sold
                 End If
 
                 ' TextBox1 is hidden, so this trace of the plotted values is not shown to the
@@ -130,9 +130,9 @@ Public Class menu_engineering_rep
                 ' Quadrant rule. Left of the vertical line and below the horizontal line is DOG,
                 ' left and above is PUZZLE, right and below is HORSE, right and above is STAR. A
                 ' value equal to a threshold counts as the right or upper side.
-                If Actual_Sold < overall_average_contribution Then
+                If Actual_Sold < popular_sold Then
 
-                    If Item_Contribution < overall_item_sales Then
+                    If Item_Contribution < average_contribution Then
 
                         label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Length
                         Dim scatter As New PointPair(Actual_Sold, Item_Contribution, 0.0, Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...")
@@ -156,7 +156,7 @@ Public Class menu_engineering_rep
 
                 Else
 
-                    If Item_Contribution < overall_item_sales Then
+                    If Item_Contribution < average_contribution Then
 
                         label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Length
                         Dim scatter As New PointPair(Actual_Sold, Item_Contribution, 0.0, Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...")
@@ -192,31 +192,31 @@ Public Class menu_engineering_rep
                 label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(pointPairListLabel).Item(0).ToString.Length
                 ' The label keeps the first 75% of the title, rounded down: a 20-character title
                 ' shows 15 characters plus "...". It sits 0.2 above its point, at 45 degrees.
-                Dim date_label As TextObj = New TextObj(Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(pointPairListLabel).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...", scatter.X, scatter.Y + postfix_label_factor, CoordType.AxisXYScale, AlignH.Left, AlignV.Center)
-                date_label.FontSpec.Angle = 45.0F
+                Dim dish_label As TextObj = New TextObj(Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(pointPairListLabel).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...", scatter.X, scatter.Y + postfix_label_factor, CoordType.AxisXYScale, AlignH.Left, AlignV.Center)
+                dish_label.FontSpec.Angle = 45.0F
 
                 If scatter.Tag = "DOG" Then
-                    date_label.FontSpec.FontColor = Color.Red
-                    date_label.Text = date_label.Text + " = DOG"
+                    dish_label.FontSpec.FontColor = Color.Red
+                    dish_label.Text = dish_label.Text + " = DOG"
                 End If
 
                 If scatter.Tag = "PUZZLE" Then
-                    date_label.FontSpec.FontColor = Color.Orange
-                    date_label.Text = date_label.Text + " = PUZZLE"
+                    dish_label.FontSpec.FontColor = Color.Orange
+                    dish_label.Text = dish_label.Text + " = PUZZLE"
                 End If
 
                 If scatter.Tag = "HORSE" Then
-                    date_label.FontSpec.FontColor = Color.Blue
-                    date_label.Text = date_label.Text + " = HORSE"
+                    dish_label.FontSpec.FontColor = Color.Blue
+                    dish_label.Text = dish_label.Text + " = HORSE"
                 End If
 
                 If scatter.Tag = "STAR" Then
-                    date_label.FontSpec.FontColor = Color.DarkGreen
-                    date_label.Text = date_label.Text + " = STAR"
+                    dish_label.FontSpec.FontColor = Color.DarkGreen
+                    dish_label.Text = dish_label.Text + " = STAR"
                 End If
 
 
-                .GraphObjList.Add(date_label)
+                .GraphObjList.Add(dish_label)
 
                 Dim copyright As TextObj = New TextObj("Κοστολόγιο με...Νου! 2010", 60, 0.5)
                 copyright.FontSpec.FontColor = Color.Gray
@@ -236,7 +236,7 @@ Public Class menu_engineering_rep
             ' Popularity is a percentage, so x stops at 100. The y maximum matches the top of the
             ' vertical line and the 2× clamp above.
             .XAxis.Scale.Max = 100
-            .YAxis.Scale.Max = overall_item_sales * 2
+            .YAxis.Scale.Max = average_contribution * 2
 
         End With
 
