@@ -48,14 +48,12 @@ Public Class menu_engineering_rep
 
             ' Vertical threshold line at x = column 4, running from 0 up to the top of the y
             ' range.
-            Dim target As Double = popular_sold
             Dim pointList3 As New PointPairList()
             pointList3.Add(popular_sold, 0)
             pointList3.Add(popular_sold, average_contribution * 2)
             curve1 = .AddCurve("", pointList3, Color.DarkRed)
 
             Dim curve3 As LineItem
-            Dim target2 As Double = popular_sold
 
             Dim pointList2 As New PointPairList()
             ' Horizontal threshold line at y = column 3, across the full 0 to 100 popularity
@@ -63,10 +61,6 @@ Public Class menu_engineering_rep
             pointList2.Add(0, average_contribution)
             pointList2.Add(100, average_contribution)
             curve3 = .AddCurve("", pointList2, Color.DarkGreen)
-
-            ' Sales
-            average_contribution = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(3).ToString
-            popular_sold = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(0)(4).ToString
 
             '***** Spawn the Popularity vs Profitability Matrix Strategic Points  (M.E.A.) *******
 
@@ -134,8 +128,6 @@ Public Class menu_engineering_rep
 
                     If Item_Contribution < average_contribution Then
 
-                        label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Length
-                        Dim scatter As New PointPair(Actual_Sold, Item_Contribution, 0.0, Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...")
                         ' The tag carries the rating to the labelling loop below. It must match
                         ' the strings compared there and in the ListView2 handlers, which read the
                         ' same word from SubItems(2).
@@ -145,8 +137,6 @@ Public Class menu_engineering_rep
                         ListView2.Items.Add(listview2Item)
 
                     Else
-                        label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Length
-                        Dim scatter As New PointPair(Actual_Sold, Item_Contribution, 0.0, Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...")
                         Point_Pair.Add(Actual_Sold, Item_Contribution, 0.0, "PUZZLE")
                         listview2Item.ForeColor = Color.Orange
                         listview2Item.SubItems.Item(2).Text = "PUZZLE"
@@ -158,8 +148,6 @@ Public Class menu_engineering_rep
 
                     If Item_Contribution < average_contribution Then
 
-                        label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Length
-                        Dim scatter As New PointPair(Actual_Sold, Item_Contribution, 0.0, Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...")
                         Point_Pair.Add(Actual_Sold, Item_Contribution, 0.0, "HORSE")
                         listview2Item.ForeColor = Color.Blue
                         listview2Item.SubItems.Item(2).Text = "HORSE"
@@ -167,8 +155,6 @@ Public Class menu_engineering_rep
 
                     Else
 
-                        label_length = Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Length
-                        Dim scatter As New PointPair(Actual_Sold, Item_Contribution, 0.0, Me.Food_cost_xlDataSet.MER_GRAPH_POINTS.Rows(counter).Item(0).ToString.Substring(0, Int(label_length * 0.75)) + "...")
                         Point_Pair.Add(Actual_Sold, Item_Contribution, 0.0, "STAR")
                         listview2Item.ForeColor = Color.DarkGreen
                         listview2Item.SubItems.Item(2).Text = "STAR"
@@ -629,8 +615,7 @@ Public Class menu_engineering_rep
 
     Private Sub ListView3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView3.SelectedIndexChanged
         Try
-            Dim temp As String = ""
-            temp = "#"
+            Dim temp As String = "#"
             For Each i As ListViewItem In ListView3.Items
                 If i.Selected = True Then
                     ' Quotes in a code are doubled so the code stays inside its SQL literal.
@@ -641,7 +626,6 @@ Public Class menu_engineering_rep
             ' Builds the IN list spliced into the segment and recipe queries. Selecting A and O'B
             ' gives "#'A','O''B',#", which becomes "'A','O''B'"; a single menu A gives "'A'".
             temp = temp.Replace("',#", "'").Replace("#'", "'")
-            temp += ""
             menus = temp
 
             segs_ds.Clear()
