@@ -40,17 +40,17 @@ Public Class ing_cats_edit
     ''' if a user removed it from the database.
     ''' </summary>
     Private Sub ing_cats_edit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim empty_cat As Boolean = True
+        Dim sub_cat_exists As Boolean = True
         com.CommandText = "select count(*) from ingredient_category where code = '0'"
         If com.ExecuteScalar Is DBNull.Value Then
-            empty_cat = False
+            sub_cat_exists = False
         ElseIf com.ExecuteScalar = "0" Then
-            empty_cat = False
+            sub_cat_exists = False
         Else
-            empty_cat = True
+            sub_cat_exists = True
 
         End If
-        If empty_cat = False Then
+        If sub_cat_exists = False Then
 
             com.CommandText = "insert into ingredient_category (code,title) values ('0','Υποσυνταγές')"
             com.ExecuteScalar()
