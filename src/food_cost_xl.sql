@@ -128,7 +128,7 @@ CREATE TABLE recipe_materials (
 CREATE INDEX ix_recipe_materials_recipe   ON recipe_materials(code_recipe);
 CREATE INDEX ix_recipe_materials_material ON recipe_materials(code_material);
 
-CREATE TABLE menu (                    -- column order matters: title must be column index 2 (menu_engineering_rep.vb:258)
+CREATE TABLE menu (                    -- column order matters: title must be column index 2 (menu_engineering_rep_Load reads it by index)
     code        TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
     descr       TEXT,
     title       TEXT COLLATE NOCASE,
@@ -136,7 +136,7 @@ CREATE TABLE menu (                    -- column order matters: title must be co
     pic         BLOB
 );
 
-CREATE TABLE menu_segment (            -- order as in  SELECT [code],[title],[pic],[description]  (menu_engineering_rep.vb:646)
+CREATE TABLE menu_segment (            -- order as in  SELECT [code],[title],[pic],[description]  (menu_engineering_rep.ListView3_SelectedIndexChanged)
     code        TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
     title       TEXT COLLATE NOCASE,
     pic         BLOB,
