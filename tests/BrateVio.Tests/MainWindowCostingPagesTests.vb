@@ -1,8 +1,8 @@
 Imports System.IO
 Imports System.Reflection
 
-' The jobs of the main window's menus, recipes, ingredients and consumables pages.
-Public Class MainWindowJobs1Tests
+' The main window's costing pages: menus, recipes, ingredients and consumables.
+Public Class MainWindowCostingPagesTests
     Inherits DbTest
 
     Private Const Kg As String = "a0e78917-eb8e-41f0-8f5c-b9ed97e72461", Ml As String = "6ca6dc63-68d3-46a7-a4b2-9b7cf2f87192"

@@ -1,8 +1,8 @@
 Imports System.IO
 Imports System.Reflection
 
-''' <summary>Main window jobs on the suppliers, contacts, notebook, articles, food guide, gallery, tools, reports and help pages.</summary>
-Public Class MainWindowJobs2Tests
+''' <summary>The main window's suppliers, contacts, notebook, articles, food guide, gallery, tools, reports and help pages.</summary>
+Public Class MainWindowRecordsAndToolsTests
     Inherits DbTest
 
     ' A user's click: Click, and LinkClicked for a link.
