@@ -19,7 +19,7 @@ Public Class DatabaseTests
         ' Bread: 200 g of flour and 0.5 kg of oil. The treat: 100 g of flour. The salad: 500 g of oil, a whole 2 in all.
         Exec("insert into recipe_ingredients (code, code_recipe, code_ingredient, code_unit, unit_val) values ('l1', 'bread', 'flour', '0', 200), ('l2', 'bread', 'oil', @p0, 0.5), ('l3', 'treat', 'flour', '0', 100), ('l4', 'salad', 'oil', '0', 500)", Kg)
         Using con = Open()
-            ' As Form1.9.vb:383-395 with the form's da and com.
+            ' As the main window's Button81_Click does it, with the form's da and com.
             Dim da As New SqlCeDataAdapter("", con), com As New SqlCeCommand("", con)
             For Each g As String In get_affected_recs_all()
                 update_recipe(g, da, com)

@@ -271,7 +271,7 @@ Public Class MainWindowRecordsAndToolsTests
         Ui.Answer("No")
         Ui.Run(Sub()
                    Dim f = Open(10)
-                   ' The trial disables both buttons (Form1.5.vb); activation enables them.
+                   ' The trial disables both buttons (Form1_Load); activation enables them.
                    Assert.False(f.Button66.Enabled)
                    f.Button66.Enabled = True
                    f.Button67.Enabled = True
