@@ -50,13 +50,13 @@ Public Class HelpMailImportTests
     Sub SendMailSendsTheHtmlMail()
         Dim html = "<h1>Κοστολόγιο με...Νού!</h1> <p>Ένας φίλος σας προτείνει το πρόγραμμα</p>"
         Dim mail = Smtp(Sub() Ui.Run(Sub()
-                                         Dim va As New send_mail
-                                         va.mailtext = html
-                                         va.subj = "Invitation"
-                                         va.Show()
-                                         va.TextBox1.Text = "friend@example.com"
+                                         Dim f As New send_mail
+                                         f.mailtext = html
+                                         f.subj = "Invitation"
+                                         f.Show()
+                                         f.TextBox1.Text = "friend@example.com"
                                          Ui.Answer("OK")
-                                         va.Button1.PerformClick()
+                                         f.Button1.PerformClick()
                                      End Sub))
         Assert.Contains("MAIL FROM:<bratevio@localhost>", mail)
         Assert.Contains("RCPT TO:<friend@example.com>", mail)
@@ -69,12 +69,12 @@ Public Class HelpMailImportTests
     <Fact>
     Sub SendMailRefusesAMalformedAddress()
         Dim open = Ui.Run(Function()
-                              Dim va As New send_mail
-                              va.Show()
-                              va.TextBox1.Text = "friend.example.com"
+                              Dim f As New send_mail
+                              f.Show()
+                              f.TextBox1.Text = "friend.example.com"
                               Ui.Answer("OK")
-                              va.Button1.PerformClick()
-                              Return va.Visible
+                              f.Button1.PerformClick()
+                              Return f.Visible
                           End Function)
         Assert.True(open)
         Assert.Contains("σωστή διεύθυνση e-mail", Ui.Seen.Single())
@@ -84,11 +84,11 @@ Public Class HelpMailImportTests
     Sub SendMailReportsASendFailure()
         ' Nothing listens on the configured port.
         Ui.Run(Sub()
-                   Dim va As New send_mail
-                   va.Show()
-                   va.TextBox1.Text = "friend@example.com"
+                   Dim f As New send_mail
+                   f.Show()
+                   f.TextBox1.Text = "friend@example.com"
                    Ui.Answer("OK")
-                   va.Button1.PerformClick()
+                   f.Button1.PerformClick()
                End Sub)
         Assert.Contains("Το μήνυμα δεν στάλθηκε!", Ui.Seen.Single())
     End Sub
