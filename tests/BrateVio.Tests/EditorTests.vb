@@ -116,8 +116,7 @@ Public Class EditorTests
     <InlineData(GetType(menu_segments), "menu_segment", True)>
     Public Sub ChangedPictureIsSaved(type As Type, table As String, save As Boolean)
         Exec("insert into " & table & " (code, title) values ('c', 'Σούπες')")
-        Dim png = PictureFile()
-        Ui.Answer(png)
+        Ui.Answer(PictureFile())
         Ui.Run(Sub()
                    Dim f = Open(type)
                    MoveTo(f, "c")

@@ -180,7 +180,7 @@ Public Class RecipeEditorTests
                        f.ComboBox4.SelectedValue = "box"
                        f.DataGridView1.Rows(0).Selected = True
                        Raise(f.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
-                       Assert.Equal({CStr(0.6) & " €", CStr(0.3) & " €"}, {f.recipe_material_cost.Text, f.portion_material_cost.Text}) ' 2.4 x 0.25 €, over 2 portions
+                       Assert.Equal({0.6 & " €", 0.3 & " €"}, {f.recipe_material_cost.Text, f.portion_material_cost.Text}) ' 2.4 x 0.25 €, over 2 portions
                    Finally
                        Threading.Thread.CurrentThread.CurrentCulture = culture
                    End Try
