@@ -1,8 +1,8 @@
 Imports System.IO
 Imports System.Reflection
 
-''' <summary>Main window jobs on the suppliers, contacts, notebook, articles, food guide, gallery, tools, reports and help pages.</summary>
-Public Class MainWindowJobs2Tests
+''' <summary>The main window's suppliers, contacts, notebook, articles, food guide, gallery, tools, reports and help pages.</summary>
+Public Class MainWindowRecordsAndToolsTests
     Inherits DbTest
 
     ' A user's click: Click, and LinkClicked for a link.
@@ -271,7 +271,7 @@ Public Class MainWindowJobs2Tests
         Ui.Answer("No")
         Ui.Run(Sub()
                    Dim f = Open(10)
-                   ' The trial disables both buttons (Form1.Load.vb); activation enables them.
+                   ' The trial disables both buttons (Form1_Load); activation enables them.
                    Assert.False(f.Button66.Enabled)
                    f.Button66.Enabled = True
                    f.Button67.Enabled = True
