@@ -92,7 +92,7 @@ CREATE TABLE ingredient (
     NUTR_Proteins REAL,
     NUTR_Hydrades REAL,
     NUTR_Fat      REAL,
-    ref_recipe    TEXT COLLATE NOCASE                         -- -> recipe.code (must NOT be enforced: Form1.BackupActivationRefresh.vb:399 deletes recipes first)
+    ref_recipe    TEXT COLLATE NOCASE                         -- -> recipe.code (must NOT be enforced: Form1.Button68_Click deletes recipes first)
 );
 
 CREATE TABLE material (
@@ -168,7 +168,7 @@ CREATE TABLE contact (
     pic        BLOB
 );
 
-CREATE TABLE notebook (                -- exactly 3 columns, this order (Form1.MenusSuppliersContactsNotebook.vb:350 inserts without column list)
+CREATE TABLE notebook (                -- exactly 3 columns, this order (Form1.Button36_Click inserts without column list)
     code      TEXT NOT NULL COLLATE NOCASE PRIMARY KEY,
     note_date DATETIME,
     note_text TEXT
@@ -198,7 +198,7 @@ CREATE TABLE user_data (               -- exactly 4 columns, this order (inserts
     activation_date DATETIME
 );
 
-CREATE TABLE ops (                     -- as created by Form1.Load.vb:125-128 (defaults dropped: inserts always give both values)
+CREATE TABLE ops (                     -- as created by Form1_Load (defaults dropped: inserts always give both values)
     code         TEXT NOT NULL COLLATE NOCASE,
     install_date DATETIME
 );
@@ -228,7 +228,7 @@ INSERT INTO measurement_unit (code, title, gr_val) VALUES ('0', 'γραμμάρ�
 INSERT INTO supplier_category (code, title) VALUES ('87081e39-ff7e-4bad-b308-f7bb3d0e4232', 'Γενικοί προμηθευτές');
 INSERT INTO supplier (code, category, title) VALUES ('0', '87081e39-ff7e-4bad-b308-f7bb3d0e4232', '-');            -- "no supplier"
 INSERT INTO supplier (code, category, title) VALUES ('717de520-1346-46a8-a7aa-0bc975395e1b', '87081e39-ff7e-4bad-b308-f7bb3d0e4232', 'Aquablu');
--- starter units (fresh codes, never reuse the 12 codes deleted at Form1.Load.vb:637-715):
+-- starter units (fresh codes, never reuse the 12 codes deleted in Form1_Load):
 INSERT INTO measurement_unit (code, title, gr_val) VALUES ('a0e78917-eb8e-41f0-8f5c-b9ed97e72461', 'κιλά', 1000);
 INSERT INTO measurement_unit (code, title, gr_val) VALUES ('6ca6dc63-68d3-46a7-a4b2-9b7cf2f87192', 'ml', 1);
 INSERT INTO measurement_unit (code, title, gr_val) VALUES ('1bc4ac53-f27b-42ee-a1e1-870190fe8726', 'λίτρα', 1000);
